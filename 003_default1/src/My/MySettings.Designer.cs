@@ -1,0 +1,6 @@
+namespace default1.My
+{
+    internal sealed partial class MySettings
+    {
+    }
+}

@@ -1,0 +1,6 @@
+namespace default1.My.Resources
+{
+    internal static partial class Resources
+    {
+    }
+}
