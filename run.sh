@@ -1,0 +1,26 @@
+#!/bin/bash
+# Starts one program as installed: ./run.sh NAME [ARGUMENT...], NAME one of turbo06b turbo04
+# default1 turbo05 Contract turbo06. Builds if needed and lays out the run folder run/, which
+# stands in for C:\turbo007 and c:\turbo (see README), with HOME there for the registry.
+set -e
+root=$(cd "$(dirname "$0")" && pwd)
+run=$root/run
+dotnet build "$root/turbo.slnx" -nologo -v q >/dev/null
+mkdir -p "$run/c:/turbo007" "$run/C:/turbo007"
+for f in "$root"/data/*; do
+  cp "$f" "$run/c:\\turbo007\\${f##*/}"
+  cp "$f" "$run/C:\\turbo007\\${f##*/}"
+done
+for bin in "$root"/0*/src/bin/Debug/net48; do
+  [ -d "$bin" ] || continue
+  # Shell("c:\turbo007\X.exe") runs the real path c:/turbo007/X.exe; File.Exists looks at the
+  # literal name.
+  cp "$bin"/*.exe "$bin"/*.dll "$run/c:/turbo007/" 2>/dev/null || true
+  cp "$bin"/*.exe "$bin"/*.dll "$run/C:/turbo007/" 2>/dev/null || true
+  for exe in "$bin"/*.exe; do cp "$exe" "$run/c:\\turbo007\\${exe##*/}"; done
+done
+cd "$run"
+export HOME=$run
+# On a display of one's own (DISPLAY set) the window can be looked at; else a new Xvfb.
+if [ -n "$DISPLAY" ]; then exec mono "c:/turbo007/$1.exe" "${@:2}"; fi
+exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "c:/turbo007/$1.exe" "${@:2}"

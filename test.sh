@@ -1,0 +1,14 @@
+#!/bin/bash
+# Builds all parts and runs the tests under Xvfb, with HOME and the current folder in a fresh
+# temporary folder (the registry lives under $HOME/.mono/registry).
+set -e
+root=$(cd "$(dirname "$0")" && pwd)
+dotnet build "$root/turbo.slnx" -nologo -v q
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+tmp=$(mktemp -d)
+cd "$tmp"
+status=0
+for t in "$root"/tests/*/bin/Debug/net48/*Tests.exe; do
+  HOME=$tmp xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow || status=1
+done
+exit $status

@@ -1,0 +1,45 @@
+using System.IO;
+using Xunit;
+
+// 001_turbo06b: the "please wait" window.
+public class Turbo06bTests
+{
+    [Fact]
+    public void FirstLoadWritesSoundOnAndShowsThePicture()
+    {
+        Run.Folder("292.wav", "turbo06.jpg");
+        using (var form = new turbo06b.Form1())
+        {
+            form.Show();
+            Assert.Equal(-1, Run.Value("Audio6"));
+            Assert.NotNull(form.PictureBox1.Image);
+            Assert.NotNull(form.Button34.Image);
+        }
+    }
+
+    [Fact]
+    public void SoundButtonSwitchesAudio6()
+    {
+        Run.Folder("292.wav");
+        using (var form = new turbo06b.Form1())
+        {
+            form.Show();
+            form.Button34.PerformClick();
+            Assert.Equal(0, Run.Value("Audio6"));
+            form.Button34.PerformClick();
+            Assert.Equal(-1, Run.Value("Audio6"));
+        }
+    }
+
+    // Under Mono, playing a missing wav ends the process: so the cue is played when Audio6 is
+    // absent, and skipped when it is 0.
+    [Fact]
+    public void CueIsPlayedOnlyWhenSoundIsOn()
+    {
+        Run.Folder();
+        Assert.NotNull(Run.Start("turbo06b.exe", "", 5000));
+        Run.Folder();
+        Run.SetProgramValue("Audio6", "0");
+        Assert.Null(Run.Start("turbo06b.exe", "", 5000));
+    }
+}
