@@ -1,0 +1,85 @@
+' Shared by the tests: a fresh folder standing in for C:\turbo007 and c:\turbo, the programs'
+' registry key, and a program run as its own process (End closes the whole process).
+Imports System.Diagnostics
+Imports System.Reflection
+Imports System.Xml.Linq
+Imports Microsoft.Win32
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Run
+    Public Const Key As String = "Software\Pritanex\007_001"
+    Public ReadOnly Bin As String = Path.GetDirectoryName(GetType(Run).Assembly.Location)
+
+    ' Makes a new current folder with the named data files under C:\turbo007 (both cases, as the
+    ' code spells it both ways) and clears this process's registry key.
+    Public Function Folder(ParamArray files As String()) As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "turbo" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Directory.SetCurrentDirectory(dir)
+        For Each f As String In files
+            File.Copy(Path.Combine(Bin, "data", f), "c:\turbo007\" & f)
+            File.Copy(Path.Combine(Bin, "data", f), "C:\turbo007\" & f)
+        Next
+        Registry.CurrentUser.DeleteSubKeyTree(Key, False)
+        Return dir
+    End Function
+
+    Public Function Value(name As String) As Object
+        Return Registry.GetValue("HKEY_CURRENT_USER\" & Key, name, Nothing)
+    End Function
+
+    ' Starts a program of Bin in the current folder, with HOME there so that its registry is the
+    ' folder's; gives its exit code, or Nothing when it still runs after ms (it is then killed).
+    Public Function Program(args As String, Optional ms As Integer = 15000) As Integer?
+        Dim start As New ProcessStartInfo("mono", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Directory.GetCurrentDirectory()}
+        start.EnvironmentVariables("HOME") = Directory.GetCurrentDirectory()
+        Using p As Process = Process.Start(start)
+            p.BeginOutputReadLine()
+            p.BeginErrorReadLine()
+            If p.WaitForExit(ms) Then Return p.ExitCode
+            p.Kill()
+            p.WaitForExit()
+            Return Nothing
+        End Using
+    End Function
+
+    ' Runs exe from its start with the arguments.
+    Public Function Start(exe As String, Optional args As String = "", Optional ms As Integer = 15000) As Integer?
+        Return Program("""" & Path.Combine(Bin, exe) & """ " & args, ms)
+    End Function
+
+    ' Shows a form of exe in a process of its own and clicks the named buttons in turn (see Main).
+    Public Function Click(exe As String, form As String, ParamArray buttons As String()) As Integer?
+        Return Program("""" & GetType(Run).Assembly.Location & """ """ & Path.Combine(Bin, exe) & """ " & form & " " & String.Join(" ", buttons))
+    End Function
+
+    ' A registry value written by a program started with Start or Click.
+    Public Function ProgramValue(name As String) As String
+        Dim file As String = ".mono/registry/CurrentUser/software/pritanex/007_001/values.xml"
+        If Not IO.File.Exists(file) Then Return Nothing
+        Return XDocument.Load(file).Root.Elements("value").Where(Function(v) CStr(v.Attribute("name")) = name).Select(Function(v) v.Value).FirstOrDefault()
+    End Function
+
+    ' Stores a registry value for the programs started afterwards in the current folder.
+    Public Sub SetProgramValue(name As String, text As String)
+        Dim dir As String = ".mono/registry/CurrentUser/software/pritanex/007_001"
+        Directory.CreateDirectory(dir)
+        Dim values As XDocument = If(IO.File.Exists(dir & "/values.xml"), XDocument.Load(dir & "/values.xml"), New XDocument(New XElement("values")))
+        values.Root.Add(New XElement("value", New XAttribute("name", name), New XAttribute("type", "string"), text))
+        values.Save(dir & "/values.xml")
+    End Sub
+
+    ' The process side of Click: VbTests.exe <program> <form type> <button>...
+    <STAThread>
+    Public Sub Main(args As String())
+        Dim form As Form = CType(Activator.CreateInstance(Assembly.LoadFrom(args(0)).GetType(args(1)), True), Form)
+        AddHandler form.Shown, Sub()
+                                   For Each name As String In args.Skip(2)
+                                       Application.DoEvents()
+                                       Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) f.Controls.Find(name, True)).OfType(Of Button)().Last(Function(b) b.Visible).PerformClick()
+                                   Next
+                               End Sub
+        Application.Run(form)
+    End Sub
+End Module
