@@ -8,7 +8,7 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.cons
 tmp=$(mktemp -d)
 cd "$tmp"
 status=0
-for t in "$root"/tests/*/bin/Debug/net48/*Tests.exe; do
+for t in $(find "$root/tests" -path "*/bin/Debug/net48/*Tests.exe"); do
   HOME=$tmp xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow || status=1
 done
 exit $status

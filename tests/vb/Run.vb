@@ -70,7 +70,7 @@ Public Module Run
         values.Save(dir & "/values.xml")
     End Sub
 
-    ' The process side of Click: VbTests.exe <program> <form type> <button>...
+    ' The process side of Click: <tests>.exe <program> <form type> <button>...
     <STAThread>
     Public Sub Main(args As String())
         Dim form As Form = CType(Activator.CreateInstance(Assembly.LoadFrom(args(0)).GetType(args(1)), True), Form)
