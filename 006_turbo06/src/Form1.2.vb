@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents Tmr1 As System.Windows.Forms.Timer
+    Public WithEvents Tmr1 As New System.Windows.Forms.Timer()
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -34,7 +34,6 @@ Dim XYmarks%(,)
 ''' by the scans.
 ''' </summary>
 Dim XYcordinat%(,)
-Dim W360XYcordinat%(,,)
 Dim PathName$
 Dim FirstScan%
 Dim LastScan%

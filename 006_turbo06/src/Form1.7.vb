@@ -11,32 +11,11 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits Form
 
-    Dim serializer As JavaScriptSerializer
-    Dim Sine1Nums As UInt16()
-    Dim SinexNums As UInt16()
-    Dim Sine2Nums As UInt16()
-    Dim SineSTNums As UInt16()
-    Dim DayOfTochnia As Integer
-    Dim Dpi As Single
-    Dim InSquareInMilimeter As Single
-    Dim InHorizSquareInPixels As Integer
-    Dim InVerticalSquareInPixels As Integer
-    Dim InXUpLeftInPixels As Integer
-    Dim InYUpLeftInPixels As Integer
-    Dim InXRightDownInPixels As Integer
-    Dim InYRightDownInPixels As Integer
-    Dim FileSize As Integer
-    Dim WidthBytes As Integer
-
-    Dim HorizPixelsPerMlimeter As Single
-    Dim VerticalPixelsPerMlimeter As Single
     ''' <summary>
     ''' Index 0 of the last dimension holds the cell's centre X in pixels and index 1 holds the
     ''' centre Y.
     ''' </summary>
     Dim W360XYcordinat As Integer(,,)
-    Dim FreeFl As Integer
-    Dim Chr256 As Char()
 
 
     ''' <summary>
@@ -220,7 +199,11 @@ Partial Public Class Form1
                 Catch ex As Exception
                 End Try
 
-                My.Computer.Network.DownloadFile("https://affiliates-xml.winner.co.il/xmls/RPMProgrammList_1.json", "C:\turbo007\RPMProgrammList_1_06.json")
+                ' The list's address is the registry value ProgrammListUrl when it is set (a run or test
+                ' points it at this machine), else the published list.
+                Dim ListUrl As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "ProgrammListUrl", Nothing))
+                If ListUrl = "" Then ListUrl = "https://affiliates-xml.winner.co.il/xmls/RPMProgrammList_1.json"
+                My.Computer.Network.DownloadFile(ListUrl, "c:\turbo007\RPMProgrammList_1_06.json")
 
                 Application.DoEvents()
                 Dim ln As String = ""

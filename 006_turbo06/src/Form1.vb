@@ -13,18 +13,18 @@ Partial Public Class Form1
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Dim at class level makes this field Private; it stays Nothing until an instance is assigned.
+    ''' Dim at class level makes this field Private; BringTochniaNumber reads the programme list with it.
     ''' </summary>
-    Dim serializer As System.Web.Script.Serialization.JavaScriptSerializer
+    Dim serializer As New System.Web.Script.Serialization.JavaScriptSerializer()
 
     ''' <summary>
-    ''' Declared without bounds, these arrays stay Nothing until sized or assigned; indexing them
-    ''' before that throws NullReferenceException.
+    ''' The colour bytes (indexes into Chr256) of the patches Sine1, SineX, Sine2 and SineST paint:
+    ''' 11 by 11 pixels of 3 bytes at 150 and 200 dpi. The art is missing: blank (white) placeholders.
     ''' </summary>
-    Dim Sine1Nums() As UInt16
-    Dim SinexNums() As UInt16
-    Dim Sine2Nums() As UInt16
-    Dim SineSTNums() As UInt16
+    Dim Sine1Nums() As UInt16 = Enumerable.Repeat(CUShort(255), 363).ToArray()
+    Dim SinexNums() As UInt16 = Enumerable.Repeat(CUShort(255), 363).ToArray()
+    Dim Sine2Nums() As UInt16 = Enumerable.Repeat(CUShort(255), 363).ToArray()
+    Dim SineSTNums() As UInt16 = Enumerable.Repeat(CUShort(255), 363).ToArray()
 
 
     Dim FreeFl2 As Integer
@@ -32,19 +32,20 @@ Partial Public Class Form1
     Dim i As Integer
     Private DayOfTochnia As Integer
     Private FileName2 As String
-    Private Dpi As Single
+    Private Dpi As Single = 150
     Dim proc As Process
     Dim processes() As Process
     Dim PlansInFlow As Integer
     Dim open As Integer
     Private VersionChr As String
-    Dim Version() As Byte
+    ' The version 4.21 that Label1 shows, written after each scan as VersionChr.
+    Dim Version() As Byte = {4, 21}
     Dim HorizPixelsPerMeter As Integer
     Dim VerticalPixelsPerMeter As Integer
     Dim ThisProgramDir As String
     Dim FileName As String
     Dim FormNo As Integer
     Dim LoopWork As Integer
-    Dim Chr256() As Char
+    Dim Chr256(0 To 256) As Char
 
 End Class
