@@ -13,12 +13,19 @@ for f in "$root"/data/*; do
 done
 for bin in "$root"/0*/src/bin/Debug/net48; do
   [ -d "$bin" ] || continue
-  # Shell("c:\turbo007\X.exe") runs the real path c:/turbo007/X.exe; File.Exists looks at the
-  # literal name.
-  cp "$bin"/*.exe "$bin"/*.dll "$run/c:/turbo007/" 2>/dev/null || true
-  cp "$bin"/*.exe "$bin"/*.dll "$run/C:/turbo007/" 2>/dev/null || true
-  for exe in "$bin"/*.exe; do cp "$exe" "$run/c:\\turbo007\\${exe##*/}"; done
+  # Shell("C:\turbo007\X.exe") under Mono starts the literal name, which must be executable,
+  # and only when the real path C:/turbo007/X.exe exists too; File.Exists looks at the literal name.
+  for exe in "$bin"/*.exe; do
+    cp "$exe" "$run/c:\\turbo007\\${exe##*/}"
+    cp "$exe" "$run/C:\\turbo007\\${exe##*/}"
+  done
+  for dir in "$run" "$run/c:/turbo007" "$run/C:/turbo007"; do
+    cp "$bin"/*.exe "$bin"/*.dll "$dir/" 2>/dev/null || true
+  done
 done
+chmod +x "$run"/*.exe
+# The browser stand-in, found by Process.Start("IExplore.exe") in the current folder.
+cp "$root/stubs/IExplore/bin/Debug/net48/IExplore.exe" "$run/"
 cd "$run"
 export HOME=$run
 # On a display of one's own (DISPLAY set) the window can be looked at; else a new Xvfb.

@@ -33,6 +33,17 @@ public static class Run
         return dir;
     }
 
+    // Installs a built program where Shell finds it under Mono: the literal name (executable)
+    // and the real path, e.g. C:\turbo007\default1.exe and C:/turbo007/default1.exe.
+    public static void Install(string name)
+    {
+        string from = Path.Combine(Bin, Path.GetFileName(name.Replace('\\', '/')));
+        Directory.CreateDirectory(Path.GetDirectoryName(name.Replace('\\', '/')));
+        File.Copy(from, name.Replace('\\', '/'));
+        File.Copy(from, name);
+        Process.Start("chmod", "+x \"" + name + "\"").WaitForExit();
+    }
+
     public static object Value(string name)
     {
         return Registry.GetValue(@"HKEY_CURRENT_USER\" + Key, name, null);
@@ -62,10 +73,11 @@ public static class Run
         return Program("\"" + Path.Combine(Bin, exe) + "\" " + args, ms);
     }
 
-    // Shows a form of exe in a process of its own and clicks the named buttons in turn (see Main).
-    public static int? Click(string exe, string form, params string[] buttons)
+    // Starts exe from its Main in a process of its own and, once its window is up, clicks the
+    // named buttons in turn ("Close" closes the top window instead); see Main.
+    public static int? Click(string exe, params string[] buttons)
     {
-        return Program("\"" + typeof(Run).Assembly.Location + "\" \"" + Path.Combine(Bin, exe) + "\" " + form + " " + string.Join(" ", buttons));
+        return Program("\"" + typeof(Run).Assembly.Location + "\" \"" + Path.Combine(Bin, exe) + "\" " + string.Join(" ", buttons));
     }
 
     // A registry value written by a program started with Start or Click.
@@ -85,19 +97,26 @@ public static class Run
         new XDocument(new XElement("values", new XElement("value", new XAttribute("name", name), new XAttribute("type", "string"), value))).Save(dir + "/values.xml");
     }
 
-    // The process side of Click: Tests.exe <program> <form type> <button>...
+    // The process side of Click: Tests.exe <program> <button>...
     [STAThread]
     public static void Main(string[] args)
     {
-        var form = (Form)Activator.CreateInstance(Assembly.LoadFrom(args[0]).GetType(args[1]), true);
-        form.Shown += (s, e) =>
+        MethodInfo main = Assembly.LoadFrom(args[0]).EntryPoint;
+        EventHandler clicks = null;
+        clicks = (s, e) =>
         {
-            foreach (string name in args.Skip(2))
+            Application.Idle -= clicks;
+            foreach (string name in args.Skip(1))
             {
                 Application.DoEvents();
-                Application.OpenForms.Cast<Form>().SelectMany(f => f.Controls.Find(name, true)).OfType<Button>().Last(b => b.Visible).PerformClick();
+                Form top = Application.OpenForms.Cast<Form>().Last(f => f.Visible);
+                if (name == "Close")
+                    top.Close();
+                else
+                    top.Controls.Find(name, true).OfType<Button>().First().PerformClick();
             }
         };
-        Application.Run(form);
+        Application.Idle += clicks;
+        main.Invoke(null, main.GetParameters().Length == 0 ? null : new object[] { new string[0] });
     }
 }

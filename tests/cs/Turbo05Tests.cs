@@ -38,6 +38,6 @@ public class Turbo05Tests
     public void OkEndsTheProgram()
     {
         Run.Folder("turbo05.bmp", "223.wav");
-        Assert.Equal(0, Run.Click("turbo05.exe", "turbo05.Form1", "Button1"));
+        Assert.Equal(0, Run.Click("turbo05.exe", "Button1"));
     }
 }

@@ -42,4 +42,17 @@ public class Turbo06bTests
         Run.SetProgramValue("Audio6", "0");
         Assert.Null(Run.Start("turbo06b.exe", "", 5000));
     }
+
+    [Fact]
+    public void ResetStartsDefault1AndEnds()
+    {
+        Run.Folder("292.wav");
+        Run.Install(@"C:\turbo007\default1.exe");
+        Assert.Equal(0, Run.Click("turbo06b.exe", "Button1"));
+        // default1 is up once its load has made the scan folder
+        for (int i = 0; i < 100 && !Directory.Exists(@"c:\turbo\bmp"); i++)
+            System.Threading.Thread.Sleep(100);
+        System.Diagnostics.Process.Start("pkill", "-f C:/turbo007/default1.exe").WaitForExit();
+        Assert.True(Directory.Exists(@"c:\turbo\bmp"));
+    }
 }

@@ -14,7 +14,6 @@ namespace default1.My {
         internal sealed partial class MyForms {
             
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
-            [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
             [global::System.Diagnostics.DebuggerHidden()]
             private static T Create__Instance__<T>(T Instance) where T : global::System.Windows.Forms.Form, new() {
                 // The filter records the exception in the VB project error state and always
@@ -68,7 +67,6 @@ namespace default1.My {
                 return Instance;
             }
             
-            [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
             [global::System.Diagnostics.DebuggerHidden()]
             private void Dispose__Instance__<T>(ref T instance) where T : global::System.Windows.Forms.Form {
                 // The form is disposed before the reference is cleared, so its window handle is
