@@ -9,6 +9,9 @@ tmp=$(mktemp -d)
 cd "$tmp"
 status=0
 for t in $(find "$root/tests" -path "*/bin/Debug/net48/*Tests.exe"); do
-  HOME=$tmp xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow || status=1
+  HOME=$tmp xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
+  [ "${PIPESTATUS[0]}" = 0 ] || status=1
 done
+grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$tmp/out.txt" | tr -dc '0-9,\n' |
+  awk -F, '{ t += $1; e += $2; f += $3; s += $4 } END { print t - e - f - s " passed, " e + f " failed, " s " skipped" }'
 exit $status
