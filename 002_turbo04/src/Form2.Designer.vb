@@ -35,7 +35,7 @@ Partial Class Form2
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.ClientSize = New System.Drawing.Size(474, 142)
 		Me.Controls.Add(Me.Label1)
-		Me.Location = New System.Drawing.Point(271, 277)
+		Me.Location = New System.Drawing.Point(271, 440)
 		Me.Name = "Form2"
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
 		Me.Text = "turbo04"
