@@ -88,4 +88,15 @@ Public Class Page
     Public Shared Function Winner() As Page
         Return New Page(720, 1720).Box(60, 24, 12, 24).Box(673, 30, 13, 10)
     End Function
+
+    ' A scan of the kind grid (form 1, cell (11, 5) marked), coded (form 66, cell (4, 1) marked),
+    ' winner (form 55, programme code 1 in row 4 and no day) or blank.
+    Public Shared Function Sample(kind As String) As Page
+        Select Case kind
+            Case "grid" : Return Grid().Mark(GridX(11), GridY(5))
+            Case "coded" : Return Coded().Mark(CodedX(4), CodedY(1))
+            Case "winner" : Return Winner().Mark(512, 464)
+            Case Else : Return New Page(840, 700)
+        End Select
+    End Function
 End Class

@@ -1,12 +1,15 @@
 ' The test exe's start. Installed as another program (as turbo06 starts turbo06b and dravevia),
 ' it writes the arguments it was started with to <its file name>.args in the current folder and
-' ends; else it is Run's click driver.
+' ends. Turbo06Tests.exe page FILE KIND writes a scan (see Page.Sample); else it is Run's click
+' driver.
 Public Module Recorder
     <STAThread>
     Public Sub Main(args As String())
         Dim name As String = Path.GetFileName(GetType(Recorder).Assembly.Location.Replace("\", "/"))
         If name <> "Turbo06Tests.exe" Then
             File.WriteAllText(name & ".args", String.Join(" ", args))
+        ElseIf args(0) = "page" Then
+            Page.Sample(args(2)).Save(args(1))
         Else
             Run.Main(args)
         End If

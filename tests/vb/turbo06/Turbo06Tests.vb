@@ -75,8 +75,8 @@ Public Class Turbo06Tests
     <Fact>
     Public Sub GridAndCodedScansGetTheirRecords()
         Folder()
-        Page.Grid().Mark(Page.GridX(11), Page.GridY(5)).Save(Bmp & "tmp50001.bmp")
-        Page.Coded().Mark(Page.CodedX(4), Page.CodedY(1)).Save(Bmp & "tmp50002.bmp")
+        Page.Sample("grid").Save(Bmp & "tmp50001.bmp")
+        Page.Sample("coded").Save(Bmp & "tmp50002.bmp")
         File.WriteAllText("c:\turbo\NewTmp", "")
         Turbo06()
         Dim grid As Byte() = Record(Bmp & "bmp50001.bmp")
@@ -105,7 +105,7 @@ Public Class Turbo06Tests
     Public Sub UnreadablePagesAndOtherFiles()
         Folder()
         File.WriteAllText(Bmp & "bmp50007.bmp", "")
-        Dim blank As New Page(840, 700)
+        Dim blank As Page = Page.Sample("blank")
         blank.Save(Bmp & "tmp1.bmp")
         File.WriteAllText(Bmp & "tmp2.bmp", "no bitmap")
         Dim later As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub()
@@ -129,7 +129,7 @@ Public Class Turbo06Tests
         Folder()
         Dim tomorrow As Integer = (Date.Today.DayOfWeek + 1) Mod 7 + 1
         List(tomorrow)
-        Page.Winner().Mark(512, 464).Save(Bmp & "tmp1.bmp")
+        Page.Sample("winner").Save(Bmp & "tmp1.bmp")
         Dim server As Process = Serve()
         Try
             Turbo06()
