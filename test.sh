@@ -1,6 +1,6 @@
 #!/bin/bash
-# Builds all parts and runs the tests under Xvfb, with HOME and the current folder in a fresh
-# temporary folder (the registry lives under $HOME/.mono/registry).
+# Builds all parts and runs the tests under Xvfb, in a fresh temporary folder, with a fresh HOME
+# for each test project (the registry lives under $HOME/.mono/registry).
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$root/turbo.slnx" -nologo -v q
@@ -9,7 +9,8 @@ tmp=$(mktemp -d)
 cd "$tmp"
 status=0
 for t in $(find "$root/tests" -path "*/bin/Debug/net48/*Tests.exe"); do
-  HOME=$tmp xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
+  home=$(mktemp -d -p "$tmp")
+  HOME=$home xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
   [ "${PIPESTATUS[0]}" = 0 ] || status=1
 done
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$tmp/out.txt" | tr -dc '0-9,\n' |

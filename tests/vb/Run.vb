@@ -49,9 +49,10 @@ Public Module Run
         Return Program("""" & Path.Combine(Bin, exe) & """ " & args, ms)
     End Function
 
-    ' Shows a form of exe in a process of its own and clicks the named buttons in turn (see Main).
-    Public Function Click(exe As String, form As String, ParamArray buttons As String()) As Integer?
-        Return Program("""" & GetType(Run).Assembly.Location & """ """ & Path.Combine(Bin, exe) & """ " & form & " " & String.Join(" ", buttons))
+    ' Starts exe from its Main in a process of its own and, once its window is up, clicks the
+    ' named buttons in turn ("Close" closes the top window instead); see Main.
+    Public Function Click(exe As String, ParamArray buttons As String()) As Integer?
+        Return Program("""" & GetType(Run).Assembly.Location & """ """ & Path.Combine(Bin, exe) & """ " & String.Join(" ", buttons))
     End Function
 
     ' A registry value written by a program started with Start or Click.
@@ -70,16 +71,24 @@ Public Module Run
         values.Save(dir & "/values.xml")
     End Sub
 
-    ' The process side of Click: <tests>.exe <program> <form type> <button>...
+    ' The process side of Click: <tests>.exe <program> <button>...
     <STAThread>
     Public Sub Main(args As String())
-        Dim form As Form = CType(Activator.CreateInstance(Assembly.LoadFrom(args(0)).GetType(args(1)), True), Form)
-        AddHandler form.Shown, Sub()
-                                   For Each name As String In args.Skip(2)
-                                       Application.DoEvents()
-                                       Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) f.Controls.Find(name, True)).OfType(Of Button)().Last(Function(b) b.Visible).PerformClick()
-                                   Next
-                               End Sub
-        Application.Run(form)
+        Dim start As MethodInfo = Assembly.LoadFrom(args(0)).EntryPoint
+        Dim clicks As EventHandler = Nothing
+        clicks = Sub()
+                     RemoveHandler Application.Idle, clicks
+                     For Each name As String In args.Skip(1)
+                         Application.DoEvents()
+                         Dim top As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Visible)
+                         If name = "Close" Then
+                             top.Close()
+                         Else
+                             top.Controls.Find(name, True).OfType(Of Button)().First().PerformClick()
+                         End If
+                     Next
+                 End Sub
+        AddHandler Application.Idle, clicks
+        start.Invoke(Nothing, If(start.GetParameters().Length = 0, Nothing, New Object() {New String() {}}))
     End Sub
 End Module

@@ -118,7 +118,7 @@ Public Class Turbo04Tests
         Assert.Equal("turbo04.bmp חסר", Load().Label1.Text)
         File.WriteAllBytes("c:\turbo007\turbo04.bmp", New Byte(400) {})
         Assert.Equal("turbo04.bmp בעייה בקובץ", Load().Label1.Text)
-        Assert.Equal(0, Run.Click("turbo04.exe", "turbo04.Form1", "Button1"))
+        Assert.Equal(0, Run.Click("turbo04.exe", "Button1"))
     End Sub
 
     ' A registry write that fails shows Form2 and the page is still handled; here it stops at

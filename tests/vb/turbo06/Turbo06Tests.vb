@@ -164,7 +164,7 @@ Public Class Turbo06Tests
     <Fact>
     Public Sub FinishEndsTheProgram()
         Folder()
-        Assert.Equal(0, Run.Click("turbo06.exe", "turbo06.Form1", "Button1"))
+        Assert.Equal(0, Run.Click("turbo06.exe", "Button1"))
     End Sub
 
     ' A programme list in list.json whose one template of the game Line opens on day.
