@@ -55,6 +55,27 @@ Public Module Run
         Return Program("""" & GetType(Run).Assembly.Location & """ """ & Path.Combine(Bin, exe) & """ " & String.Join(" ", buttons))
     End Function
 
+    ' Installs this test exe as each named program, to record how it is started (see Main): Shell
+    ' under Mono runs the literal file name, which must be executable, and only when the real path
+    ' exists too.
+    Public Sub Install(ParamArray programs As String())
+        For Each p As String In programs
+            Directory.CreateDirectory(Path.GetDirectoryName(p.Replace("\", "/")))
+            File.Copy(GetType(Run).Assembly.Location, p.Replace("\", "/"))
+            File.Copy(GetType(Run).Assembly.Location, p)
+            Process.Start("chmod", "+x """ & p & """").WaitForExit()
+        Next
+    End Sub
+
+    ' The arguments the program installed as name was started with, once it has written them.
+    Public Function Started(name As String) As String
+        For i As Integer = 1 To 100
+            If File.Exists(name & ".args") Then Return File.ReadAllText(name & ".args")
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
     ' A registry value written by a program started with Start or Click.
     Public Function ProgramValue(name As String) As String
         Dim file As String = ".mono/registry/CurrentUser/software/pritanex/007_001/values.xml"
@@ -71,9 +92,15 @@ Public Module Run
         values.Save(dir & "/values.xml")
     End Sub
 
-    ' The process side of Click: <tests>.exe <program> <button>...
-    <STAThread>
+    ' Installed as another program, the test exe writes the arguments it was started with to
+    ' <its file name>.args in the current folder and ends. Else it is the process side of Click:
+    ' <tests>.exe <program> <button>...
     Public Sub Main(args As String())
+        Dim self As String = Path.GetFileName(GetType(Run).Assembly.Location.Replace("\", "/"))
+        If Not self.EndsWith("Tests.exe") Then
+            File.WriteAllText(self & ".args", String.Join(" ", args))
+            Return
+        End If
         Dim start As MethodInfo = Assembly.LoadFrom(args(0)).EntryPoint
         Dim clicks As EventHandler = Nothing
         clicks = Sub()

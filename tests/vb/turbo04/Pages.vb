@@ -40,14 +40,10 @@ Public Module Pages
         IO.File.WriteAllBytes(file, bmp)
     End Sub
 
-    ' Turbo04Tests.exe page FILE ROWS FORM writes a page. Installed as another program and started
-    ' with one argument (as turbo04 starts turbo05 and turbo06), it writes that argument to
-    ' <its file name>.args in the current folder. Else it is Run's click driver.
+    ' Turbo04Tests.exe page FILE ROWS FORM writes a page; else see Run.Main.
     <STAThread>
     Public Sub Main(args As String())
-        If args.Length = 1 Then
-            IO.File.WriteAllText(Path.GetFileName(GetType(Pages).Assembly.Location.Replace("\", "/")) & ".args", args(0))
-        ElseIf args(0) = "page" Then
+        If args.Length = 4 AndAlso args(0) = "page" Then
             Page(args(1), CInt(args(2)), CInt(args(3)))
         Else
             Run.Main(args)

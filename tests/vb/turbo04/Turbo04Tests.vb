@@ -7,27 +7,12 @@ Public Class Turbo04Tests
     Const Scan As String = "c:\turbo\bmp\scan.bmp"
 
     ' A folder with the key file, the scanner model in the registry and the given programs
-    ' installed as recorders of their argument (see Pages.Main); Shell under Mono needs the
-    ' real path and runs the literal file name, which must be executable.
+    ' installed as recorders of their argument (see Run.Install).
     Private Shared Sub Install(ParamArray programs As String())
         Run.Folder("turbo04.bmp")
         Run.SetProgramValue("Scaner", "CanoScan LiDE 200")
-        For Each p As String In programs
-            Directory.CreateDirectory(Path.GetDirectoryName(p.Replace("\", "/")))
-            File.Copy(GetType(Pages).Assembly.Location, p.Replace("\", "/"))
-            File.Copy(GetType(Pages).Assembly.Location, p)
-            Diagnostics.Process.Start("chmod", "+x """ & p & """").WaitForExit()
-        Next
+        Run.Install(programs)
     End Sub
-
-    ' The argument a recorder installed as name was started with, once it has written it.
-    Private Shared Function Started(name As String) As String
-        For i As Integer = 1 To 100
-            If File.Exists(name & ".args") Then Return File.ReadAllText(name & ".args")
-            Threading.Thread.Sleep(100)
-        Next
-        Return Nothing
-    End Function
 
     Private Shared Sub Feed(rows As Integer, form As Integer, Optional page As String = "1")
         Directory.CreateDirectory("WIA/CanoScan LiDE 200")

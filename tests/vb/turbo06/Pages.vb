@@ -99,4 +99,14 @@ Public Class Page
             Case Else : Return New Page(840, 700)
         End Select
     End Function
+
+    ' Turbo06Tests.exe page FILE KIND writes a scan; else see Run.Main.
+    <STAThread>
+    Public Shared Sub Main(args As String())
+        If args.Length = 3 AndAlso args(0) = "page" Then
+            Sample(args(2)).Save(args(1))
+        Else
+            Run.Main(args)
+        End If
+    End Sub
 End Class
