@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts one program as installed: ./run.sh NAME [ARGUMENT...], NAME one of turbo06b turbo04
-# default1 turbo05 Contract turbo06. Builds if needed and lays out the run folder run/, which
+# default1 turbo05 Contract turbo06 dravevia. Builds if needed and lays out the run folder run/, which
 # stands in for C:\turbo007 and c:\turbo (see README), with HOME there for the registry.
 set -e
 root=$(cd "$(dirname "$0")" && pwd)

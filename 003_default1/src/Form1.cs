@@ -970,6 +970,9 @@ namespace default1
             Process[] processes = Process.GetProcessesByName("dravevia");
             foreach (Process process in processes)
             {
+                // dravevia's service screen shows this form in its own process (Module1.default1):
+                // that one is not ended.
+                if (process.Id == Process.GetCurrentProcess().Id) continue;
                 // Kill throws if the process has already exited or access is denied. That
                 // exception is not caught here, so it would escape from the Load handler.
                 process.Kill();

@@ -354,7 +354,7 @@ Public Class Form12
             Form58.Button9.Text = "אינטרנט-כן"
             Form1.Label36.Visible = False
         Else
-            TimerWinnerData = 0
+            TimeWinnerData = ""
             Button9.BackColor = Color.Yellow
             Button9.Text = "כעת ללא גישה לאינטרנט"
             Form58.Button9.Text = "אינטרנט-לא"

@@ -112,8 +112,8 @@ Public Class Form3
                 End While
                 ' The target is rounded to a whole second, so each retry waits roughly one to two
                 ' seconds. The surrounding loop keeps retrying until the open succeeds.
-                Dim oldseconds As Integer = Timer + 1.5
-                While Timer <= oldseconds
+                Dim oldseconds As Integer = DateAndTime.Timer + 1.5
+                While DateAndTime.Timer <= oldseconds
                     Application.DoEvents()
                 End While
                 Continue Do
@@ -189,8 +189,8 @@ Public Class Form3
                     While TimeOfDay > #11:59:55 PM#
                         Application.DoEvents()
                     End While
-                    Dim oldseconds As Integer = Timer + 1.5
-                    While Timer <= oldseconds
+                    Dim oldseconds As Integer = DateAndTime.Timer + 1.5
+                    While DateAndTime.Timer <= oldseconds
                         Application.DoEvents()
                     End While
                     Continue Do
@@ -331,8 +331,8 @@ Public Class Form3
                 While TimeOfDay > #11:59:55 PM#
                     Application.DoEvents()
                 End While
-                Dim oldseconds As Integer = Timer + 1.5
-                While Timer <= oldseconds
+                Dim oldseconds As Integer = DateAndTime.Timer + 1.5
+                While DateAndTime.Timer <= oldseconds
                     Application.DoEvents()
                 End While
                 Continue Do

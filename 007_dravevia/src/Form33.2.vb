@@ -134,8 +134,8 @@ Partial Public Class Form33
         End While
         ' Keeps the UI responsive while pumping messages for three seconds, e.g. Timer 100.2 waits
         ' until after 103.2.
-        x = Timer + 3
-        While Timer <= x
+        x = DateAndTime.Timer + 3
+        While DateAndTime.Timer <= x
 
             System.Windows.Forms.Application.DoEvents()
         End While

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form33
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -3398,4 +3411,161 @@ Partial Class Form33
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents CheckboxC37 As dravevia.checkboxC
+    Friend WithEvents CheckboxC38 As dravevia.checkboxC
+    Friend WithEvents CheckboxC39 As dravevia.checkboxC
+    Friend WithEvents CheckboxC40 As dravevia.checkboxC
+    Friend WithEvents CheckboxC41 As dravevia.checkboxC
+    Friend WithEvents CheckboxC42 As dravevia.checkboxC
+    Friend WithEvents CheckboxC43 As dravevia.checkboxC
+    Friend WithEvents CheckboxC44 As dravevia.checkboxC
+    Friend WithEvents CheckboxC45 As dravevia.checkboxC
+    Friend WithEvents CheckboxC25 As dravevia.checkboxC
+    Friend WithEvents CheckboxC26 As dravevia.checkboxC
+    Friend WithEvents CheckboxC27 As dravevia.checkboxC
+    Friend WithEvents CheckboxC28 As dravevia.checkboxC
+    Friend WithEvents CheckboxC29 As dravevia.checkboxC
+    Friend WithEvents CheckboxC30 As dravevia.checkboxC
+    Friend WithEvents CheckboxC31 As dravevia.checkboxC
+    Friend WithEvents CheckboxC32 As dravevia.checkboxC
+    Friend WithEvents CheckboxC33 As dravevia.checkboxC
+    Friend WithEvents CheckboxC34 As dravevia.checkboxC
+    Friend WithEvents CheckboxC35 As dravevia.checkboxC
+    Friend WithEvents CheckboxC36 As dravevia.checkboxC
+    Friend WithEvents CheckboxC13 As dravevia.checkboxC
+    Friend WithEvents CheckboxC14 As dravevia.checkboxC
+    Friend WithEvents CheckboxC15 As dravevia.checkboxC
+    Friend WithEvents CheckboxC16 As dravevia.checkboxC
+    Friend WithEvents CheckboxC17 As dravevia.checkboxC
+    Friend WithEvents CheckboxC18 As dravevia.checkboxC
+    Friend WithEvents CheckboxC19 As dravevia.checkboxC
+    Friend WithEvents CheckboxC20 As dravevia.checkboxC
+    Friend WithEvents CheckboxC21 As dravevia.checkboxC
+    Friend WithEvents CheckboxC22 As dravevia.checkboxC
+    Friend WithEvents CheckboxC23 As dravevia.checkboxC
+    Friend WithEvents CheckboxC24 As dravevia.checkboxC
+    Friend WithEvents CheckboxC12 As dravevia.checkboxC
+    Friend WithEvents CheckboxC11 As dravevia.checkboxC
+    Friend WithEvents CheckboxC10 As dravevia.checkboxC
+    Friend WithEvents CheckboxC9 As dravevia.checkboxC
+    Friend WithEvents CheckboxC8 As dravevia.checkboxC
+    Friend WithEvents CheckboxC7 As dravevia.checkboxC
+    Friend WithEvents CheckboxC6 As dravevia.checkboxC
+    Friend WithEvents CheckboxC5 As dravevia.checkboxC
+    Friend WithEvents CheckboxC4 As dravevia.checkboxC
+    Friend WithEvents CheckboxC3 As dravevia.checkboxC
+    Friend WithEvents CheckboxC2 As dravevia.checkboxC
+    Friend WithEvents CheckboxC1 As dravevia.checkboxC
 End Class

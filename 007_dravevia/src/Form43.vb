@@ -144,8 +144,8 @@ Public Class Form43
         Loop
         ' DoEvents keeps messages flowing for about 3 seconds so Tmr1 can tick before this form
         ' closes.
-        Dim TimerOld As Single = Timer + 3
-        Do Until Timer > TimerOld
+        Dim TimerOld As Single = DateAndTime.Timer + 3
+        Do Until DateAndTime.Timer > TimerOld
             System.Windows.Forms.Application.DoEvents()
         Loop
         Busy = 0 : Me.Close()

@@ -574,11 +574,11 @@ Public Class Form45
             Application.DoEvents()
         Loop
         Dim VbStartWait As Single
-        VbStartWait = Timer + 3
+        VbStartWait = DateAndTime.Timer + 3
 
         ' Waits about three seconds while pumping messages, so Tmr1's ticks and the ticket
         ' processing run before this form closes.
-        Do Until Timer > VbStartWait
+        Do Until DateAndTime.Timer > VbStartWait
             Application.DoEvents()
         Loop
         Busy = 0

@@ -430,8 +430,8 @@ line6:
         ' The loop above first waits out the last five seconds before midnight. Timer counts
         ' seconds since midnight and drops to 0 then, so an end time taken in those seconds could
         ' not be reached until the next night.
-        Dim EndTime As Single = Timer + 3
-20:     If Timer <= EndTime Then Application.DoEvents() : GoTo 20
+        Dim EndTime As Single = DateAndTime.Timer + 3
+20:     If DateAndTime.Timer <= EndTime Then Application.DoEvents() : GoTo 20
         ' Reached after about three seconds of message pumping; the dialog then closes itself.
         Busy = False
         Me.Close()
@@ -474,8 +474,8 @@ line6:
         Tmr1.Start()
 10:     If TimeOfDay > #11:59:55 PM# Then Application.DoEvents() : GoTo 10
         ' Same midnight guard and three-second wait as in the DataGridView1 handler.
-        Dim EndTime As Single = Timer + 3
-20:     If Timer <= EndTime Then Application.DoEvents() : GoTo 20
+        Dim EndTime As Single = DateAndTime.Timer + 3
+20:     If DateAndTime.Timer <= EndTime Then Application.DoEvents() : GoTo 20
         Busy = False
         Me.Close()
 
@@ -515,8 +515,8 @@ line6:
         Tmr1.Start()
 10:     If TimeOfDay > #11:59:55 PM# Then Application.DoEvents() : GoTo 10
         ' Same midnight guard and three-second wait as in the DataGridView1 handler.
-        Dim EndTime As Single = Timer + 3
-20:     If Timer <= EndTime Then Application.DoEvents() : GoTo 20
+        Dim EndTime As Single = DateAndTime.Timer + 3
+20:     If DateAndTime.Timer <= EndTime Then Application.DoEvents() : GoTo 20
         Busy = False
         Me.Close()
     End Sub

@@ -357,7 +357,7 @@ Partial Public Class Form58
         End If
 
     End Sub
-    Private Sub TextBox1_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_Clicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Click
         ' A zero or non-numeric value is cleared so that typing starts from an empty box.
         If Val(TextBox1.Text) = 0 Then TextBox1.Text = ""
         If Button2.Visible = True Then

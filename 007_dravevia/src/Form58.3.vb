@@ -47,7 +47,7 @@ Partial Public Class Form58
             a1 = Dir()
         Loop
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         If Form59.Visible Then Form59.Close()
         If Form55.Visible Then Form55.Close()
@@ -121,7 +121,7 @@ Partial Public Class Form58
         CvI = p1 + p2 * 256 + p3 * 65536 + p4 * 16777216
     End Function
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim C As System.Windows.Forms.Control
         Dim C00 As checkboxC
         For Each C In Me.Controls
@@ -162,7 +162,7 @@ Partial Public Class Form58
         MsgBox("סוף")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         If Form59.Visible Then Form59.Close()
         If Form55.Visible Then Form55.Close()

@@ -223,8 +223,8 @@ Partial Public Class Form58
                 Do While TimeOfDay > #11:59:55 PM#
                     Application.DoEvents()
                 Loop
-                WaitTime = Timer + 1.5
-                Do Until Timer > WaitTime
+                WaitTime = DateAndTime.Timer + 1.5
+                Do Until DateAndTime.Timer > WaitTime
                     Application.DoEvents()
                 Loop
                 Continue Do
@@ -445,7 +445,7 @@ EndHard26:
         CvS = Chr256(Last) & Chr256(Nex) & Chr256(Ext) & Chr256(First)
     End Function
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Closes the related forms before the form's contents are cleared.
         If Form59.Visible Then Form59.Close()
         If Form55.Visible Then Form55.Close()

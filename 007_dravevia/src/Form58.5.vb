@@ -82,14 +82,14 @@ Partial Public Class Form58
         MarkerGame() : Button4.Visible = True
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
 
     End Sub
     ''' <summary>
     ''' Opens Form55 when it is hidden and closes it when it is shown. Online loading is first
     ''' switched on if it is off, but this click does not save that choice to the registry.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         Dim WinnerProg7 As Boolean = False
         If Form55.Visible = False Then
@@ -134,7 +134,7 @@ Partial Public Class Form58
     ''' fixed offset from that control. Button373-377 put it above the control (Y - 20), and most of
     ''' the others put it below.
     ''' </summary>
-    Private Sub Button1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button1)
         Label208.Location = New System.Drawing.Point(Button1.Location.X - 50, Button1.Location.Y + 25)
@@ -143,61 +143,61 @@ Partial Public Class Form58
     ''' <summary>
     ''' Label208 is shared by every control, so leaving any of them hides the current explanation.
     ''' </summary>
-    Private Sub Button1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button2)
         Label208.Location = New System.Drawing.Point(Button2.Location.X - 130, Button2.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button4)
         Label208.Location = New System.Drawing.Point(Button4.Location.X - 135, Button4.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button5)
         Label208.Location = New System.Drawing.Point(Button5.Location.X - 90, Button5.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button6)
         Label208.Location = New System.Drawing.Point(Button6.Location.X - 130, Button6.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button8)
         Label208.Location = New System.Drawing.Point(Button8.Location.X - 130, Button8.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button9)
         Label208.Location = New System.Drawing.Point(Button9.Location.X - 180, Button9.Location.Y + 25)
         Label208.Show()
     End Sub
-    Private Sub Button9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.MouseLeave
         Label208.Hide()
     End Sub
     Private Sub Button373_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button373.MouseEnter
@@ -254,22 +254,22 @@ Partial Public Class Form58
     Private Sub Button374_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button374.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button15_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button15_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button15)
         Label208.Location = New System.Drawing.Point(Button15.Location.X - 110, Button15.Location.Y + 30)
         Label208.Show()
     End Sub
-    Private Sub Button15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button15_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub Button16_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button16_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Button16)
         Label208.Location = New System.Drawing.Point(Button16.Location.X - 250, Button16.Location.Y + 30)
         Label208.Show()
     End Sub
-    Private Sub Button16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button16_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.MouseLeave
         Label208.Hide()
     End Sub
     Private Sub Button17_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button17.MouseEnter
@@ -290,157 +290,157 @@ Partial Public Class Form58
     Private Sub label110_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label110.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label111_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label111_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label111.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label111)
         Label208.Location = New System.Drawing.Point(Label111.Location.X - 507, Label111.Location.Y - 40)
         Label208.Show()
     End Sub
-    Private Sub label111_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label111_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label111.MouseLeave
         Label208.Hide()
     End Sub
 
-    Private Sub label206_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label206_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label206.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label206)
         Label208.Location = New System.Drawing.Point(Label206.Location.X - 507, Label206.Location.Y - 40)
         Label208.Show()
     End Sub
-    Private Sub label206_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label206_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label206.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label207_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label207_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label207.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label207)
         Label208.Location = New System.Drawing.Point(Label207.Location.X - 355, Label207.Location.Y - 40)
         Label208.Show()
     End Sub
-    Private Sub label207_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label207_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label207.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label112_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label112_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label112.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label112)
         Label208.Location = New System.Drawing.Point(Label112.Location.X - 300, Label112.Location.Y + 29)
         Label208.Show()
     End Sub
-    Private Sub label112_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label112_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label112.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label142_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label142_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label142.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label142)
         Label208.Location = New System.Drawing.Point(Label142.Location.X - 550, Label142.Location.Y + 29)
         Label208.Show()
     End Sub
-    Private Sub label142_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label142_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label142.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label150_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label150_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label150.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label150)
         Label208.Location = New System.Drawing.Point(Label150.Location.X - 600, Label150.Location.Y - 110)
         Label208.Show()
     End Sub
-    Private Sub label150_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label150_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label150.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label148_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label148_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label148.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label148)
         Label208.Location = New System.Drawing.Point(Label148.Location.X - 250, Label148.Location.Y - 50)
         Label208.Show()
     End Sub
-    Private Sub label148_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label148_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label148.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label149_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label149_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label149.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label149)
         Label208.Location = New System.Drawing.Point(Label149.Location.X - 150, Label149.Location.Y - 50)
         Label208.Show()
     End Sub
-    Private Sub label149_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label149_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label149.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label147_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label147_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label147.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label147)
         Label208.Location = New System.Drawing.Point(Label147.Location.X - 80, Label147.Location.Y + 30)
         Label208.Show()
     End Sub
-    Private Sub label147_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label147_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label147.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label202_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label202_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label202.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label202)
         Label208.Location = New System.Drawing.Point(Label202.Location.X - 556, Label202.Location.Y + 15)
         Label208.Location = New System.Drawing.Point(Label202.Location.X - 556, Label202.Location.Y - 25)
         Label208.Show()
     End Sub
-    Private Sub label202_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label202_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label202.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label203_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label203_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label203.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label203)
         Label208.Location = New System.Drawing.Point(Label203.Location.X - 300, Label203.Location.Y + 5)
         Label208.Show()
     End Sub
-    Private Sub label203_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label203_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label203.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label180_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label180_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label180.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label180)
         Label208.Location = New System.Drawing.Point(Label180.Location.X - 530, Label180.Location.Y + 6)
         Label208.Show()
     End Sub
-    Private Sub label180_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label180_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label180.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label216_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label216_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label216.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label216)
         Label208.Location = New System.Drawing.Point(Label216.Location.X - 140, Label216.Location.Y - 165)
         Label208.Show()
     End Sub
-    Private Sub label216_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label216_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label216.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label151_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label151_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label151.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label151)
         Label208.Location = New System.Drawing.Point(Label151.Location.X - 140, Label151.Location.Y - 145)
         Label208.Show()
     End Sub
-    Private Sub label151_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label151_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label151.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label247_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label247_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label247.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label247)
         Label208.Location = New System.Drawing.Point(Label247.Location.X - 140, Label247.Location.Y - 125)
         Label208.Show()
     End Sub
-    Private Sub label247_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label247_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label247.MouseLeave
         Label208.Hide()
     End Sub
-    Private Sub label248_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label248_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label248.MouseEnter
         If Explains = 0 Then Exit Sub
         Label208.Text = ToolTip1.GetToolTip(Label248)
         Label208.Location = New System.Drawing.Point(Label248.Location.X - 140, Label248.Location.Y - 125)
         Label208.Show()
     End Sub
-    Private Sub label248_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub label248_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label248.MouseLeave
         Label208.Hide()
     End Sub
     ''' <summary>
     ''' Switches online loading on or off, reloads or empties the online tables, and saves the
     ''' choice to the registry. Form59 and Form55 are closed first so they do not show stale data.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         If Form55.Visible = True Then : Form55.Close() : End If
         ' Button9 is hidden until the very end, because DoEvents below could otherwise let a
@@ -474,7 +474,7 @@ Partial Public Class Form58
             End Try
         Else
             ' Switching off also clears Lines2, which the failure path above keeps.
-            TimerWinnerData = 0
+            TimeWinnerData = ""
             Button9.Text = "אינטרנט-לא"
             Button9.ForeColor = Color.Red
             Form1.Label36.Visible = True
@@ -492,7 +492,7 @@ Partial Public Class Form58
         ' 100 ms timer is restarted.
         Form1.clear() : UpdateData() : Tmr1.Interval = 100 : Tmr1.Start() : Button9.Visible = True
     End Sub
-    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         If Form55.Visible = True Then : Form55.Close() : End If
         ' Busy stays -1 and Button8 stays disabled while Form20 opens or closes. Both branches
@@ -504,7 +504,7 @@ Partial Public Class Form58
             Form20.Show() : Button8.Enabled = True : Busy = 0
         End If
     End Sub
-    Private Sub Button15_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         If Form55.Visible = True Then : Form55.Close() : End If
         If Form38.Visible = False Then
@@ -513,7 +513,7 @@ Partial Public Class Form58
             Form38.Close()
         End If
     End Sub
-    Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         If Form55.Visible = True Then : Form55.Close() : End If
         If Form43.Visible = False Then
@@ -542,19 +542,19 @@ Partial Public Class Form58
     ''' Label33-36 select games 1-4 respectively, and MarkerGame moves the marker to the chosen
     ''' game.
     ''' </summary>
-    Private Sub Label33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label33.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         GameNo = 1 : MarkerGame()
     End Sub
-    Private Sub Label34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label34.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         GameNo = 2 : MarkerGame()
     End Sub
-    Private Sub Label35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label35.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         GameNo = 3 : MarkerGame()
     End Sub
-    Private Sub Label36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label36.Click
         If Form59.Visible = True Then : Form59.Close() : End If
         GameNo = 4 : MarkerGame()
     End Sub

@@ -7,115 +7,115 @@ Partial Public Class Form58
     ''' Each game label click closes Form59 if it is open, then marks game GameNo, where GameNo is
     ''' the label number minus 32 (Label37 gives 5, Label64 gives 32).
     ''' </summary>
-    Private Sub Label37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label37.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 5 : MarkerGame()
     End Sub
-    Private Sub Label38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label38.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 6 : MarkerGame()
     End Sub
-    Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 7 : MarkerGame()
     End Sub
-    Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label40.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 8 : MarkerGame()
     End Sub
-    Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 9 : MarkerGame()
     End Sub
-    Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label42.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 10 : MarkerGame()
     End Sub
-    Private Sub Label43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label43.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 11 : MarkerGame()
     End Sub
-    Private Sub Label44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label44.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 12 : MarkerGame()
     End Sub
-    Private Sub Label45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label45.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 13 : MarkerGame()
     End Sub
-    Private Sub Label46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label46.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 14 : MarkerGame()
     End Sub
-    Private Sub Label47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label47.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 15 : MarkerGame()
     End Sub
-    Private Sub Label48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label48.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 16 : MarkerGame()
     End Sub
-    Private Sub Label49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label49.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 17 : MarkerGame()
     End Sub
-    Private Sub Label50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label50.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 18 : MarkerGame()
     End Sub
-    Private Sub Label51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label51.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 19 : MarkerGame()
     End Sub
-    Private Sub Label52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label52.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 20 : MarkerGame()
     End Sub
-    Private Sub Label53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label53.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 21 : MarkerGame()
     End Sub
-    Private Sub Label54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label54.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 22 : MarkerGame()
     End Sub
-    Private Sub Label55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label55.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 23 : MarkerGame()
     End Sub
-    Private Sub Label56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label56.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 24 : MarkerGame()
     End Sub
-    Private Sub Label57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label57.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 25 : MarkerGame()
     End Sub
-    Private Sub Label58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label58.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 26 : MarkerGame()
     End Sub
-    Private Sub Label59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label59.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 27 : MarkerGame()
     End Sub
-    Private Sub Label60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label60.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 28 : MarkerGame()
     End Sub
-    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label61.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 29 : MarkerGame()
     End Sub
-    Private Sub Label62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label62.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 30 : MarkerGame()
     End Sub
-    Private Sub Label63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label63.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 31 : MarkerGame()
     End Sub
-    Private Sub Label64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label64.Click
         If Form59.Visible = True Then Form59.Close()
         GameNo = 32 : MarkerGame()
     End Sub

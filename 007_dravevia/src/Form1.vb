@@ -1,0 +1,322 @@
+''' <summary>
+''' The shop's main window: counts the programs of each kind in the scan folder, opens the top
+''' program in flow in the editor of its type, and serves the members the other screens call.
+''' </summary>
+Public Class Form1
+    Dim PathName As String
+    Dim Version() As Byte = {4, 21}
+    Dim BlinkCount As Integer
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim FreeFl As Integer = FreeFile()
+        ' The byte table, read from the key file as turbo06 reads it: records 54 to 309 hold 0 to 255.
+        Try
+            FileOpen(FreeFl, "c:\turbo007\turbo06.bmp", OpenMode.Random, , , 1)
+            Dim chr = " "
+            For j As Integer = 54 To 309
+                FileGet(FreeFl, chr, j, True)
+                Chr256(j - 54) = chr
+                If Asc(chr) <> j - 54 Then
+                    FileClose(FreeFl)
+                    MsgBox("turbo06.bmp בעייה בקובץ")
+                    End
+                End If
+            Next
+            FileClose(FreeFl)
+        Catch
+            FileClose(FreeFl)
+            MsgBox("turbo06.bmp חסר")
+            End
+        End Try
+        VersionChr = Chr256(Version(0)) & Chr256(Version(1))
+        VersionStr = Version(0) & "." & Version(1)
+
+        PathName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", Nothing)
+        If PathName = "" Then
+            PathName = "c:\turbo\bmp"
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", PathName)
+        End If
+        TotoPrice = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "TotoPrice", Nothing))
+        Toto17Price = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "Toto17Price", Nothing))
+        LotoPrice = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "LotoPrice", Nothing))
+        Explains = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "Explains", Nothing))
+        InterNet = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "InterNet", Nothing))
+        AutoChangingScan = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AutoChangingScan", Nothing))
+        ' Sound is on until the service screen turns it off.
+        AudioSpk = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AudioSpk", -1))
+        PortName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "portName", "COM0")
+        Label36.Visible = InterNet <> 0
+
+        AddHandler Tmr1.Tick, AddressOf Tmr1_Tick
+        AddHandler Tmr3.Tick, AddressOf Tmr3_Tick
+        AddHandler Tmr4.Tick, AddressOf Tmr4_Tick
+        AddHandler Tmr5.Tick, AddressOf Tmr5_Tick
+        CountPrograms()
+        Tmr4.Interval = 1000
+        Tmr4.Start()
+        Tmr1.Interval = 100
+        Tmr1.Start()
+    End Sub
+
+    ''' <summary>The number of files PathName\&lt;kind&gt;N.bmp.</summary>
+    Private Function CountFiles(ByVal Kind As String) As Integer
+        Dim Name As String = Dir(PathName & "\" & Kind & "*.bmp")
+        Do While Name <> ""
+            CountFiles += 1
+            Name = Dir()
+        Loop
+    End Function
+
+    Private Sub CountPrograms()
+        PlansInFlow = CountFiles("bmp")
+        Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
+        Button15.Text = "(" & Mid(Str(CountFiles("don")), 2) & ") תוכניות שבוצעו"
+        Button17.Text = "(" & Mid(Str(CountFiles("svd")), 2) & ") תוכניות שמורות"
+        Button3.Text = "(" & Mid(Str(CountFiles("tot")), 2) & ") תוכניות לטוטו"
+        Button29.Text = "(" & Mid(Str(CountFiles("int")), 2) & ") אינטרנט-שלח/קבל"
+    End Sub
+
+    ''' <summary>Gives the file of the top program in flow, the bmp file of the lowest number.</summary>
+    Public Sub ThisBmpFile(ByRef BmpFile As String)
+        Dim Lowest As Integer = Integer.MaxValue
+        Dim Name As String = Dir(PathName & "\bmp*.bmp")
+        BmpFile = ""
+        Do While Name <> ""
+            If Val(Mid(Name, 4)) < Lowest Then Lowest = Val(Mid(Name, 4)) : BmpFile = PathName & "\" & Name
+            Name = Dir()
+        Loop
+    End Sub
+
+    ''' <summary>Opens the top program in flow in the editor of its type, the byte after the image.</summary>
+    Private Sub OpenTop()
+        Dim BmpFile As String = ""
+        ThisBmpFile(BmpFile)
+        If BmpFile = "" Then Exit Sub
+        Dim FreeFl As Integer = FreeFile()
+        Dim Type As Integer
+        Try
+            FileOpen(FreeFl, BmpFile, OpenMode.Random, , , 1)
+            Dim chr = " ", Size As Integer = 0
+            For j As Integer = 6 To 3 Step -1
+                FileGet(FreeFl, chr, j, True)
+                Size = Size * 256 + Asc(chr)
+            Next
+            FileGet(FreeFl, chr, Size + 1, True)
+            Type = Asc(chr) Mod 100
+        Catch
+        End Try
+        FileClose(FreeFl)
+        Dim Editor As Form = Nothing
+        Select Case Type
+            Case 1, 3 : Editor = Form7
+            Case 2, 5 : Editor = Form58
+            Case 4 : Editor = Form33
+            Case 16 : Editor = Form35
+            Case 17 : Editor = Form9
+        End Select
+        If Editor Is Nothing Then Exit Sub
+        If Editor.Visible Then Editor.Close()
+        Editor.Show()
+    End Sub
+
+    ' A list screen changed the flow: count again and open the new top program.
+    Private Sub Tmr1_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        Tmr1.Stop()
+        CountPrograms()
+        OpenTop()
+    End Sub
+
+    ' A button pressed with nothing to act on blinks: ItemToBlink names it, "F2B3" is Form2's
+    ' Button3 and "CommentsB1" the comments screen's Button1.
+    Private Sub Tmr3_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Screen As Form = Nothing, Item As Control = Nothing
+        Dim B As Integer = InStrRev(ItemToBlink, "B")
+        If Mid(ItemToBlink, 1, 8) = "Comments" Then
+            Screen = comments
+        Else
+            For Each f As Form In Application.OpenForms
+                If f.Name = "Form" & Mid(ItemToBlink, 2, B - 2) Then Screen = f
+            Next
+        End If
+        If Screen IsNot Nothing Then
+            Dim Found() As Control = Screen.Controls.Find("Button" & Mid(ItemToBlink, B + 1), True)
+            If Found.Length > 0 Then Item = Found(0)
+        End If
+        BlinkCount += 1
+        If Item Is Nothing Or BlinkCount > 6 Then
+            If Item IsNot Nothing Then Item.Visible = True
+            Tmr3.Stop()
+            BlinkCount = 0
+            NoOfBlink = 0
+            Exit Sub
+        End If
+        Item.Visible = Not Item.Visible
+        NoOfBlink = IIf(Item.Visible, 1, 2)
+    End Sub
+
+    ' turbo06 creates c:\turbo\NewBmp after each scan.
+    Private Sub Tmr4_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If Not IO.File.Exists("c:\turbo\NewBmp") Then Exit Sub
+        Try
+            Kill("c:\turbo\NewBmp")
+        Catch
+        End Try
+        Tmr1.Interval = 100
+        Tmr1.Start()
+    End Sub
+
+    Private Sub Tmr5_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If InterNet <> 0 Then LookInInternet2()
+    End Sub
+
+    ''' <summary>Clears the details of the current program.</summary>
+    Public Sub clear()
+        Label22.Text = ""
+        Label31.Text = ""
+        Label33.Text = ""
+        Label34.Text = ""
+    End Sub
+
+    ''' <summary>A slip editor closed: its details go and the counts are read again.</summary>
+    Public Sub DeleteForm()
+        clear()
+        CountPrograms()
+    End Sub
+
+    Public Sub MinimizeForms()
+        For Each f As Form In Application.OpenForms
+            f.WindowState = FormWindowState.Minimized
+        Next
+    End Sub
+
+    ''' <summary>Closes the list screens, so that only the main window, the service screen and the editor stay.</summary>
+    Public Sub CloseForms()
+        For Each f As Form In New Form() {Form2, Form4, Form5, Form26, Form17, Form3, messages, comments}
+            If f.Visible Then f.Close()
+        Next
+    End Sub
+
+    Public Sub TopMost12True()
+        Form12.TopMost = True
+    End Sub
+
+    Public Sub TopMost12False()
+        Form12.TopMost = False
+    End Sub
+
+    Public Sub Gong()
+        Beep()
+    End Sub
+
+    ''' <summary>Plays C:\turbo007\&lt;n&gt;.wav when the sound is on.</summary>
+    Public Sub AudioMessage(ByVal AudioNo As Integer)
+        If AudioSpk = 0 Then Exit Sub
+        Try
+            My.Computer.Audio.Play("C:\turbo007\" & Mid(Str(AudioNo), 2) & ".wav")
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>Ends the sending of programs: the cancel button goes and the list buttons come back.</summary>
+    Public Sub EndEGU()
+        FirstTime = 0 : send = 0
+        Button10.Visible = False
+        Button8.Enabled = True
+    End Sub
+
+    Public Sub Read7wPrograms()
+    End Sub
+
+    Public Sub LookInInternet2()
+    End Sub
+
+    Public Sub PaintTotoW2Buttons()
+    End Sub
+
+    Public Sub TurBasisLoto2()
+    End Sub
+
+    Public Sub PrintPais2()
+    End Sub
+
+    Public Sub FillFormToPrint()
+    End Sub
+
+    Public Sub CheckLoto777KenoForm(ByVal Marks As String)
+    End Sub
+
+    Public Sub BringComList()
+    End Sub
+
+    Public Sub LookForComPort()
+    End Sub
+
+    Public Sub OpenPort()
+    End Sub
+
+    Public Sub InPort()
+    End Sub
+
+    Public Sub ExPort()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button8.Click
+        Form2.Show()
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button15.Click
+        Form4.Show()
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button17.Click
+        Form5.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
+        Form26.Show()
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button29.Click
+        Form17.Show()
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button33.Click
+        messages.Show()
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button9.Click
+        Form3.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        Form12.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+        comments.Show()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        Form10.Show()
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button39.Click
+        Form39.Show()
+    End Sub
+
+    Private Sub Button41_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button41.Click
+        Form40.Show()
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button42.Click
+        Form47.Show()
+    End Sub
+
+    Private Sub Button43_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button43.Click
+        Form48.Show()
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button10.Click
+        EndEGU()
+    End Sub
+End Class
