@@ -106,18 +106,22 @@ Public Class Form1
         Catch
         End Try
         FileClose(FreeFl)
-        Dim Editor As Form = Nothing
-        Select Case Type
-            Case 1, 3 : Editor = Form7
-            Case 2, 5 : Editor = Form58
-            Case 4 : Editor = Form33
-            Case 16 : Editor = Form35
-            Case 17 : Editor = Form9
-        End Select
+        Dim Editor As Form = EditorOf(Type)
         If Editor Is Nothing Then Exit Sub
-        If Editor.Visible Then Editor.Close()
+        If Editor.Visible Then Editor.Close() : Editor = EditorOf(Type)
         Editor.Show()
     End Sub
+
+    Private Function EditorOf(ByVal Type As Integer) As Form
+        Select Case Type
+            Case 1, 3 : Return Form7
+            Case 2, 5 : Return Form58
+            Case 4 : Return Form33
+            Case 16 : Return Form35
+            Case 17 : Return Form9
+        End Select
+        Return Nothing
+    End Function
 
     ' A list screen changed the flow: count again and open the new top program.
     Private Sub Tmr1_Tick(ByVal sender As Object, ByVal e As EventArgs)
