@@ -91,6 +91,8 @@ Public Class Form1
     Private Sub OpenTop()
         Dim BmpFile As String = ""
         ThisBmpFile(BmpFile)
+        ' The program in the editor, which the screens read and send (Form17, Form47, comments).
+        FormFileName = BmpFile
         If BmpFile = "" Then Exit Sub
         Dim FreeFl As Integer = FreeFile()
         Dim Type As Integer

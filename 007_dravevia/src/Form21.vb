@@ -6,6 +6,7 @@ Public Class Form21
     Friend WithEvents DataGridView1 As New DataGridView
 
     Private Sub InitializeComponent()
+        DataGridView1.Name = "DataGridView1"
         DataGridView1.Location = New Point(0, 0)
         DataGridView1.Size = New Size(800, 400)
         Controls.Add(DataGridView1)

@@ -6,6 +6,7 @@ Public Class Form30
     Friend WithEvents Label3 As New Label
 
     Private Sub InitializeComponent()
+        Label3.Name = "Label3"
         Label3.Location = New Point(10, 10)
         Label3.Size = New Size(300, 30)
         Controls.Add(Label3)

@@ -6,6 +6,7 @@ Public Class Form31
     Friend WithEvents TextBox1 As New TextBox
 
     Private Sub InitializeComponent()
+        TextBox1.Name = "TextBox1"
         TextBox1.Location = New Point(0, 0)
         TextBox1.Size = New Size(600, 500)
         TextBox1.Multiline = True

@@ -6,6 +6,7 @@ Public Class Form32
     Friend WithEvents Label1 As New Label
 
     Private Sub InitializeComponent()
+        Label1.Name = "Label1"
         Label1.Location = New Point(10, 10)
         Label1.Size = New Size(300, 30)
         Controls.Add(Label1)

@@ -24,7 +24,7 @@ Public Class Form47
         FileOpen(fil1, FormFileName, OpenMode.Random, , , RecordLength:=1)
 
         For j = 3 To 6
-            FileGet(fil1, dat1, j)
+            FileGet(fil1, dat1, j, True)
             lnn = lnn + dat1         'נתונים כולל הכל מוצג במשתנה זה. וחלוקה לנתונים תהיה משתנה זה.
         Next
 
@@ -51,7 +51,7 @@ Public Class Form47
                 k = k + 1
                 lnn = ""
                 For i = j To j - 2 Step -1
-                    FileGet(fil1, dat1, i)
+                    FileGet(fil1, dat1, i, True)
                     lnn = lnn + dat1         'נתונים כולל הכל מוצג במשתנה זה. וחלוקה לנתונים תהיה משתנה זה.
                 Next
 
@@ -97,7 +97,7 @@ Public Class Form47
                 k = k + 1
                 lnn = ""
                 For i = j To j - 2 Step -1
-                    FileGet(fil1, dat1, i)
+                    FileGet(fil1, dat1, i, True)
                     lnn = lnn + dat1         'נתונים כולל הכל מוצג במשתנה זה. וחלוקה לנתונים תהיה משתנה זה.
                 Next
 
@@ -114,7 +114,7 @@ Public Class Form47
                             i = i + 1
                             ' Record k starts at FileSize - 546*k + 1 and holds 26*21 = 546 bytes.
                             ' Bytes are read x-fastest, so offset i = (y-1)*26 + x.
-                            FileGet(fil1, dat1, FileSize - 546 * k + i)     'כפל
+                            FileGet(fil1, dat1, FileSize - 546 * k + i, True)     'כפל
                             If dat1 = Chr256(1) Then arRav(x, y) = -1
                         Next
                     Next

@@ -7,9 +7,11 @@ Public Class Form48
     Friend WithEvents DataGridView1 As New DataGridView
 
     Private Sub InitializeComponent()
+        Label1.Name = "Label1"
         Label1.Location = New Point(10, 5)
         Label1.Size = New Size(200, 25)
         Controls.Add(Label1)
+        DataGridView1.Name = "DataGridView1"
         DataGridView1.Location = New Point(0, 35)
         DataGridView1.Size = New Size(600, 400)
         Controls.Add(DataGridView1)

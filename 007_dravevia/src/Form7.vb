@@ -17,11 +17,14 @@ Public Class Form7
                 Controls.Add(Mark)
             Next
         Next
+        Label1.Name = "Label1"
         Label1.Location = New Point(10, 86)
         Label1.Size = New Size(200, 25)
+        Button2.Name = "Button2"
         Button2.Location = New Point(220, 81)
         Button2.Size = New Size(100, 30)
         Button2.Text = "רענן"
+        Button3.Name = "Button3"
         Button3.Location = New Point(330, 81)
         Button3.Size = New Size(100, 30)
         Button3.Text = "שיטות"

@@ -150,9 +150,9 @@ Public Class messages
         DataGridView1.Columns(0).Width = 80
         DataGridView1.Columns(1).Width = 950
         ' Key and file name columns are hidden. Column 3 holds the file name that the click
-        ' handler opens.
-        DataGridView1.Columns(2).Width = 0
-        DataGridView1.Columns(3).Width = 0
+        ' handler opens. Windows narrows a column given width 0 to its MinimumWidth; Mono throws.
+        DataGridView1.Columns(2).Width = DataGridView1.Columns(2).MinimumWidth
+        DataGridView1.Columns(3).Width = DataGridView1.Columns(3).MinimumWidth
         DataGridView1.Columns(0).Name = "תאריך"
         DataGridView1.Columns(1).Name = "נושא"
         DataGridView1.Columns(2).Name = "מס' הודעה"

@@ -1,0 +1,96 @@
+' 007_dravevia: the shop program. Its main window Form1 runs in this process, on programs that
+' turbo06 made from scans (bmpN.bmp: the scan, then the record whose first byte is the type).
+Imports dravevia
+Imports Microsoft.Win32
+
+Public Class DraveviaTests
+    Const Bmp As String = "c:\turbo\bmp\"
+
+    ' Programs bmp50001 (grid, type 1), bmp50002 (coded, 16) and bmp50003 (winner, 5), made by
+    ' turbo06 from its start, and PathName pointing at them.
+    Private Shared Sub Programs()
+        Run.Folder("turbo06.bmp")
+        Install("c:\turbo007\turbo06b.exe", "c:\turbo007\dravevia.exe")
+        For Each s In {(1, "grid"), (2, "coded"), (3, "winner")}
+            Page.Sample(s.Item2).Save(Bmp & "tmp5000" & s.Item1 & ".bmp")
+        Next
+        File.WriteAllText("c:\turbo\NewTmp", "")
+        Run.Start("turbo06.exe", """c:\turbo\bmp""", 8000)
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "PathName", "c:\turbo\bmp")
+    End Sub
+
+    ' A copy of a program with another type byte (the byte after the image) and room for that
+    ' type's longer record.
+    Private Shared Sub Retype(program As String, copy As String, type As Byte)
+        Dim b As Byte() = File.ReadAllBytes(program).Concat(New Byte(9999) {}).ToArray()
+        b(BitConverter.ToInt32(b, 2)) = type
+        File.WriteAllBytes(copy, b)
+    End Sub
+
+    ' Lets the window's timers and events run for ms.
+    Private Shared Sub Pump(ms As Integer)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Shared Function Shown(name As String) As Boolean
+        Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name And f.Visible)
+    End Function
+
+    ' Clicks the buttons of a screen, each of which must open the named screen.
+    Private Shared Sub Opens(screen As Form, ParamArray pairs As String())
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            screen.Controls.Find(pairs(i), True).OfType(Of Button)().First().PerformClick()
+            Pump(300)
+            Assert.True(Shown(pairs(i + 1)), pairs(i) & " of " & screen.Name & " opens " & pairs(i + 1) & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & f.Visible)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowCountsTheProgramsAndOpensEachScreen()
+        Programs()
+        File.Copy(Bmp & "bmp50003.bmp", Bmp & "don1.bmp")
+        File.Copy(Bmp & "bmp50003.bmp", Bmp & "svd1.bmp")
+        File.Copy(Bmp & "bmp50003.bmp", Bmp & "svd2.bmp")
+        File.Copy(Bmp & "bmp50003.bmp", Bmp & "tot1.bmp")
+        Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
+        main.Show()
+        Pump(500)
+        Assert.Equal("(3) תוכניות בזרימה", main.Button8.Text)
+        Assert.Equal("(1) תוכניות שבוצעו", main.Button15.Text)
+        Assert.Equal("(2) תוכניות שמורות", main.Button17.Text)
+        Assert.Equal("(1) תוכניות לטוטו", main.Button3.Text)
+        ' The top program, type 1, opens in Form7, whose systems are Form46.
+        Assert.True(Shown("Form7"))
+        Opens(dravevia.My.MyProject.Forms.Form7, "Button3", "Form46")
+        Opens(main, "Button8", "Form2", "Button15", "Form4", "Button17", "Form5", "Button3", "Form26",
+              "Button29", "Form17", "Button33", "messages", "Button9", "Form3", "Button2", "comments",
+              "Button4", "Form10", "Button39", "Form39", "Button41", "Form40",
+              "Button43", "Form48", "Button1", "Form12")
+        Opens(dravevia.My.MyProject.Forms.Form12, "Button5", "Form31", "Button18", "Form24",
+              "Button20", "Form53", "Button14", "form1")
+
+        ' With the screens closed, turbo06's NewBmp after a scan opens the new top program in its editor.
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(s) s IsNot main).ToArray()
+            f.Close()
+        Next
+        Retype(Bmp & "bmp50002.bmp", Bmp & "bmp50004.bmp", 17)
+        Retype(Bmp & "bmp50003.bmp", Bmp & "bmp50005.bmp", 4)
+        For Each editor In {(50002, "Form35"), (50003, "Form58"), (50004, "Form9"), (50005, "Form33")}
+            File.Move(Bmp & "bmp" & (editor.Item1 - 1) & ".bmp", Bmp & "svd" & (editor.Item1 - 1) & ".bmp")
+            File.WriteAllText("c:\turbo\NewBmp", "")
+            Pump(1500)
+            Assert.True(Shown(editor.Item2), editor.Item2)
+            Assert.False(File.Exists("c:\turbo\NewBmp"))
+            Dim editorForm As Form = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = editor.Item2)
+            Select Case editor.Item2
+                Case "Form35" : Opens(editorForm, "Button8", "Form20", "Button9", "Form41", "Button10", "Form45")
+                Case "Form58" : Opens(editorForm, "Button6", "Form55", "Button15", "Form38", "Button16", "Form43")
+                Case "Form9" : Opens(editorForm, "Button3", "Form49")
+            End Select
+        Next
+    End Sub
+End Class
