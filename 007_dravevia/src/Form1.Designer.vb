@@ -47,7 +47,7 @@ Partial Class Form1
         PlaceLabel(Label36, "Label36", 250)
         PlaceLabel(Label41, "Label41", 280)
         Me.Label28.Text = "OFF-LINE"
-        Me.Label36.Text = "אינטרנט"
+        Me.Label36.Text = "ללא אינטרנט"
         Me.Label36.Visible = False
         Me.Label41.Text = "המתן - אינטרנט"
         Me.Label41.Visible = False

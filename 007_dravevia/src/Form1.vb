@@ -45,7 +45,8 @@ Public Class Form1
         ' Sound is on until the service screen turns it off.
         AudioSpk = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AudioSpk", -1))
         PortName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "portName", "COM0")
-        Label36.Visible = InterNet <> 0
+        ' Label36 tells that the internet is off (Form12, Form58).
+        Label36.Visible = InterNet = 0
 
         AddHandler Tmr1.Tick, AddressOf Tmr1_Tick
         AddHandler Tmr3.Tick, AddressOf Tmr3_Tick
@@ -236,7 +237,19 @@ Public Class Form1
     Public Sub LookInInternet2()
     End Sub
 
+    ''' <summary>Colours the game buttons of the Winner editor that the day's programme holds.</summary>
     Public Sub PaintTotoW2Buttons()
+        If Not Form58.Visible Then Exit Sub
+        For Each c As Control In Form58.Controls
+            Dim Game As Integer = Val(c.Text)
+            If TypeOf c Is Button And Game >= 1 And Game <= 360 And c.Text = CStr(Game) Then
+                If TochniaW2(WinnerDay - 1, Game, 2) <> "" Then
+                    c.BackColor = Color.LightGreen
+                Else
+                    CType(c, Button).UseVisualStyleBackColor = True
+                End If
+            End If
+        Next
     End Sub
 
     Public Sub TurBasisLoto2()

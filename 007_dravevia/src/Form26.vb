@@ -41,7 +41,7 @@ Public Class Form26
         ' tot49990.bmp.
         Numb1 = 50000 - (Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11)))
         If (Numb1 < 0) Then
-            YY = "svd" & Str(Numb1) & ".bmp"
+            YY = "tot" & Str(Numb1) & ".bmp"
         Else
             YY = "tot" & Mid(Str(Numb1), 2) & ".bmp"
         End If
@@ -96,7 +96,7 @@ Public Class Form26
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, , , 1)
         Bt = " "
         Tw = ""
-        ' Bytes 3 to 6 hold the offset of the 160-byte block. The list shows characters 81 to 146
+        ' Bytes 3 to 6 hold the offset of the 165-byte block. The list shows characters 86 to 151
         ' of that block.
         For I = 3 To 6
             FileGet(FreeFl, Bt, I, True)
@@ -104,14 +104,14 @@ Public Class Form26
         Next I
         NoLine = CvI(Tw)
         OPlace = NoLine
-        Tw = Space(160)
-        For I = 1 To 160
+        Tw = Space(165)
+        For I = 1 To 165
             OPlace = OPlace + 1
             FileGet(FreeFl, Bt, OPlace, True)
             Mid(Tw, I, 1) = (Bt)
         Next I
         FileClose(FreeFl)
-        Me.ListBox1.Items.Add(myguest & Mid(Tw, 81, 66))
+        Me.ListBox1.Items.Add(myguest & Mid(Tw, 86, 66))
     End Sub
     Public Sub BringList(ByVal GroupOfFile As String)
         Dim imgName As String, I As Integer

@@ -26,7 +26,9 @@ Module Module1
     Public XYmarks(50, 50) As Integer
     Public GameNumDay(32, 1) As Integer
     Public Loto, Keno, L777, MaxNumbers, ShitatHutz, DefaultPrinter, LotoRed, LotoGreen, LotoBlue As Integer
-    Public GameNo, MaxGame, DayOfWeekNum, WinnerDay, WlabelBeforeGame1, Winer255Or360, DayWinnerData As Integer
+    Public GameNo, MaxGame, DayOfWeekNum, WlabelBeforeGame1, Winer255Or360, DayWinnerData As Integer
+    ' The day of the Winner games chosen, 1 (Sunday) to 7: today until a day is marked (Form58).
+    Public WinnerDay As Integer = Today.DayOfWeek + 1
     Public GameNumberChoose, TimeWinnerData, LineFileByDay, FileToDownLaod As String
     Public TochniaW2(6, 360, 16) As String
     Public Lines2(6, 360, 3) As Single

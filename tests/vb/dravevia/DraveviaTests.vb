@@ -6,18 +6,31 @@ Imports Microsoft.Win32
 Public Class DraveviaTests
     Const Bmp As String = "c:\turbo\bmp\"
 
-    ' Programs bmp50001 (grid, type 1), bmp50002 (coded, 16) and bmp50003 (winner, 5), made by
-    ' turbo06 from its start, and PathName pointing at them.
-    Private Shared Sub Programs()
-        Run.Folder("turbo06.bmp")
-        Install("c:\turbo007\turbo06b.exe", "c:\turbo007\dravevia.exe")
-        For Each s In {(1, "grid"), (2, "coded"), (3, "winner")}
-            Page.Sample(s.Item2).Save(Bmp & "tmp5000" & s.Item1 & ".bmp")
+    Shared Made As String
+
+    ' Programs bmp50001 (grid, type 1), bmp50002 (coded, 16) and bmp50003 (winner, 5), made once
+    ' by turbo06 from its start, in a new folder; PathName points at them. The main window stays
+    ' from test to test, its other screens are closed.
+    Private Shared Function Programs() As Form1
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(s) Not TypeOf s Is Form1).ToArray()
+            f.Close()
         Next
-        File.WriteAllText("c:\turbo\NewTmp", "")
-        Run.Start("turbo06.exe", """c:\turbo\bmp""", 8000)
+        If Made Is Nothing Then
+            Made = Run.Folder("turbo06.bmp")
+            Install("c:\turbo007\turbo06b.exe", "c:\turbo007\dravevia.exe")
+            For Each s In {(1, "grid"), (2, "coded"), (3, "winner")}
+                Page.Sample(s.Item2).Save(Bmp & "tmp5000" & s.Item1 & ".bmp")
+            Next
+            File.WriteAllText("c:\turbo\NewTmp", "")
+            Run.Start("turbo06.exe", """c:\turbo\bmp""", 8000)
+        End If
+        Dim dir As String = Run.Folder("turbo06.bmp")
+        For i As Integer = 1 To 3
+            File.Copy(Path.Combine(Made, Bmp & "bmp5000" & i & ".bmp"), Bmp & "bmp5000" & i & ".bmp")
+        Next
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "PathName", "c:\turbo\bmp")
-    End Sub
+        Return dravevia.My.MyProject.Forms.Form1
+    End Function
 
     ' A copy of a program with another type byte (the byte after the image) and room for that
     ' type's longer record.
@@ -51,12 +64,11 @@ Public Class DraveviaTests
 
     <Fact>
     Public Sub MainWindowCountsTheProgramsAndOpensEachScreen()
-        Programs()
+        Dim main As Form1 = Programs()
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "don1.bmp")
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "svd1.bmp")
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "svd2.bmp")
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "tot1.bmp")
-        Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
         main.Show()
         Pump(500)
         Assert.Equal("(3) תוכניות בזרימה", main.Button8.Text)
