@@ -11,7 +11,7 @@ Public Class DraveviaTests
     ' Programs bmp50001 (grid, type 1), bmp50002 (coded, 16) and bmp50003 (winner, 5), made once
     ' by turbo06 from its start, in a new folder; PathName points at them. The main window stays
     ' from test to test, its other screens are closed.
-    Private Shared Function Programs() As Form1
+    Friend Shared Function Programs() As Form1
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(s) Not TypeOf s Is Form1).ToArray()
             f.Close()
         Next
@@ -41,7 +41,7 @@ Public Class DraveviaTests
     End Sub
 
     ' Lets the window's timers and events run for ms.
-    Private Shared Sub Pump(ms As Integer)
+    Friend Shared Sub Pump(ms As Integer)
         Dim until As Date = Now.AddMilliseconds(ms)
         Do While Now < until
             Application.DoEvents()
@@ -70,7 +70,8 @@ Public Class DraveviaTests
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "svd2.bmp")
         File.Copy(Bmp & "bmp50003.bmp", Bmp & "tot1.bmp")
         main.Show()
-        Pump(500)
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        Pump(1500)
         Assert.Equal("(3) תוכניות בזרימה", main.Button8.Text)
         Assert.Equal("(1) תוכניות שבוצעו", main.Button15.Text)
         Assert.Equal("(2) תוכניות שמורות", main.Button17.Text)
@@ -104,5 +105,104 @@ Public Class DraveviaTests
                 Case "Form9" : Opens(editorForm, "Button3", "Form49")
             End Select
         Next
+    End Sub
+End Class
+
+' The program lists of the main window: each moves, copies and deletes the files of its kind.
+Public Class ListTests
+    Const Bmp As String = "c:\turbo\bmp\"
+
+    ' The list screen that a main window button opens, with the item of file number n selected
+    ' (none without n). Form2 lists n as n - 50000, the others as 50000 - n.
+    Private Shared Function List(main As Form1, button As Button, Optional n As Integer? = Nothing) As Form
+        button.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim name As String = {"Form2", "Form4", "Form5", "Form26"}(Array.IndexOf({main.Button8, main.Button15, main.Button17, main.Button3}, button))
+        Dim screen As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
+        Dim items As ListBox = screen.Controls("ListBox1")
+        Dim sign As Integer = If(button Is main.Button8, 1, -1)
+        items.SelectedIndex = If(n Is Nothing, -1, Enumerable.Range(0, items.Items.Count).First(Function(i) 50000 + sign * Val(Mid(items.Items(i), 1, 11)) = n))
+        Return screen
+    End Function
+
+    Private Shared Sub Press(screen As Form, button As String)
+        screen.Controls.Find(button, True).OfType(Of Button)().First().PerformClick()
+        DraveviaTests.Pump(400)
+    End Sub
+
+    Private Shared Function Files(kind As String) As String()
+        Return Directory.GetFiles(".", Bmp & kind & "*.bmp").Select(Function(f) Path.GetFileName(f).Substring(Bmp.Length)).OrderBy(Function(f) f).ToArray()
+    End Function
+
+    ' Form2, the programs in flow (bmp50001 to 50003, listed in that order).
+    <Fact>
+    Public Sub FlowMovesToTopCopiesAndMovesToSavedAndDeletes()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        DraveviaTests.Pump(300)
+        Press(List(main, main.Button8, 50003), "Button2")
+        Assert.Equal({"bmp50000.bmp", "bmp50001.bmp", "bmp50002.bmp"}, Files("bmp"))
+        Press(List(main, main.Button8, 50002), "Button5")
+        Assert.Equal({"svd49999.bmp"}, Files("svd"))
+        Press(List(main, main.Button8, 50002), "Button6")
+        Assert.Equal({"svd49998.bmp", "svd49999.bmp"}, Files("svd"))
+        Assert.Equal({"bmp50000.bmp", "bmp50001.bmp"}, Files("bmp"))
+        Assert.Equal("(2) תוכניות בזרימה", main.Button8.Text)
+        Assert.Equal("(2) תוכניות שמורות", main.Button17.Text)
+        Press(List(main, main.Button8, 50001), "Button3")
+        Assert.Equal({"bmp50000.bmp"}, Files("bmp"))
+        Press(List(main, main.Button8), "Button4")
+        Assert.Empty(Files("bmp"))
+        Assert.Equal("(0) תוכניות בזרימה", main.Button8.Text)
+    End Sub
+
+    ' A button pressed with nothing selected blinks (Form1's Tmr3) and changes no file.
+    <Fact>
+    Public Sub NothingSelectedBlinksTheButton()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim screen As Form = List(main, main.Button8)
+        Press(screen, "Button3")
+        Assert.Equal(3, Files("bmp").Length)
+        Assert.NotEqual(0, NoOfBlink)
+        DraveviaTests.Pump(1500)
+        Assert.Equal(0, NoOfBlink)
+        Assert.True(screen.Controls("Button3").Visible)
+    End Sub
+
+    ' Form4, the executed programs (don), and Form5, the saved ones (svd), copy to flow or saved
+    ' and delete (their move buttons are hidden); Form26, those for the Toto site (tot, numbered
+    ' below 0 too), moves and copies to flow and deletes.
+    <Fact>
+    Public Sub ExecutedSavedAndTotoProgramsGoBackToFlowOrAway()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        For Each f In Files("bmp")
+            File.Move(Bmp & f, Bmp & "don" & f.Substring(3))
+        Next
+        Press(List(main, main.Button15, 50001), "Button9")
+        Assert.Equal({"bmp50001.bmp"}, Files("bmp"))
+        Press(List(main, main.Button15, 50001), "Button5")
+        Assert.Equal({"svd49999.bmp"}, Files("svd"))
+        Press(List(main, main.Button15, 50002), "Button3")
+        Assert.Equal({"don50001.bmp", "don50003.bmp"}, Files("don"))
+        Press(List(main, main.Button15), "Button4")
+        Assert.Empty(Files("don"))
+
+        Press(List(main, main.Button17, 49999), "Button5")
+        Assert.Equal({"bmp50000.bmp", "bmp50001.bmp"}, Files("bmp"))
+        Press(List(main, main.Button17, 49999), "Button3")
+        Assert.Empty(Files("svd"))
+
+        File.Move(Bmp & "bmp50000.bmp", Bmp & "tot-3.bmp")
+        File.Move(Bmp & "bmp50001.bmp", Bmp & "tot2.bmp")
+        Press(List(main, main.Button3, -3), "Button2")
+        Assert.Equal({"tot2.bmp"}, Files("tot"))
+        Assert.Equal({"bmp50001.bmp"}, Files("bmp"))
+        Press(List(main, main.Button3, 2), "Button5")
+        Assert.Equal({"tot2.bmp"}, Files("tot"))
+        Assert.Equal({"bmp50000.bmp", "bmp50001.bmp"}, Files("bmp"))
+        Press(List(main, main.Button3), "Button4")
+        Assert.Empty(Files("tot"))
     End Sub
 End Class
