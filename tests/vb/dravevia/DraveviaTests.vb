@@ -16,7 +16,7 @@ Public Class DraveviaTests
             f.Close()
         Next
         If Made Is Nothing Then
-            Made = Run.Folder("turbo06.bmp")
+            Made = Run.Folder("turbo06.bmp", "306.wav")
             Install("c:\turbo007\turbo06b.exe", "c:\turbo007\dravevia.exe")
             For Each s In {(1, "grid"), (2, "coded"), (3, "winner")}
                 Page.Sample(s.Item2).Save(Bmp & "tmp5000" & s.Item1 & ".bmp")
@@ -24,7 +24,7 @@ Public Class DraveviaTests
             File.WriteAllText("c:\turbo\NewTmp", "")
             Run.Start("turbo06.exe", """c:\turbo\bmp""", 8000)
         End If
-        Dim dir As String = Run.Folder("turbo06.bmp")
+        Dim dir As String = Run.Folder("turbo06.bmp", "306.wav")
         For i As Integer = 1 To 3
             File.Copy(Path.Combine(Made, Bmp & "bmp5000" & i & ".bmp"), Bmp & "bmp5000" & i & ".bmp")
         Next
@@ -204,5 +204,37 @@ Public Class ListTests
         Assert.Equal({"bmp50000.bmp", "bmp50001.bmp"}, Files("bmp"))
         Press(List(main, main.Button3), "Button4")
         Assert.Empty(Files("tot"))
+    End Sub
+End Class
+
+' Form3, the customer details of the top program: c:\turbo\names.txt holds 92-byte records
+' (number, club number, name, phone, street, house, city), the program's header the numbers.
+Public Class CustomerTests
+    Private Shared Function Details(main As Form1) As Form3
+        main.Button9.PerformClick()
+        DraveviaTests.Pump(300)
+        Return dravevia.My.MyProject.Forms.Form3
+    End Function
+
+    <Fact>
+    Public Sub ClubNumberWithItsCheckDigitIsKeptAndReadBack()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim screen As Form3 = Details(main)
+        screen.TextBox1.Text = "Cohen"
+        screen.TextBox2.Text = "12345675"
+        screen.Button1.PerformClick()
+        Assert.Equal("מספר טוטוקלאב שגוי", screen.Label9.Text)
+        Assert.Equal(0L, New FileInfo("c:\turbo\names.txt").Length)
+        screen.TextBox2.Text = "12345674"
+        screen.Button1.PerformClick()
+        Dim rec As Byte() = File.ReadAllBytes("c:\turbo\names.txt")
+        Assert.Equal(92, rec.Length)
+        Assert.Equal(1, BitConverter.ToInt32(rec, 0))
+        Assert.Equal(12345674, BitConverter.ToInt32(rec, 4))
+        Assert.Equal("1", main.Label31.Text.Trim())
+        screen = Details(main)
+        Assert.Equal("Cohen", screen.TextBox1.Text)
+        Assert.Equal("12345674", screen.TextBox2.Text)
     End Sub
 End Class
