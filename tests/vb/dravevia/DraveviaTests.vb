@@ -238,3 +238,29 @@ Public Class CustomerTests
         Assert.Equal("12345674", screen.TextBox2.Text)
     End Sub
 End Class
+
+' Form4's income, counters and the limit of saved programs, kept in the registry.
+Public Class ExecutedSettingsTests
+    <Fact>
+    Public Sub IncomeCountersAndTheSavedLimitBetween5And50()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "TmpIn", "12345")
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "NoOffDonFiles", 7)
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "NoOffScnFiles", 9)
+        main.Button15.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim screen As Form4 = dravevia.My.MyProject.Forms.Form4
+        Assert.Equal("123.45", screen.Label11.Text)
+        Assert.Equal(" 7", screen.Label7.Text)
+        Assert.Equal(" 9", screen.Label5.Text)
+        Assert.Equal("10 -הגבל ל", screen.Button6.Text)
+        For Each limit In {("3", 5), ("80", 50), ("20", 20)}
+            screen.Button6.PerformClick()
+            screen.TextBox1.Text = limit.Item1
+            screen.Button8.PerformClick()
+            Assert.Equal(limit.Item2, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "SvdLimit", Nothing))
+        Next
+        Assert.Equal("20 -הגבל ל", screen.Button6.Text)
+    End Sub
+End Class
