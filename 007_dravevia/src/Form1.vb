@@ -45,6 +45,11 @@ Public Class Form1
         ' Sound is on until the service screen turns it off.
         AudioSpk = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AudioSpk", -1))
         PortName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "portName", "COM0")
+        ' The internet exchange: its servers, account and this station, kept under the same key
+        ' (a run or test points the servers at this machine).
+        Ftp1Public = Setting("Ftp1Public") : Ftp2Plans = Setting("Ftp2Plans") : Ftp3Mails = Setting("Ftp3Mails")
+        Http1Public = Setting("Http1Public") : Http2Plans = Setting("Http2Plans")
+        User1 = Setting("User1") : Passw1 = Setting("Passw1") : Station = Setting("Station", "00000")
         ' Label36 tells that the internet is off (Form12, Form58).
         Label36.Visible = InterNet = 0
 
@@ -57,7 +62,13 @@ Public Class Form1
         Tmr4.Start()
         Tmr1.Interval = 100
         Tmr1.Start()
+        Tmr5.Interval = 60000
+        Tmr5.Start()
     End Sub
+
+    Private Function Setting(ByVal Name As String, Optional ByVal Unset As String = "") As String
+        Return My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", Name, Unset)
+    End Function
 
     ''' <summary>The number of files PathName\&lt;kind&gt;N.bmp.</summary>
     Private Function CountFiles(ByVal Kind As String) As Integer
@@ -234,7 +245,31 @@ Public Class Form1
     Public Sub Read7wPrograms()
     End Sub
 
+    ''' <summary>
+    ''' Looks on the plans server (Ftp2Plans, names of 14 characters a line, the station first) for
+    ''' programs sent to this station: their number is LastPlanInInternet, and Button29 turns cyan.
+    ''' </summary>
     Public Sub LookInInternet2()
+        If InterNet = 0 Then Exit Sub
+        Try
+            Label41.Visible = True
+            Application.DoEvents()
+            Dim request As Net.FtpWebRequest = Net.WebRequest.Create(Ftp2Plans)
+            request.Credentials = New Net.NetworkCredential(User1, Passw1)
+            request.Method = Net.WebRequestMethods.Ftp.ListDirectory
+            Dim listdir As String = New IO.StreamReader(request.GetResponse.GetResponseStream).ReadToEnd
+            LastPlanInInternet = 0
+            For jj As Integer = 1 To Len(listdir) - 15 Step 16
+                If Mid(listdir, jj, 5) = Station Then LastPlanInInternet += 1
+            Next
+        Catch
+        End Try
+        Label41.Visible = False
+        If LastPlanInInternet <> 0 Or PlaneFromInternet <> 0 Then
+            Button29.BackColor = Color.Cyan
+        Else
+            Button29.BackColor = Color.FromArgb(210, 210, 240)
+        End If
     End Sub
 
     ''' <summary>Colours the game buttons of the Winner editor that the day's programme holds.</summary>

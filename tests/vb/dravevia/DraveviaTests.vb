@@ -2,6 +2,7 @@
 ' turbo06 made from scans (bmpN.bmp: the scan, then the record whose first byte is the type).
 Imports dravevia
 Imports Microsoft.Win32
+Imports System.Diagnostics
 
 Public Class DraveviaTests
     Const Bmp As String = "c:\turbo\bmp\"
@@ -262,5 +263,54 @@ Public Class ExecutedSettingsTests
             Assert.Equal(limit.Item2, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "SvdLimit", Nothing))
         Next
         Assert.Equal("20 -הגבל ל", screen.Button6.Text)
+    End Sub
+End Class
+
+' The internet exchange against servers on this machine: an FTP server (pyftpdlib, from Debian's
+' python3-pyftpdlib) and an HTTP server over the same folder, as the registry names them.
+Public Class InternetTests
+    Implements IDisposable
+    ReadOnly Servers As New List(Of Process)
+    ReadOnly Served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(Served)
+        Servers.Add(Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 2121 -w -u shop -P secret -d " & Served))
+        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server 8021 --bind 127.0.0.1 -d " & Served))
+        Threading.Thread.Sleep(1500)
+        Ftp2Plans = "ftp://127.0.0.1:2121/" : Http2Plans = "http://127.0.0.1:8021/"
+        User1 = "shop" : Passw1 = "secret" : Station = "00000"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each p In Servers
+            p.Kill()
+        Next
+    End Sub
+
+    ' Form17 sends the program in the editor to another station, and receives this station's.
+    <Fact>
+    Public Sub ProgramsAreSentAndReceivedThroughTheServers()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        InterNet = 1
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        DraveviaTests.Pump(1500)
+        main.Button29.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim screen As Form17 = dravevia.My.MyProject.Forms.Form17
+        screen.TextBox1.Text = "12345"
+        screen.Button7.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim sent As String = Path.Combine(Served, "1234550001.bmp")
+        Assert.True(File.Exists(sent))
+        Assert.Equal(File.ReadAllBytes("c:\turbo\tmp.bmp"), File.ReadAllBytes(sent))
+
+        File.Copy(sent, Path.Combine(Served, "0000050001.bmp"))
+        screen.Button6.PerformClick()
+        DraveviaTests.Pump(300)
+        Assert.Equal(File.ReadAllBytes(sent), File.ReadAllBytes("c:\turbo\bmp\int50001.bmp"))
+        Assert.False(File.Exists(Path.Combine(Served, "0000050001.bmp")))
+        Assert.Equal("(1) אינטרנט-שלח/קבל", main.Button29.Text)
     End Sub
 End Class
