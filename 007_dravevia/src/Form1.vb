@@ -6,6 +6,7 @@ Public Class Form1
     Dim PathName As String
     Dim Version() As Byte = {4, 21}
     Dim BlinkCount As Integer
+    Dim MSComm1 As New IO.Ports.SerialPort
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim FreeFl As Integer = FreeFile()
@@ -52,6 +53,7 @@ Public Class Form1
         User1 = Setting("User1") : Passw1 = Setting("Passw1") : Station = Setting("Station", "00000")
         ' Label36 tells that the internet is off (Form12, Form58).
         Label36.Visible = InterNet = 0
+        If PortName <> "COM0" Then OpenPort()
 
         AddHandler Tmr1.Tick, AddressOf Tmr1_Tick
         AddHandler Tmr3.Tick, AddressOf Tmr3_Tick
@@ -299,13 +301,39 @@ Public Class Form1
     Public Sub CheckLoto777KenoForm(ByVal Marks As String)
     End Sub
 
+    ''' <summary>Lists the ports on the service screen; COM0 is working off-line.</summary>
     Public Sub BringComList()
+        Form12.ListBox1.Items.Clear()
+        Form12.ListBox1.Items.Add("COM0")
+        Form12.ListBox1.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+        Form12.ListBox1.Visible = True
     End Sub
 
+    ''' <summary>Looks for the device: the first port that opens is kept, else COM0.</summary>
     Public Sub LookForComPort()
+        For Each Name As String In IO.Ports.SerialPort.GetPortNames()
+            PortName = Name
+            OpenPort()
+            If MSComm1.IsOpen Then Exit For
+        Next
+        If Not MSComm1.IsOpen Then PortName = "COM0"
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "portName", PortName)
+        Form12.Button3.Text = PortName + " : יציאת תקשורת"
     End Sub
 
+    ''' <summary>Opens the device's port PortName: ON-LINE with the port's name, else OFF-LINE.</summary>
     Public Sub OpenPort()
+        Try
+            If MSComm1.IsOpen Then MSComm1.Close()
+            MSComm1.PortName = PortName
+            MSComm1.Open()
+            Label28.Text = "ON-LINE"
+            Label27.Text = PortName
+        Catch
+            Label28.Text = "OFF-LINE"
+            Label27.Text = ""
+        End Try
+        If Form12.Visible Then Form12.Label27.Text = Label27.Text : Form12.Label28.Text = Label28.Text
     End Sub
 
     Public Sub InPort()

@@ -314,3 +314,54 @@ Public Class InternetTests
         Assert.Equal("(1) אינטרנט-שלח/קבל", main.Button29.Text)
     End Sub
 End Class
+
+' Form12, the service screen: prices and toggles kept in the registry, and the device's port.
+Public Class ServiceTests
+    Private Shared Function Service(main As Form1) As Form12
+        main.Button1.PerformClick()
+        DraveviaTests.Pump(300)
+        Return dravevia.My.MyProject.Forms.Form12
+    End Function
+
+    <Fact>
+    Public Sub PricesAreKeptBetween0And99AndTogglesFlip()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim screen As Form12 = Service(main)
+        For Each price In {(screen.Button4, "TotoPrice"), (screen.Button1, "Toto17Price"), (screen.Button17, "LotoPrice")}
+            price.Item1.PerformClick()
+            screen.TextBox1.Text = "123"
+            screen.Button6.PerformClick()
+            Assert.True(screen.Label2.Visible)
+            Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\" & Key, price.Item2, Nothing))
+            screen.TextBox1.Text = "2.5"
+            screen.Button6.PerformClick()
+            Assert.Equal("2.5", CStr(Registry.GetValue("HKEY_CURRENT_USER\" & Key, price.Item2, Nothing)))
+        Next
+        For Each toggle In {(screen.Button15, "Explains", Function() Explains), (screen.Button16, "AutoChangingScan", Function() AutoChangingScan), (screen.Button34, "AudioSpk", Function() AudioSpk)}
+            Dim was As Integer = toggle.Item3()
+            toggle.Item1.PerformClick()
+            Assert.Equal(If(was = 0, -1, 0), Registry.GetValue("HKEY_CURRENT_USER\" & Key, toggle.Item2, Nothing))
+        Next
+    End Sub
+
+    ' The port list starts with COM0 (off-line); a chosen port is stored, and one that does not
+    ' open leaves the main window OFF-LINE.
+    <Fact>
+    Public Sub ChosenPortIsKeptAndCom0IsOffLine()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim screen As Form12 = Service(main)
+        screen.Button3.PerformClick()
+        Assert.Equal("COM0", screen.ListBox1.Items(0))
+        screen.ListBox1.Items.Add("COM9")
+        screen.ListBox1.SelectedIndex = screen.ListBox1.Items.Count - 1
+        Assert.Equal("COM9", Registry.GetValue("HKEY_CURRENT_USER\" & Key, "portName", Nothing))
+        Assert.Equal("OFF-LINE", main.Label28.Text)
+        Assert.False(screen.Label3.Visible)
+        screen.Button3.PerformClick()
+        screen.ListBox1.SelectedIndex = 0
+        Assert.Equal("COM0", PortName)
+        Assert.True(screen.Label3.Visible)
+    End Sub
+End Class
