@@ -336,10 +336,27 @@ Public Class Form1
         If Form12.Visible Then Form12.Label27.Text = Label27.Text : Form12.Label28.Text = Label28.Text
     End Sub
 
+    ''' <summary>Imports a program from a file the user picks: it joins the flow after the last one.</summary>
     Public Sub InPort()
+        Dim Dialog As New OpenFileDialog With {.Title = "ייבוא תוכנית", .Filter = "*.bmp|*.bmp"}
+        If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim Last As Integer = 50000
+        Dim Name As String = Dir(PathName & "\bmp*.bmp")
+        Do While Name <> ""
+            If Val(Mid(Name, 4)) > Last Then Last = Val(Mid(Name, 4))
+            Name = Dir()
+        Loop
+        FileCopy(Dialog.FileName, PathName & "\bmp" & Mid(Str(Last + 1), 2) & ".bmp")
+        Tmr1.Interval = 100
+        Tmr1.Start()
     End Sub
 
+    ''' <summary>Exports the program in the editor to a file the user picks.</summary>
     Public Sub ExPort()
+        If FormFileName = "" Then Gong() : Exit Sub
+        Dim Dialog As New SaveFileDialog With {.Title = "ייצוא תוכנית", .Filter = "*.bmp|*.bmp"}
+        If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        FileCopy(FormFileName, Dialog.FileName)
     End Sub
 
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button8.Click

@@ -185,8 +185,8 @@ Public Class Form12
         End If
         Button21.Text = Mid(Str(TbPerFormSimpleLoto14), 2) + " :טבלאות לטופס לוטו"
 
-        ScanValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "WiaScaner", Nothing)
-        ' Any non-empty WiaScaner value counts as scanning enabled.
+        ScanValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "Scaner", Nothing)
+        ' Any non-empty Scaner (the scanner turbo04 scans from) value counts as scanning enabled.
         If ScanValue = "" Then
             Button20.Text = "סריקה מהתוכנה : לא"
         Else

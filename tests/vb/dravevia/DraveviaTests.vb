@@ -364,4 +364,17 @@ Public Class ServiceTests
         Assert.Equal("COM0", PortName)
         Assert.True(screen.Label3.Visible)
     End Sub
+
+    ' Form53 keeps the scanner that turbo04 scans from (Scaner); the service screen tells it.
+    <Fact>
+    Public Sub ScannerChosenInForm53IsTheOneTurbo04Reads()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim screen As Form12 = Service(main)
+        Assert.Equal("סריקה מהתוכנה : לא", screen.Button20.Text)
+        screen.Button20.PerformClick()
+        dravevia.My.MyProject.Forms.Form53.ListBox1.SelectedIndex = 2
+        Assert.Equal("CanoScan LiDE 210", Registry.GetValue("HKEY_CURRENT_USER\" & Key, "Scaner", Nothing))
+        Assert.Equal("סריקה מהתוכנה : כן", screen.Button20.Text)
+    End Sub
 End Class
