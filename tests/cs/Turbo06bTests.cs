@@ -52,7 +52,20 @@ public class Turbo06bTests
         // default1 is up once its load has made the scan folder
         for (int i = 0; i < 100 && !Directory.Exists(@"c:\turbo\bmp"); i++)
             System.Threading.Thread.Sleep(100);
-        System.Diagnostics.Process.Start("pkill", "-f C:/turbo007/default1.exe").WaitForExit();
+        // The default1 that turbo06b started: the process whose command line names it and whose
+        // HOME is this test's folder. It is ended by its id.
+        foreach (var proc in Directory.GetDirectories("/proc"))
+        {
+            int id;
+            if (!int.TryParse(Path.GetFileName(proc), out id)) continue;
+            try
+            {
+                if (File.ReadAllText(proc + "/cmdline").Contains("default1.exe") &&
+                    File.ReadAllText(proc + "/environ").Contains("HOME=" + Directory.GetCurrentDirectory() + "\0"))
+                    System.Diagnostics.Process.GetProcessById(id).Kill();
+            }
+            catch (System.Exception) { }
+        }
         Assert.True(Directory.Exists(@"c:\turbo\bmp"));
     }
 }
