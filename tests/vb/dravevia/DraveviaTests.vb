@@ -378,3 +378,53 @@ Public Class ServiceTests
         Assert.Equal("סריקה מהתוכנה : כן", screen.Button20.Text)
     End Sub
 End Class
+
+' The programs as one: turbo04 hands a page to turbo06, which starts turbo06b and dravevia and
+' makes the page a program; dravevia takes it up (it deletes turbo06's c:\turbo\NewBmp).
+Public Class ChainTests
+    <Fact>
+    Public Sub PageFromTurbo04EndsAsAProgramInDravevia()
+        Run.Folder("turbo04.bmp", "turbo06.bmp", "292.wav")
+        Run.SetProgramValue("Scaner", "CanoScan LiDE 200")
+        ' Installed as run.sh lays them out: the literal names that Shell starts, the real folder
+        ' that Mono needs beside them, and the libraries they load.
+        Directory.CreateDirectory("c:/turbo007")
+        For Each f In Directory.GetFiles(Bin).Where(Function(b) b.EndsWith(".exe") Or b.EndsWith(".dll"))
+            For Each copy In {Path.GetFileName(f), "c:/turbo007/" & Path.GetFileName(f), "c:\turbo007\" & Path.GetFileName(f)}
+                File.Copy(f, copy, True)
+            Next
+            Process.Start("chmod", "+x ""c:\turbo007\" & Path.GetFileName(f) & """").WaitForExit()
+        Next
+        Pages.Page("c:\turbo\bmp\page.bmp", Long150, 0)
+        Try
+            Assert.Equal(0, Run.Start("turbo04.exe", """c:\turbo\bmp\page.bmp"""))
+            For i As Integer = 1 To 300
+                If File.Exists("c:\turbo\bmp\bmp50001.bmp") And Not File.Exists("c:\turbo\NewBmp") Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.True(File.Exists("c:\turbo\bmp\bmp50001.bmp"), String.Join(" ", Directory.GetFiles(".")) & " | " & String.Join(" ; ", Started().Values))
+            Assert.False(File.Exists("c:\turbo\NewBmp"))
+            Assert.Contains(Started().Values, Function(c) c.Contains("dravevia.exe"))
+        Finally
+            For Each p In Started()
+                Process.GetProcessById(p.Key).Kill()
+            Next
+        End Try
+    End Sub
+
+    ' The programs running with this folder as HOME (the environment Run.Start gives), by id.
+    Private Shared Function Started() As Dictionary(Of Integer, String)
+        Dim found As New Dictionary(Of Integer, String)
+        For Each proc In Directory.GetDirectories("/proc")
+            Dim id As Integer
+            If Not Integer.TryParse(Path.GetFileName(proc), id) Then Continue For
+            Try
+                If File.ReadAllText(proc & "/environ").Contains("HOME=" & Directory.GetCurrentDirectory() & vbNullChar) Then
+                    found(id) = File.ReadAllText(proc & "/cmdline")
+                End If
+            Catch
+            End Try
+        Next
+        Return found
+    End Function
+End Class
