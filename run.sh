@@ -1,7 +1,8 @@
 #!/bin/bash
 # Starts one program as installed: ./run.sh NAME [ARGUMENT...], NAME one of turbo06b turbo04
-# default1 turbo05 Contract turbo06 dravevia. Builds if needed and lays out the run folder run/, which
-# stands in for C:\turbo007 and c:\turbo (see README), with HOME there for the registry.
+# default1 turbo05 Contract turbo06 dravevia, or chain (the whole run from turbo04). Builds if
+# needed and lays out the run folder run/, which stands in for C:\turbo007 and c:\turbo (see
+# README), with HOME there for the registry.
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
 run=$root/run
@@ -28,6 +29,17 @@ chmod +x "$run"/*.exe
 cp "$root/stubs/IExplore/bin/Debug/net48/IExplore.exe" "$run/"
 cd "$run"
 export HOME=$run
+# ./run.sh chain: the whole run. turbo04 gets a page made by its tests' generator (the scanner
+# model that the install sets is stored first) and starts turbo06, which starts dravevia.
+if [ "$1" = chain ]; then
+  dotnet build "$root/tests/vb/turbo04/Turbo04Tests.vbproj" -nologo -v q >/dev/null
+  key=.mono/registry/CurrentUser/software/pritanex/007_001
+  mkdir -p $key
+  [ -f $key/values.xml ] || echo '<values></values>' > $key/values.xml
+  grep -q '"Scaner"' $key/values.xml || sed -i 's#</values>#<value name="Scaner" type="string">CanoScan LiDE 200</value></values>#' $key/values.xml
+  mono "$root/tests/vb/turbo04/bin/Debug/net48/Turbo04Tests.exe" page 'c:\turbo\bmp\page.bmp' 886 0
+  set -- turbo04 'c:\turbo\bmp\page.bmp'
+fi
 # On a display of one's own (DISPLAY set) the window can be looked at; else a new Xvfb.
 if [ -n "$DISPLAY" ]; then exec mono "c:/turbo007/$1.exe" "${@:2}"; fi
 exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "c:/turbo007/$1.exe" "${@:2}"
