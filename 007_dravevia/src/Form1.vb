@@ -5,7 +5,7 @@
 Public Class Form1
     Dim PathName As String
     Dim Version() As Byte = {4, 21}
-    Dim BlinkCount As Integer
+    Dim BlinkCount As Integer, BlinkColor As Color
     Dim MSComm1 As New IO.Ports.SerialPort
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -162,16 +162,17 @@ Public Class Form1
             Dim Found() As Control = Screen.Controls.Find("Button" & Mid(ItemToBlink, B + 1), True)
             If Found.Length > 0 Then Item = Found(0)
         End If
+        If BlinkCount = 0 And Item IsNot Nothing Then BlinkColor = Item.BackColor
         BlinkCount += 1
         If Item Is Nothing Or BlinkCount > 6 Then
-            If Item IsNot Nothing Then Item.Visible = True
+            If Item IsNot Nothing Then Item.BackColor = BlinkColor
             Tmr3.Stop()
             BlinkCount = 0
             NoOfBlink = 0
             Exit Sub
         End If
-        Item.Visible = Not Item.Visible
-        NoOfBlink = IIf(Item.Visible, 1, 2)
+        NoOfBlink = 2 - BlinkCount Mod 2
+        Item.BackColor = IIf(NoOfBlink = 1, Color.Yellow, BlinkColor)
     End Sub
 
     ' turbo06 creates c:\turbo\NewBmp after each scan.

@@ -275,12 +275,31 @@ Public Class InternetTests
 
     Public Sub New()
         Directory.CreateDirectory(Served)
-        Servers.Add(Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 2121 -w -u shop -P secret -d " & Served))
-        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server 8021 --bind 127.0.0.1 -d " & Served))
+        Dim ftp As Integer = FreePort(), http As Integer = FreePort()
+        Servers.Add(Process.Start("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & ftp & " -w -u shop -P secret -d " & Served))
+        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server " & http & " --bind 127.0.0.1 -d " & Served))
         Threading.Thread.Sleep(1500)
-        Ftp2Plans = "ftp://127.0.0.1:2121/" : Http2Plans = "http://127.0.0.1:8021/"
-        User1 = "shop" : Passw1 = "secret" : Station = "00000"
+        FtpUrl = "ftp://127.0.0.1:" & ftp & "/" : HttpUrl = "http://127.0.0.1:" & http & "/"
     End Sub
+
+    ReadOnly FtpUrl, HttpUrl As String
+
+    ' The main window, started, with the servers in place of those its start read.
+    Private Function Connected() As Form1
+        Dim window As Form1 = DraveviaTests.Programs()
+        window.Show()
+        Ftp1Public = FtpUrl : Ftp2Plans = FtpUrl : Ftp3Mails = FtpUrl
+        Http1Public = HttpUrl : Http2Plans = HttpUrl
+        User1 = "shop" : Passw1 = "secret" : Station = "00000"
+        Return window
+    End Function
+
+    Private Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each p In Servers
@@ -291,8 +310,7 @@ Public Class InternetTests
     ' Form17 sends the program in the editor to another station, and receives this station's.
     <Fact>
     Public Sub ProgramsAreSentAndReceivedThroughTheServers()
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.Show()
+        Dim main As Form1 = Connected()
         InterNet = 1
         File.WriteAllText("c:\turbo\NewBmp", "")
         DraveviaTests.Pump(1500)
@@ -312,6 +330,43 @@ Public Class InternetTests
         Assert.Equal(File.ReadAllBytes(sent), File.ReadAllBytes("c:\turbo\bmp\int50001.bmp"))
         Assert.False(File.Exists(Path.Combine(Served, "0000050001.bmp")))
         Assert.Equal("(1) אינטרנט-שלח/קבל", main.Button29.Text)
+    End Sub
+
+    ' A message for all (key 14000001) stays on the server, one for this station (00000 at 3 to
+    ' 7 of the key) is deleted there; both are kept in c:\turbo\messages and fill the grid.
+    <Fact>
+    Public Sub MessagesForAllAndForThisStationShowInTheGrid()
+        Dim main As Form1 = Connected()
+        For Each m In {("msg000114000001.txt", "For all"), ("msg0002AB00000C.txt", "For us")}
+            Dim record As New messages.messagerecord With {.key = 1, .date1 = "15-12-2026", .subject = m.Item2, .content = "Text"}
+            FileOpen(1, Path.Combine(Served, m.Item1), OpenMode.Binary)
+            FilePut(1, record)
+            FileClose(1)
+        Next
+        main.Button33.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim grid As DataGridView = dravevia.My.MyProject.Forms.messages.DataGridView1
+        Assert.Equal({"For all", "For us"}, Enumerable.Range(0, 2).Select(Function(r) CStr(grid.Rows(r).Cells(1).Value)).OrderBy(Function(s) s))
+        Assert.True(File.Exists("c:\turbo\messages\msg0002AB00000C.txt"))
+        Assert.True(File.Exists(Path.Combine(Served, "msg000114000001.txt")))
+        Assert.False(File.Exists(Path.Combine(Served, "msg0002AB00000C.txt")))
+    End Sub
+
+    ' A comment goes to the mail folder as comment10000.txt; an empty one only blinks Button1.
+    <Fact>
+    Public Sub CommentIsSentUnlessEmpty()
+        Dim main As Form1 = Connected()
+        Station = "12345"
+        main.Button2.PerformClick()
+        DraveviaTests.Pump(300)
+        Dim screen As comments = dravevia.My.MyProject.Forms.comments
+        screen.Button1.PerformClick()
+        Assert.Empty(Directory.GetFiles(Served))
+        screen.TextBox4.Text = "Good work"
+        screen.Button1.PerformClick()
+        Assert.True(File.Exists(Path.Combine(Served, "comment10000.txt")))
+        Assert.True(screen.Label8.Visible)
+        Station = "00000"
     End Sub
 End Class
 
