@@ -163,8 +163,8 @@ Public Class Form43
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form58.UpdateData()
         g = 0 : k = 0
-        ' This pass reads rows 1 to 32 of XYmarks, while the load pass reads rows 2 to 33.
-        For y = 1 To 32
+        ' Rows 2 to 33 of XYmarks, as the load pass and Form58 read them.
+        For y = 2 To 33
             If (XYmarks(8, y) Or XYmarks(7, y) Or XYmarks(6, y)) Then
                 If XYmarks(3, y) = 0 And XYmarks(2, y) = 0 And XYmarks(1, y) = 0 Then If XYmarks(5, y) Then k += 1 Else g += 1
             End If
