@@ -98,7 +98,9 @@ Public Module Run
     Public Sub Main(args As String())
         Dim self As String = Path.GetFileName(GetType(Run).Assembly.Location.Replace("\", "/"))
         If Not self.EndsWith("Tests.exe") Then
-            File.WriteAllText(self & ".args", String.Join(" ", args))
+            ' Written whole under another name first, so that Started never reads it half written.
+            File.WriteAllText(self & ".part", String.Join(" ", args))
+            File.Move(self & ".part", self & ".args")
             Return
         End If
         Dim start As MethodInfo = Assembly.LoadFrom(args(0)).EntryPoint
