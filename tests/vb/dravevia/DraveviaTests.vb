@@ -462,7 +462,7 @@ Public Class ChainTests
             Assert.Contains(Started().Values, Function(c) c.Contains("dravevia.exe"))
         Finally
             For Each p In Started()
-                Process.GetProcessById(p.Key).Kill()
+                Process.Start("kill", CStr(p.Key)).WaitForExit()
             Next
         End Try
     End Sub
