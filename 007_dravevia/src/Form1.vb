@@ -32,20 +32,20 @@ Public Class Form1
         VersionChr = Chr256(Version(0)) & Chr256(Version(1))
         VersionStr = Version(0) & "." & Version(1)
 
-        PathName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", Nothing)
+        PathName = Setting("PathName")
         If PathName = "" Then
             PathName = "c:\turbo\bmp"
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", PathName)
         End If
-        TotoPrice = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "TotoPrice", Nothing))
-        Toto17Price = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "Toto17Price", Nothing))
-        LotoPrice = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "LotoPrice", Nothing))
-        Explains = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "Explains", Nothing))
-        InterNet = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "InterNet", Nothing))
-        AutoChangingScan = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AutoChangingScan", Nothing))
+        TotoPrice = Val(Setting("TotoPrice"))
+        Toto17Price = Val(Setting("Toto17Price"))
+        LotoPrice = Val(Setting("LotoPrice"))
+        Explains = Val(Setting("Explains"))
+        InterNet = Val(Setting("InterNet"))
+        AutoChangingScan = Val(Setting("AutoChangingScan"))
         ' Sound is on until the service screen turns it off.
-        AudioSpk = Val(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "AudioSpk", -1))
-        PortName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "portName", "COM0")
+        AudioSpk = Val(Setting("AudioSpk", "-1"))
+        PortName = Setting("portName", "COM0")
         ' The internet exchange: its servers, account and this station, kept under the same key
         ' (a run or test points the servers at this machine).
         Ftp1Public = Setting("Ftp1Public") : Ftp2Plans = Setting("Ftp2Plans") : Ftp3Mails = Setting("Ftp3Mails")
@@ -72,33 +72,29 @@ Public Class Form1
         Return My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", Name, Unset)
     End Function
 
-    ''' <summary>The number of files PathName\&lt;kind&gt;N.bmp.</summary>
-    Private Function CountFiles(ByVal Kind As String) As Integer
+    ''' <summary>The names of the files PathName\&lt;kind&gt;N.bmp.</summary>
+    Private Function Files(ByVal Kind As String) As List(Of String)
+        Files = New List(Of String)
         Dim Name As String = Dir(PathName & "\" & Kind & "*.bmp")
         Do While Name <> ""
-            CountFiles += 1
+            Files.Add(Name)
             Name = Dir()
         Loop
     End Function
 
     Private Sub CountPrograms()
-        PlansInFlow = CountFiles("bmp")
+        PlansInFlow = Files("bmp").Count
         Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
-        Button15.Text = "(" & Mid(Str(CountFiles("don")), 2) & ") תוכניות שבוצעו"
-        Button17.Text = "(" & Mid(Str(CountFiles("svd")), 2) & ") תוכניות שמורות"
-        Button3.Text = "(" & Mid(Str(CountFiles("tot")), 2) & ") תוכניות לטוטו"
-        Button29.Text = "(" & Mid(Str(CountFiles("int")), 2) & ") אינטרנט-שלח/קבל"
+        Button15.Text = "(" & Mid(Str(Files("don").Count), 2) & ") תוכניות שבוצעו"
+        Button17.Text = "(" & Mid(Str(Files("svd").Count), 2) & ") תוכניות שמורות"
+        Button3.Text = "(" & Mid(Str(Files("tot").Count), 2) & ") תוכניות לטוטו"
+        Button29.Text = "(" & Mid(Str(Files("int").Count), 2) & ") אינטרנט-שלח/קבל"
     End Sub
 
     ''' <summary>Gives the file of the top program in flow, the bmp file of the lowest number.</summary>
     Public Sub ThisBmpFile(ByRef BmpFile As String)
-        Dim Lowest As Integer = Integer.MaxValue
-        Dim Name As String = Dir(PathName & "\bmp*.bmp")
-        BmpFile = ""
-        Do While Name <> ""
-            If Val(Mid(Name, 4)) < Lowest Then Lowest = Val(Mid(Name, 4)) : BmpFile = PathName & "\" & Name
-            Name = Dir()
-        Loop
+        Dim Top As String = Files("bmp").OrderBy(Function(Name) Val(Mid(Name, 4))).FirstOrDefault()
+        BmpFile = IIf(Top Is Nothing, "", PathName & "\" & Top)
     End Sub
 
     ''' <summary>Opens the top program in flow in the editor of its type, the byte after the image.</summary>
@@ -341,12 +337,7 @@ Public Class Form1
     Public Sub InPort()
         Dim Dialog As New OpenFileDialog With {.Title = "ייבוא תוכנית", .Filter = "*.bmp|*.bmp"}
         If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim Last As Integer = 50000
-        Dim Name As String = Dir(PathName & "\bmp*.bmp")
-        Do While Name <> ""
-            If Val(Mid(Name, 4)) > Last Then Last = Val(Mid(Name, 4))
-            Name = Dir()
-        Loop
+        Dim Last As Integer = Files("bmp").Select(Function(Name) CInt(Val(Mid(Name, 4)))).Concat({50000}).Max()
         FileCopy(Dialog.FileName, PathName & "\bmp" & Mid(Str(Last + 1), 2) & ".bmp")
         Tmr1.Interval = 100
         Tmr1.Start()

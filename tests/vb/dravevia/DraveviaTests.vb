@@ -50,6 +50,12 @@ Public Class DraveviaTests
         Loop
     End Sub
 
+    ' Clicks a button and lets what it starts run.
+    Friend Shared Sub Press(button As Button, Optional ms As Integer = 300)
+        button.PerformClick()
+        Pump(ms)
+    End Sub
+
     Private Shared Function Shown(name As String) As Boolean
         Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name And f.Visible)
     End Function
@@ -57,9 +63,8 @@ Public Class DraveviaTests
     ' Clicks the buttons of a screen, each of which must open the named screen.
     Private Shared Sub Opens(screen As Form, ParamArray pairs As String())
         For i As Integer = 0 To pairs.Length - 1 Step 2
-            screen.Controls.Find(pairs(i), True).OfType(Of Button)().First().PerformClick()
-            Pump(300)
-            Assert.True(Shown(pairs(i + 1)), pairs(i) & " of " & screen.Name & " opens " & pairs(i + 1) & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & f.Visible)))
+            Press(screen.Controls.Find(pairs(i), True).OfType(Of Button)().First())
+            Assert.True(Shown(pairs(i + 1)), pairs(i) & " of " & screen.Name & " opens " & pairs(i + 1) & "; open: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & f.Visible)))
         Next
     End Sub
 
@@ -116,8 +121,7 @@ Public Class ListTests
     ' The list screen that a main window button opens, with the item of file number n selected
     ' (none without n). Form2 lists n as n - 50000, the others as 50000 - n.
     Private Shared Function List(main As Form1, button As Button, Optional n As Integer? = Nothing) As Form
-        button.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(button)
         Dim name As String = {"Form2", "Form4", "Form5", "Form26"}(Array.IndexOf({main.Button8, main.Button15, main.Button17, main.Button3}, button))
         Dim screen As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
         Dim items As ListBox = screen.Controls("ListBox1")
@@ -127,8 +131,7 @@ Public Class ListTests
     End Function
 
     Private Shared Sub Press(screen As Form, button As String)
-        screen.Controls.Find(button, True).OfType(Of Button)().First().PerformClick()
-        DraveviaTests.Pump(400)
+        DraveviaTests.Press(screen.Controls.Find(button, True).OfType(Of Button)().First(), 400)
     End Sub
 
     Private Shared Function Files(kind As String) As String()
@@ -212,8 +215,7 @@ End Class
 ' (number, club number, name, phone, street, house, city), the program's header the numbers.
 Public Class CustomerTests
     Private Shared Function Details(main As Form1) As Form3
-        main.Button9.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button9)
         Return dravevia.My.MyProject.Forms.Form3
     End Function
 
@@ -249,8 +251,7 @@ Public Class ExecutedSettingsTests
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "TmpIn", "12345")
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "NoOffDonFiles", 7)
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "NoOffScnFiles", 9)
-        main.Button15.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button15)
         Dim screen As Form4 = dravevia.My.MyProject.Forms.Form4
         Assert.Equal("123.45", screen.Label11.Text)
         Assert.Equal(" 7", screen.Label7.Text)
@@ -314,19 +315,16 @@ Public Class InternetTests
         InterNet = 1
         File.WriteAllText("c:\turbo\NewBmp", "")
         DraveviaTests.Pump(1500)
-        main.Button29.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button29)
         Dim screen As Form17 = dravevia.My.MyProject.Forms.Form17
         screen.TextBox1.Text = "12345"
-        screen.Button7.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(screen.Button7)
         Dim sent As String = Path.Combine(Served, "1234550001.bmp")
         Assert.True(File.Exists(sent))
         Assert.Equal(File.ReadAllBytes("c:\turbo\tmp.bmp"), File.ReadAllBytes(sent))
 
         File.Copy(sent, Path.Combine(Served, "0000050001.bmp"))
-        screen.Button6.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(screen.Button6)
         Assert.Equal(File.ReadAllBytes(sent), File.ReadAllBytes("c:\turbo\bmp\int50001.bmp"))
         Assert.False(File.Exists(Path.Combine(Served, "0000050001.bmp")))
         Assert.Equal("(1) אינטרנט-שלח/קבל", main.Button29.Text)
@@ -343,8 +341,7 @@ Public Class InternetTests
             FilePut(1, record)
             FileClose(1)
         Next
-        main.Button33.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button33)
         Dim grid As DataGridView = dravevia.My.MyProject.Forms.messages.DataGridView1
         Assert.Equal({"For all", "For us"}, Enumerable.Range(0, 2).Select(Function(r) CStr(grid.Rows(r).Cells(1).Value)).OrderBy(Function(s) s))
         Assert.True(File.Exists("c:\turbo\messages\msg0002AB00000C.txt"))
@@ -357,8 +354,7 @@ Public Class InternetTests
     Public Sub CommentIsSentUnlessEmpty()
         Dim main As Form1 = Connected()
         Station = "12345"
-        main.Button2.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button2)
         Dim screen As comments = dravevia.My.MyProject.Forms.comments
         screen.Button1.PerformClick()
         Assert.Empty(Directory.GetFiles(Served))
@@ -373,8 +369,7 @@ End Class
 ' Form12, the service screen: prices and toggles kept in the registry, and the device's port.
 Public Class ServiceTests
     Private Shared Function Service(main As Form1) As Form12
-        main.Button1.PerformClick()
-        DraveviaTests.Pump(300)
+        DraveviaTests.Press(main.Button1)
         Return dravevia.My.MyProject.Forms.Form12
     End Function
 
