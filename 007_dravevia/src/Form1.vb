@@ -136,10 +136,13 @@ Public Class Form1
     End Function
 
     ' A list screen changed the flow: count again and open the new top program.
+    ' The service screen stops Tmr4 before it asks for this refresh, so new scans are watched for
+    ' again afterwards.
     Private Sub Tmr1_Tick(ByVal sender As Object, ByVal e As EventArgs)
         Tmr1.Stop()
         CountPrograms()
         OpenTop()
+        Tmr4.Start()
     End Sub
 
     ' A button pressed with nothing to act on blinks: ItemToBlink names it, "F2B3" is Form2's
