@@ -415,6 +415,15 @@ NextPair:
         For NoOfKvutza = 0 To Len74 - 1     'comes after no 1
             DataGridView1.Rows(NoOfKvutza).Height = 20
         Next NoOfKvutza
+        ' The groups read go back into the grid, from which UpdateData writes them again.
+        For OneKvutzaInXY = 0 To 2
+            For NoOfKvutza = 0 To TozLeKvutsa(OneKvutzaInXY * 3 + 1) - 1
+                DataGridView1.Rows(NoOfKvutza).Cells(OneKvutzaInXY * 5 + 0).Value = " "
+                DataGridView1.Rows(NoOfKvutza).Cells(OneKvutzaInXY * 5 + 1).Value = CStr(WinBig100(OneKvutzaInXY * 3 + 1, NoOfKvutza))
+                DataGridView1.Rows(NoOfKvutza).Cells(OneKvutzaInXY * 5 + 2).Value = CStr(WinBig100(OneKvutzaInXY * 3 + 2, NoOfKvutza))
+                DataGridView1.Rows(NoOfKvutza).Cells(OneKvutzaInXY * 5 + 3).Value = IIf(WinBig100(OneKvutzaInXY * 3 + 3, NoOfKvutza), "+", " ")
+            Next
+        Next
         Dim FileNoFlX() As Integer = {FreeFl}
 
         FileClose(FileNoFlX)
