@@ -31,6 +31,7 @@ Public Class Form1
         End Try
         VersionChr = Chr256(Version(0)) & Chr256(Version(1))
         VersionStr = Version(0) & "." & Version(1)
+        FillTotoTables()
 
         PathName = Setting("PathName")
         If PathName = "" Then
@@ -126,11 +127,11 @@ Public Class Form1
 
     Private Function EditorOf(ByVal Type As Integer) As Form
         Select Case Type
-            Case 1, 3 : Return Form7
+            Case 1 : Return Form7
             Case 2, 5 : Return Form58
             Case 4 : Return Form33
             Case 16 : Return Form35
-            Case 17 : Return Form9
+            Case 3, 17 : Return Form9
         End Select
         Return Nothing
     End Function

@@ -88,6 +88,7 @@ Partial Class Form46
         Me.DataGridView1.Location = New System.Drawing.Point(38, 69)
         Me.DataGridView1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -116,6 +117,7 @@ Partial Class Form46
         Me.DataGridView2.Location = New System.Drawing.Point(2, 262)
         Me.DataGridView2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -144,6 +146,7 @@ Partial Class Form46
         Me.DataGridView3.Location = New System.Drawing.Point(2, 468)
         Me.DataGridView3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DataGridView3.Name = "DataGridView3"
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ReadOnly = True
         Me.DataGridView3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

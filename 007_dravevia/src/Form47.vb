@@ -39,7 +39,7 @@ Public Class Form47
         Catch ex As Exception
         End Try
 
-        If FileSize > (CurrentVersionNumber + 1 + 172 + 546) Then
+        If FileSize >= (CurrentVersionNumber + 1 + 172 + 546) Then
             'כשיש כבר את הגרסא המעודכנת בקובץ התוכניות
 
             Shitot = 0
@@ -89,7 +89,7 @@ Public Class Form47
 
         '''''''''''''''''''''''''''' זהה להדפסה '''''''''''''
 
-        If FileSize > (CurrentVersionNumber + 1 + 172 + 546) Then 'בדיקה מאד חשובה שאין באגים במחיר
+        If FileSize >= (CurrentVersionNumber + 1 + 172 + 546) Then 'בדיקה מאד חשובה שאין באגים במחיר
 
             Shitot = 0
             k = 0

@@ -6,8 +6,11 @@ Public Class MarksEditor
     Friend WithEvents Label1 As New Label
     Friend WithEvents Button2 As New Button
     Friend WithEvents Button3 As New Button
+    ' The marks a row and the rows: the grid of the slip's record as turbo06 writes it.
+    Private MarksX, MarksY As Integer
 
     Protected Sub New(ByVal Columns As Integer, ByVal Rows As Integer, ByVal Title As String)
+        MarksX = Columns : MarksY = Rows
         For y As Integer = 0 To Rows - 1
             For x As Integer = 0 To Columns - 1
                 Dim Mark As New checkboxC
@@ -32,8 +35,73 @@ Public Class MarksEditor
         Text = Title
     End Sub
 
-    ''' <summary>Writes the marks back into the slip's record.</summary>
+    ''' <summary>
+    ''' Reads the marks into XYmarks and writes them back into the slip's record in FormFileName:
+    ''' the header keeps its type and customer and takes this version (bytes 2 and 3), the marks
+    ''' go row by row from byte 174 after the image, 1 for a mark and 0 for none.
+    ''' </summary>
     Public Sub UpdateData()
+        Dim x, y, Size, FreeFl As Integer
+        ReDim XYmarks(50, 50)
+        x = 0 : y = 1
+        For Each Ctrl As Control In Controls
+            If Ctrl.GetType Is GetType(checkboxC) Then
+                x += 1
+                If x > MarksX Then x = 1 : y += 1
+                If DirectCast(Ctrl, checkboxC).Checked Then XYmarks(x, y) = -1
+            End If
+        Next
+        If FormFileName = "" Then Exit Sub
+        FreeFl = FreeFile()
+        FileOpen(FreeFl, FormFileName, OpenMode.Random, , , 1)
+        Size = RecordAt(FreeFl)
+        FilePut(FreeFl, CStr(VersionChr(0)), Size + 2, True)
+        FilePut(FreeFl, CStr(VersionChr(1)), Size + 3, True)
+        For y = 1 To MarksY
+            For x = 1 To MarksX
+                FilePut(FreeFl, CStr(Chr256(IIf(XYmarks(x, y), 1, 0))), Size + 173 + (y - 1) * MarksX + x, True)
+            Next
+        Next
+        FileClose(FreeFl)
+    End Sub
+
+    ' The size of the image (bytes 3 to 6, low byte first): the record starts after it.
+    Private Function RecordAt(ByVal FreeFl As Integer) As Integer
+        Dim Chr As String = " "
+        For j As Integer = 6 To 3 Step -1
+            FileGet(FreeFl, Chr, j, True)
+            RecordAt = RecordAt * 256 + Asc(Chr)
+        Next
+    End Function
+
+    ' The marks of the slip's record into XYmarks and the boxes; a record shorter than the grid
+    ' (turbo06's Toto grid of 20 rows) leaves the rest unmarked.
+    Private Sub MarksEditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Dim x, y, Size, At, FreeFl As Integer, Chr As String = " "
+        ReDim XYmarks(50, 50)
+        If FormFileName <> "" Then
+            FreeFl = FreeFile()
+            FileOpen(FreeFl, FormFileName, OpenMode.Random, , , 1)
+            Size = RecordAt(FreeFl)
+            For y = 1 To MarksY
+                For x = 1 To MarksX
+                    At = Size + 173 + (y - 1) * MarksX + x
+                    If At <= LOF(FreeFl) Then
+                        FileGet(FreeFl, Chr, At, True)
+                        If Chr <> Chr256(0) Then XYmarks(x, y) = -1
+                    End If
+                Next
+            Next
+            FileClose(FreeFl)
+        End If
+        x = 0 : y = 1
+        For Each Ctrl As Control In Controls
+            If Ctrl.GetType Is GetType(checkboxC) Then
+                x += 1
+                If x > MarksX Then x = 1 : y += 1
+                DirectCast(Ctrl, checkboxC).Checked = XYmarks(x, y) <> 0
+            End If
+        Next
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
