@@ -66,9 +66,90 @@ Module Module1
         End Get
     End Property
 
-    ' The number of forms of a system of g games with Sign signs, guess Gase, get get1.
+    ' The limits of the systems that the screens list: g up to 33 games or signs (Form40's
+    ' Millionaire, 11 games of 3 signs; a Winner slip holds 32), guess up to 11 (Form49's boxes 1
+    ' to 11; Form38's 10 games a form needs guess 10 and 11), get from 2 (Form38 and Form40 begin
+    ' there), 2 to 12 numbers a line (Form40's 2 games a line, Form45's 12-number Lotto).
+    Sub New()
+        gMax = 33 : GaseMax = 11 : Get1Min = 2 : SignMin = 2 : SignMax = 12
+    End Sub
+
+    ' The number of forms of a system of g games with Sign signs, guess Gase, get get1: lines of
+    ' Sign out of the g so that, when Gase of the g come right, some line holds get1 of them. 0
+    ' when there is no such system (get more than a line or the guess holds, or the g fit in one
+    ' line). Both modes give the number; mode 0 is only asked whether the system exists.
     Public Function FirstRecNew(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer, ByVal mode As Integer) As Integer
-        Return 0
+        If get1 < 1 Or get1 > Sign Or Sign >= g Or Gase < get1 Or Gase > g Or g > 40 Then Return 0
+        Return CInt(Math.Min(SystemLines(g, Sign, Gase, get1), Integer.MaxValue))
+    End Function
+
+    Private Const NoLines As Long = Long.MaxValue \ 4
+    Private LinesFound As New Dictionary(Of Integer, Long)
+
+    ' The fewest lines of k out of n found so that every t of the n meet a line in p: the smaller
+    ' of two splits (lines without the last number, and lines of k - 1 with it for t - 1 and
+    ' p - 1; or the n in two parts, one of which holds t1 or t2 of the t, t1 + t2 = t + 1) and,
+    ' for small n, a greedy choice of lines. Kept, as the screens ask again and again.
+    Private Function SystemLines(ByVal n As Integer, ByVal k As Integer, ByVal t As Integer, ByVal p As Integer) As Long
+        If t > n Then Return 0
+        If p <= 0 Then Return 1
+        If p > k Or p > t Then Return NoLines
+        If k >= n Or k - (n - t) >= p Then Return 1
+        If t = k And p = k Then Return Binomial(n, k)
+        Dim key As Integer = ((n * 64 + k) * 64 + t) * 64 + p
+        If LinesFound.ContainsKey(key) Then Return LinesFound(key)
+        Dim best As Long = SystemLines(n - 1, k, t, p) + SystemLines(n - 1, k - 1, t - 1, p - 1)
+        For n1 As Integer = 1 To n - 1
+            For t1 As Integer = 1 To t
+                best = Math.Min(best, SystemLines(n1, k, t1, p) + SystemLines(n - n1, k, t + 1 - t1, p))
+            Next
+        Next
+        If n <= 16 AndAlso Binomial(n, k) * Binomial(n, t) <= 40000 Then best = Math.Min(best, GreedyLines(n, k, t, p))
+        LinesFound(key) = best
+        Return best
+    End Function
+
+    ' Takes line after line the one that meets most of the t-sets not yet met in p.
+    Private Function GreedyLines(ByVal n As Integer, ByVal k As Integer, ByVal t As Integer, ByVal p As Integer) As Long
+        Dim lines As New List(Of Integer), sets As New List(Of Integer)
+        For m As Integer = 0 To (1 << n) - 1
+            If Bits(m) = k Then lines.Add(m)
+            If Bits(m) = t Then sets.Add(m)
+        Next
+        Dim meets(lines.Count - 1) As List(Of Integer), metBy(sets.Count - 1) As List(Of Integer)
+        Dim gain(lines.Count - 1) As Integer, done(sets.Count - 1) As Boolean
+        For j As Integer = 0 To sets.Count - 1 : metBy(j) = New List(Of Integer) : Next
+        For i As Integer = 0 To lines.Count - 1
+            meets(i) = New List(Of Integer)
+            For j As Integer = 0 To sets.Count - 1
+                If Bits(lines(i) And sets(j)) >= p Then meets(i).Add(j) : metBy(j).Add(i)
+            Next
+            gain(i) = meets(i).Count
+        Next
+        Dim left As Integer = sets.Count, count As Long = 0
+        Do While left > 0
+            Dim top As Integer = 0
+            For i As Integer = 1 To lines.Count - 1
+                If gain(i) > gain(top) Then top = i
+            Next
+            count += 1
+            For Each j As Integer In meets(top)
+                If Not done(j) Then
+                    done(j) = True : left -= 1
+                    For Each i As Integer In metBy(j) : gain(i) -= 1 : Next
+                End If
+            Next
+        Loop
+        Return count
+    End Function
+
+    Private Function Bits(ByVal m As Integer) As Integer
+        Do While m <> 0 : Bits += m And 1 : m >>= 1 : Loop
+    End Function
+
+    Private Function Binomial(ByVal n As Integer, ByVal k As Integer) As Long
+        Binomial = 1
+        For i As Integer = 1 To k : Binomial = Binomial * (n - k + i) \ i : Next
     End Function
 
     Public Function FirstRecNituh(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer) As Integer
