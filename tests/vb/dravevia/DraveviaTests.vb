@@ -35,7 +35,7 @@ Public Class DraveviaTests
 
     ' A copy of a program with another type byte (the byte after the image) and room for that
     ' type's longer record.
-    Private Shared Sub Retype(program As String, copy As String, type As Byte)
+    Friend Shared Sub Retype(program As String, copy As String, type As Byte)
         Dim b As Byte() = File.ReadAllBytes(program).Concat(New Byte(9999) {}).ToArray()
         b(BitConverter.ToInt32(b, 2)) = type
         File.WriteAllBytes(copy, b)

@@ -1,0 +1,101 @@
+' The systems screens of 007_dravevia: the number of forms of a "guess, get" system
+' (Module1.FirstRecNew) and the screens that list the systems and tick the chosen one in its editor.
+Imports dravevia
+Imports System.Reflection
+
+Public Class SystemsTests
+    Const Bmp As String = "c:\turbo\bmp\"
+
+    ' The main window with the programs bmp50001 (type 1), bmp50002 (16) and bmp50003 (5); the
+    ' ones named in away go to the saved list, so the next one opens in its editor.
+    Private Shared Function Editor(name As String, ParamArray away As Integer()) As Form
+        Dim main As Form1 = DraveviaTests.Programs()
+        If name = "Form9" Then DraveviaTests.Retype(Bmp & "bmp50002.bmp", Bmp & "bmp50004.bmp", 17)
+        For Each n In away
+            File.Move(Bmp & "bmp" & n & ".bmp", Bmp & "svd" & n & ".bmp")
+        Next
+        main.Show()
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        DraveviaTests.Pump(1500)
+        Return Screen(name)
+    End Function
+
+    Private Shared Function Screen(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = name And f.Visible)
+    End Function
+
+    Private Shared Function Press(screen As Form, button As String, opens As String) As Form
+        DraveviaTests.Press(screen.Controls.Find(button, True).OfType(Of Button)().First())
+        Return SystemsTests.Screen(opens)
+    End Function
+
+    Private Shared Function Rows(screen As Form) As String()
+        Dim grid = screen.Controls.Find("DataGridView1", True).OfType(Of DataGridView)().First()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToArray()
+    End Function
+
+    ' Clicks row r of the screen's list, as the mouse does.
+    Private Shared Sub Choose(screen As Form, r As Integer)
+        Dim grid = screen.Controls.Find("DataGridView1", True).OfType(Of DataGridView)().First()
+        grid.CurrentCell = grid.Rows(r).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, r)})
+        DraveviaTests.Pump(500)
+    End Sub
+
+    Private Shared Function Marks(editor As Form) As checkboxC()
+        Return editor.Controls.OfType(Of checkboxC)().ToArray()
+    End Function
+
+    <Fact>
+    Public Sub FormsOfSystemsWorkedByHand()
+        ' Guess and get all the marks of a line: every line of Sign out of g.
+        Assert.Equal(56, FirstRecNew(8, 3, 3, 3, 1))
+        Assert.Equal(4272048, FirstRecNew(33, 7, 7, 7, 1))
+        ' Get 1: the lines must leave out fewer than Gase of the g, so ceiling((10 - 4 + 1) / 3).
+        Assert.Equal(3, FirstRecNew(10, 3, 4, 1, 1))
+        ' 3 of 4 right, 2 of a pair: {1,2} and {3,4}; any one pair misses a triple.
+        Assert.Equal(2, FirstRecNew(4, 2, 3, 2, 1))
+        Assert.Equal(2, FirstRecNew(4, 2, 3, 2, 0))
+        ' No system: get more than the guess, or the g fit in one line.
+        Assert.Equal(0, FirstRecNew(10, 3, 2, 3, 1))
+        Assert.Equal(0, FirstRecNew(6, 6, 6, 6, 1))
+    End Sub
+
+    <Fact>
+    Public Sub MillionaireSystemsOfSevenGamesALine()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        Dim systems = Press(Press(main, "Button41", "Form40"), "Button1", "Form40")
+        Dim shown = Rows(systems)
+        ' 8 games, every 7 of them: 8 lines first; the last games are 33.
+        Assert.Equal("8,7,7,8", shown(0))
+        Assert.StartsWith("33,", shown.Last())
+    End Sub
+
+    <Fact>
+    Public Sub WinnerTablesOfTwoGamesAForm()
+        Dim tables = Press(Press(Editor("Form58", 50001, 50002), "Button15", "Form38"), "Button1", "Form38")
+        Dim shown = Rows(tables)
+        Assert.Equal("3,2,2,3", shown(0))
+        Assert.Equal("4,2,2,6", shown(1))
+        Assert.Equal("4,3,2,2", shown(2))
+    End Sub
+
+    <Fact>
+    Public Sub WinnerOptionTicksForm58()
+        Dim winner = Editor("Form58", 50001, 50002)
+        ' Result boxes (6th of each game) of games 1 to 4; a game's boxes are 18 after the 40 of
+        ' the options column.
+        For game = 0 To 3
+            Marks(winner)(40 + game * 18 + 5).Checked = True
+        Next
+        Dim options = Press(winner, "Button16", "Form43")
+        Dim shown = Rows(options)
+        Dim row = Array.IndexOf(shown, "4,0,3,2,2")
+        Assert.True(row >= 0, String.Join(" ", shown))
+        Choose(options, row)
+        ' The slip is written and opens again with boxes 3 (guess) and 2 (get) of the options.
+        winner = Screen("Form58")
+        Assert.Equal({2, 3}, Enumerable.Range(1, 20).Where(Function(i) Marks(winner)(i - 1).Checked).ToArray())
+    End Sub
+End Class
