@@ -152,6 +152,8 @@ Module Module1
         For i As Integer = 1 To k : Binomial = Binomial * (n - k + i) \ i : Next
     End Function
 
+    ' The first record of the system's analysis in c:\turbo007\tmp.msg (Form50). Neither the file
+    ' nor the order of its systems ships with the code, so there is none: Form50 shows its notice.
     Public Function FirstRecNituh(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer) As Integer
         Return 0
     End Function

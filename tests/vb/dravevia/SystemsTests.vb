@@ -65,6 +65,8 @@ Public Class SystemsTests
     Public Sub MillionaireSystemsOfSevenGamesALine()
         Dim main As Form1 = DraveviaTests.Programs()
         main.Show()
+        ' As at start: a Lotto slip opened before hides the button (Form35.2.vb:152) for good.
+        main.Button41.Visible = True
         Dim systems = Press(Press(main, "Button41", "Form40"), "Button1", "Form40")
         Dim shown = Rows(systems)
         ' 8 games, every 7 of them: 8 lines first; the last games are 33.
@@ -97,5 +99,49 @@ Public Class SystemsTests
         ' The slip is written and opens again with boxes 3 (guess) and 2 (get) of the options.
         winner = Screen("Form58")
         Assert.Equal({2, 3}, Enumerable.Range(1, 20).Where(Function(i) Marks(winner)(i - 1).Checked).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LottoOptionTicksForm35()
+        Dim lotto = Editor("Form35", 50001)
+        LotoPrice = 4
+        ' Lotto (row 1, box 27) and 9 numbers of row 2 (boxes 11 to 19), 32 boxes a row.
+        Marks(lotto)(26).Checked = True
+        For x = 11 To 19
+            Marks(lotto)(32 + x - 1).Checked = True
+        Next
+        Dim options = Press(lotto, "Button10", "Form45")
+        Dim shown = Rows(options)
+        Dim row = Array.FindIndex(shown, Function(r) r.StartsWith("9,0,6,4,3,"))
+        Assert.True(row >= 0, String.Join(" ", shown))
+        ' 3 lines (the three 6 out of 9 that leave out 1-3, 4-6, 7-9), raised to an even 4 for
+        ' Lotto's 6-number lines, at 4.00 each.
+        Assert.Equal("9,0,6,4,3,4,16.00", shown(row))
+        Choose(options, row)
+        ' Row 9 of the slip, opened again: guess 4, get 3 and 6 numbers a line (box 26).
+        lotto = Screen("Form35")
+        Assert.Equal({3, 4, 26}, Enumerable.Range(1, 32).Where(Function(x) Marks(lotto)(8 * 32 + x - 1).Checked).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SystemTicksForm9()
+        Dim millionaire = Editor("Form9", 50001, 50002, 50003)
+        TotoPrice = 2
+        ' 9 signs, column 15 of rows 2 to 10, 21 boxes a row, and in XYmarks as Form9.UpdateData
+        ' gives them.
+        ReDim XYmarks(50, 50)
+        For y = 2 To 10
+            Marks(millionaire)((y - 1) * 21 + 15 - 1).Checked = True
+            XYmarks(15, y) = -1
+        Next
+        Dim boxes = Marks(millionaire)
+        Dim systems = Press(millionaire, "Button3", "Form49")
+        Dim shown = Rows(systems)
+        Dim row = Array.FindIndex(shown, Function(r) r.StartsWith("9,0,7,5,4,"))
+        Assert.True(row >= 0, String.Join(" ", shown))
+        Choose(systems, row)
+        ' Row 1: guess 5 (box 15) and get 4 (box 14); row 13: 7 a line (box 18).
+        Assert.Equal({14, 15}, Enumerable.Range(1, 21).Where(Function(x) boxes(x - 1).Checked).ToArray())
+        Assert.Equal({18}, Enumerable.Range(1, 21).Where(Function(x) boxes(12 * 21 + x - 1).Checked).ToArray())
     End Sub
 End Class
