@@ -122,6 +122,9 @@ Public Class Form1
         If Editor Is Nothing Then Exit Sub
         If Editor.Visible Then Editor.Close() : Editor = EditorOf(Type)
         Editor.Show()
+        ' The program just read is refreshed: the Lotto editor offers its printing in place of its
+        ' refresh button, until a change (its MouseClicked) turns them back.
+        If Editor Is Form35 Then Form35.Button2.Visible = False : Form35.Button5.Visible = True : Form35.Button6.Visible = True : Form35.Button7.Visible = True
     End Sub
 
     Private Function EditorOf(ByVal Type As Integer) As Form
@@ -289,16 +292,133 @@ Public Class Form1
         Next
     End Sub
 
+    ''' <summary>
+    ''' Prints the base program of the Lotto editor (Form35's Button6) on plain paper: the game and
+    ''' the base numbers, and the form with its boxes and the program's marks.
+    ''' </summary>
     Public Sub TurBasisLoto2()
+        PrintPage(Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+                      Dim Title As String = LotoGame() & "   בסיס:"
+                      For Each n As Integer In LotoNumbers(11)
+                          Title = Title & Str(n)
+                      Next
+                      e.Graphics.DrawString(Title, New Font("Arial", 12, FontStyle.Bold), Brushes.Black, e.MarginBounds.Location)
+                      DrawLotoForm(e.Graphics, Rectangle.FromLTRB(e.MarginBounds.Left, e.MarginBounds.Top + 30, e.MarginBounds.Right, e.MarginBounds.Bottom), Color.Black, True)
+                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Prints one Pais form of the program (Form35's Button5, behind the expiry check): only the
+    ''' marks, where the form's boxes are, for the boxes are printed on the Pais form itself.
+    ''' </summary>
     Public Sub PrintPais2()
+        PrintPage(Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) DrawLotoForm(e.Graphics, e.MarginBounds, Color.Black, False))
     End Sub
 
+    ''' <summary>
+    ''' The printing adjustment (Form35's Button7, beside Form36): PictureBox2 shows the form as it
+    ''' prints, its marks in the colour LotoRed, LotoGreen, LotoBlue.
+    ''' </summary>
     Public Sub FillFormToPrint()
+        Dim Page As New Bitmap(PictureBox2.Width, PictureBox2.Height)
+        Using g As Graphics = Graphics.FromImage(Page)
+            g.Clear(Color.White)
+            DrawLotoForm(g, New Rectangle(0, 0, Page.Width, Page.Height), Color.FromArgb(LotoRed, LotoGreen, LotoBlue), True)
+        End Using
+        PictureBox2.Image = Page
+        PictureBox2.Visible = True
     End Sub
 
+    ''' <summary>
+    ''' Checks a result entered or drawn on Form51 (Marks: the winning numbers, Chr256(n) each)
+    ''' against the program in the Lotto editor: DataGridView1 lists its base numbers, fixed where
+    ''' the placing columns mark them too, and which were drawn; DataGridView2 the counts.
+    ''' </summary>
     Public Sub CheckLoto777KenoForm(ByVal Marks As String)
+        Dim Numbers As DataGridView = Form51.DataGridView1, Totals As DataGridView = Form51.DataGridView2
+        Dim Hits, FixedHits As Integer
+        Numbers.Rows.Clear()
+        Numbers.Columns.Clear()
+        Numbers.Columns.Add("Number", "מספר")
+        Numbers.Columns.Add("Fixed", "קבוע")
+        Numbers.Columns.Add("Drawn", "זכה")
+        Dim Fixed As List(Of Integer) = LotoNumbers(21)
+        For Each n As Integer In LotoNumbers(11)
+            Dim Row As Integer = Numbers.Rows.Add(n, IIf(Fixed.Contains(n), "V", ""), "")
+            If InStr(Marks, Chr256(n)) <> 0 Then
+                Hits += 1
+                If Fixed.Contains(n) Then FixedHits += 1
+                Numbers.Rows(Row).Cells(2).Value = "V"
+                Numbers.Rows(Row).DefaultCellStyle.BackColor = Color.LightGreen
+            End If
+        Next
+        Totals.Rows.Clear()
+        Totals.Columns.Clear()
+        Totals.Columns.Add("Item", "")
+        Totals.Columns.Add("Count", "")
+        Totals.Rows.Add("מספרים זוכים", Len(Marks))
+        Totals.Rows.Add("מספרים בתוכנית", LotoNumbers(11).Count)
+        Totals.Rows.Add("פגיעות", Hits)
+        Totals.Rows.Add("פגיעות בקבועים", FixedHits)
+        Numbers.Visible = True
+        Totals.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The numbers 1 to 70 that the program marks in rows 2 to 8 of the ten columns from First
+    ''' (11 the base, 21 the placing).
+    ''' </summary>
+    Private Function LotoNumbers(ByVal First As Integer) As List(Of Integer)
+        LotoNumbers = New List(Of Integer)
+        For y As Integer = 2 To 8
+            For x As Integer = First To First + 9
+                If XYmarks(x, y) Then LotoNumbers.Add((y - 2) * 10 + x - First + 1)
+            Next
+        Next
+    End Function
+
+    ''' <summary>The game that row 1 of the program marks, as Form35 names it.</summary>
+    Private Function LotoGame() As String
+        LotoGame = ""
+        If XYmarks(8, 1) Or XYmarks(9, 1) Or XYmarks(10, 1) Or XYmarks(11, 1) Then LotoGame = "קינו"
+        If XYmarks(16, 1) Or XYmarks(17, 1) Then LotoGame = "777"
+        If XYmarks(22, 1) Then LotoGame = "דאבל לוטו"
+        If XYmarks(27, 1) Then LotoGame = "לוטו"
+    End Function
+
+    ''' <summary>
+    ''' Draws the Lotto form into Area: each check box that Form35 shows, where the editor places it
+    ''' (row and column as Form35 maps them, 32 a row), filled with Ink where the program marks it,
+    ''' outlined when Boxes.
+    ''' </summary>
+    Private Sub DrawLotoForm(ByVal g As Graphics, ByVal Area As Rectangle, ByVal Ink As Color, ByVal Boxes As Boolean)
+        Dim Scale As Single = Math.Min(Area.Width / Form35.ClientSize.Width, Area.Height / Form35.ClientSize.Height)
+        Dim Line As Integer = 1, Scan As Integer = 0
+        For Each ctl As Control In Form35.Controls
+            If ctl.GetType Is GetType(checkboxC) Then
+                Scan += 1
+                If Scan > 32 Then Line += 1 : Scan = 1
+                If Not ctl.Visible Then Continue For
+                Dim Box As New RectangleF(Area.X + ctl.Left * Scale, Area.Y + ctl.Top * Scale, 12 * Scale, 12 * Scale)
+                If XYmarks(Scan, Line) Then g.FillRectangle(New SolidBrush(Ink), Box)
+                If Boxes Then g.DrawRectangle(Pens.Gray, Box.X, Box.Y, Box.Width, Box.Height)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Prints one page that Draw draws. Stand-in for the printer, which this machine lacks (and
+    ''' Mono's PrintDocument will not print without one): the page is drawn, as a PrintDocument
+    ''' would hand it to Draw, on a white Letter page of 850 by 1100 pixels (a pixel per hundredth
+    ''' of an inch, margins of 100) and kept as c:\turbo\print.png, where it can be looked at.
+    ''' </summary>
+    Private Sub PrintPage(ByVal Draw As System.Drawing.Printing.PrintPageEventHandler)
+        Dim Page As New Bitmap(850, 1100)
+        Using g As Graphics = Graphics.FromImage(Page)
+            g.Clear(Color.White)
+            Draw(Me, New System.Drawing.Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), Nothing))
+        End Using
+        Page.Save("c:\turbo\print.png", Imaging.ImageFormat.Png)
     End Sub
 
     ''' <summary>Lists the ports on the service screen; COM0 is working off-line.</summary>
