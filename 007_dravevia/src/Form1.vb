@@ -104,6 +104,8 @@ Public Class Form1
         ThisBmpFile(BmpFile)
         ' The program in the editor, which the screens read and send (Form17, Form47, comments).
         FormFileName = BmpFile
+        ' The systems buttons that the Lotto editor hides come back for the next program.
+        Button39.Visible = True : Button41.Visible = True : Button42.Visible = True : Button43.Visible = True
         If BmpFile = "" Then Exit Sub
         Dim FreeFl As Integer = FreeFile()
         Dim Type As Integer

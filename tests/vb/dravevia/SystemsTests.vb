@@ -127,12 +127,12 @@ Public Class SystemsTests
     Public Sub SystemTicksForm9()
         Dim millionaire = Editor("Form9", 50001, 50002, 50003)
         TotoPrice = 2
-        ' 9 signs, column 15 of rows 2 to 10, 21 boxes a row, and in XYmarks as Form9.UpdateData
-        ' gives them.
-        ReDim XYmarks(50, 50)
+        ' 9 signs, column 15 of rows 2 to 10, 21 boxes a row, on a slip cleared of its scan's marks.
+        For Each box In Marks(millionaire)
+            box.Checked = False
+        Next
         For y = 2 To 10
             Marks(millionaire)((y - 1) * 21 + 15 - 1).Checked = True
-            XYmarks(15, y) = -1
         Next
         Dim boxes = Marks(millionaire)
         Dim systems = Press(millionaire, "Button3", "Form49")
