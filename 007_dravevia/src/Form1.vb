@@ -244,7 +244,29 @@ Public Class Form1
         Button8.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Reads the week's Winner Line programme (Form55's Button9, Form58's load, programme and
+    ''' internet buttons): downloads the programme list, from the registry value ProgrammListUrl
+    ''' as turbo06's BringTochniaNumber (unset: the published list), to
+    ''' c:\turbo007\RPMProgrammList_1.json; Form55's RefreshFiles downloads each day's line file
+    ''' that the list names, from the list's folder, to LineFile-N.json and reads it into TochniaW2,
+    ''' and Lines2 takes the prices of 1, X and 2 (fields 5 to 7). A failed download throws to
+    ''' the caller, which empties the tables.
+    ''' </summary>
     Public Sub Read7wPrograms()
+        Dim ListUrl As String = Setting("ProgrammListUrl")
+        If ListUrl = "" Then ListUrl = "https://affiliates-xml.winner.co.il/xmls/RPMProgrammList_1.json"
+        My.Computer.Network.DownloadFile(ListUrl, "c:\turbo007\RPMProgrammList_1.json", "", "", False, 100000, True)
+        ReDim TochniaW2(6, 360, 16)
+        ReDim Lines2(6, 360, 3)
+        Form55.RefreshFiles(Mid(ListUrl, 1, InStrRev(ListUrl, "/")))
+        For Day As Integer = 0 To 6
+            For Game As Integer = 1 To 360
+                For Sign As Integer = 1 To 3
+                    Lines2(Day, Game, Sign) = Val(TochniaW2(Day, Game, 4 + Sign))
+                Next
+            Next
+        Next
     End Sub
 
     ''' <summary>

@@ -573,7 +573,11 @@ Public Class Form55
         DataGridView1.CurrentCell = DataGridView1.Rows(lp8 - 1).Cells(0)
         DataGridView1.CurrentCell = DataGridView1.Rows(mn - 1).Cells(1)
     End Sub
-    Private Sub RefreshFiles()
+    ''' <summary>
+    ''' Reads c:\turbo007\RPMProgrammList_1.json and, for each day it names, downloads the day's
+    ''' line file FileToDownLaod from Folder (Form1.Read7wPrograms) to LineFileByDay and reads it.
+    ''' </summary>
+    Friend Sub RefreshFiles(ByVal Folder As String)
         ' Resets the day flags and restriction tables before reloading. NoTogether2 has room for
         ' 10000 entries across all days, and the pointer restarts at 0.
         ReDim ExistFile(8)
@@ -653,6 +657,7 @@ Public Class Form55
                                 ' so both are set before the call. Afterwards DayOfWeekNum holds
                                 ' the last day loaded.
                                 DayOfWeekNum = Val(templateIndex)
+                                My.Computer.Network.DownloadFile(Folder + FileToDownLaod, "c:\turbo007\" + LineFileByDay, "", "", False, 100000, True)
                                 ReadLineFileByDay()
                             Catch ex As Exception
                             End Try
@@ -782,8 +787,11 @@ Public Class Form55
             If dt.Rows(Lp6).Item("market")("marketStatus") <> "OPEN" Then
                 TochniaW2(DayOfWeekNum - 1, LinefileIndex, 9) = "סגור"
             End If
-            ' Field 14 holds the day number as text, without the leading space Str adds.
+            ' Fields 14 and 15 hold the day number as text, without the leading space Str adds:
+            ' 14 follows the game number on Form58's game labels and Form59, 15 is the day column
+            ' that a click in the grid takes the day from.
             TochniaW2(DayOfWeekNum - 1, LinefileIndex, 14) = Mid(Str(DayOfWeekNum), 2)
+            TochniaW2(DayOfWeekNum - 1, LinefileIndex, 15) = Mid(Str(DayOfWeekNum), 2)
         Next Lp6
     End Sub
     ''' <summary>

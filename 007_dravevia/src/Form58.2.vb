@@ -386,6 +386,9 @@ Partial Public Class Form58
 
     Private Sub form58_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Button1.Select()
+        ' The game labels Label33 to Label64 follow the labels before them in Controls (the
+        ' explanation label Label208).
+        WlabelBeforeGame1 = Controls.Cast(Of Control)().Where(Function(c) c.GetType Is GetType(Label)).ToList().IndexOf(Label33)
 
         Dim ptr As Integer
         Dim HeaderMarker As Integer

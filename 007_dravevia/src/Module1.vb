@@ -9,7 +9,7 @@ Module Module1
     Public ItemToBlink As String = ""
     Public FirstScan, LastScan, NoOffFiles, PlaneFromInternet, LastForm, form, Printing As Integer
     Public FileName, FormFileName, T0Dat, systemstr, ChoosForCheck As String
-    Public InterNet, InterNetMax, AutoChangingScan, AudioSpk, WrongDir, Com12Inf, Situation As Integer
+    Public InterNet, AutoChangingScan, AudioSpk, WrongDir, Com12Inf, Situation As Integer
     Public LastPlanInInternet, LastNewMessages, TbPerFormSimpleLoto14, TmpIncome As Integer
     Public PortName As String = "COM0"
     Public ShkalimPerForm(0) As Single
@@ -30,6 +30,8 @@ Module Module1
     ' The day of the Winner games chosen, 1 (Sunday) to 7: today until a day is marked (Form58).
     Public WinnerDay As Integer = Today.DayOfWeek + 1
     Public GameNumberChoose, TimeWinnerData, LineFileByDay, FileToDownLaod As String
+    ' InterNet counts the failed reads from 1 on; from InterNetMax the internet counts as off.
+    Public InterNetMax As Integer = 5
     Public TochniaW2(6, 360, 16) As String
     Public Lines2(6, 360, 3) As Single
     Public NoTogetherTbl(6, 360, 1) As Integer
