@@ -296,13 +296,16 @@ Public Class Form1
         End If
     End Sub
 
-    ''' <summary>Colours the game buttons of the Winner editor that the day's programme holds.</summary>
+    ''' <summary>
+    ''' Colours the game buttons of the Winner editor that the day's programme holds open: Form55's
+    ''' ShowFile fills the numbers it lacks with closed ("100") rows.
+    ''' </summary>
     Public Sub PaintTotoW2Buttons()
         If Not Form58.Visible Then Exit Sub
         For Each c As Control In Form58.Controls
             Dim Game As Integer = Val(c.Text)
             If TypeOf c Is Button And Game >= 1 And Game <= 360 And c.Text = CStr(Game) Then
-                If TochniaW2(WinnerDay - 1, Game, 2) <> "" Then
+                If TochniaW2(WinnerDay - 1, Game, 2) <> "" And TochniaW2(WinnerDay - 1, Game, 16) <> "100" Then
                     c.BackColor = Color.LightGreen
                 Else
                     CType(c, Button).UseVisualStyleBackColor = True

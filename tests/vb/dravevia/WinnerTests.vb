@@ -22,6 +22,10 @@ Public Class WinnerTests
         File.Move(Bmp & "bmp50001.bmp", Bmp & "svd50001.bmp")
         File.Move(Bmp & "bmp50002.bmp", Bmp & "svd50002.bmp")
         InterNet = 0 : TimeWinnerData = ""
+        ' The cues of a refused game or mark.
+        For Each cue In {"216.wav", "219.wav", "293.wav"}
+            File.Copy(Path.Combine(Run.Bin, "data", cue), "C:\turbo007\" & cue)
+        Next
         main.Show()
         File.WriteAllText("c:\turbo\NewBmp", "")
         DraveviaTests.Pump(1500)
@@ -63,5 +67,58 @@ Public Class WinnerTests
         Assert.Equal(0, Stored(1, 8))
         Assert.Equal(0, Stored(1, 9))
         Assert.Equal("#", dravevia.My.MyProject.Forms.Form58.Label33.Text)
+    End Sub
+    ' Serves the week's programme from this machine: the list names today's Line programme
+    ' (template 11, programme 77), whose day file holds games 7 and 8 (8 may not go with 7).
+    Private Sub Serve()
+        Dim served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(served)
+        Dim today As Integer = Date.Today.DayOfWeek + 1
+        File.WriteAllText(Path.Combine(served, "RPMProgrammList_1.json"), "{""array"":[{""gameName"":""Line"",""rpmProgrammeTemplates"":[{""templateId"":11,""templateIndex"":" & today & ",""rpmProgrammes"":[{""rpmProgrammeId"":77,""closeDateTime"":""2099-12-31T20:00:00""}]}]}]}")
+        Dim game = Function(n As Integer, name As String, x As String, restricted As Integer) "{""index"":" & n & ",""eventStartDateTime"":""2099-12-31T20:00:00"",""eventPaths"":[{""eventPathDescription"":""כדורגל""},{""eventPathDescription"":""ישראל""},{""eventPathDescription"":""ליגת העל""}],""eventDescription"":""" & name & """,""market"":{""outcomes"":[{""index"":1,""price"":{""formattedPrice"":""1.85""},""result"":null},{""index"":2,""price"":{""formattedPrice"":""" & x & """},""result"":null},{""index"":3,""price"":{""formattedPrice"":""3.60""},""result"":null}],""allowSingleBets"":true,""allowDoubleBets"":true,""marketStatus"":""OPEN""},""restrictedEntries"":[" & restricted & "]}"
+        File.WriteAllText(Path.Combine(served, "RPMWinnerLinePresentData_11_77.json"), "{""gameId"":1,""programmeTemplateId"":11,""programmeId"":77,""exportedProgrammeEntries"":[" & game(7, "מכבי - הפועל", "3.10", 8) & "," & game(8, "בני יהודה - אשדוד", "3.20", 7) & "]}")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server " & port & " --bind 127.0.0.1 -d " & served))
+        Threading.Thread.Sleep(1500)
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", "http://127.0.0.1:" & port & "/RPMProgrammList_1.json")
+    End Sub
+
+    ' The programme button turns the internet on and reads the week's programme: Form55 shows
+    ' today's games with their prices, and a game button opens Form59 on that game of the day.
+    <Fact>
+    Public Sub WeekProgrammeFromTheServerShowsInForm55AndItsGameOpensForm59()
+        Dim f As Form58 = Winner()
+        Serve()
+        DraveviaTests.Press(f.Button6, 1000)
+        Dim day As String = CStr(Date.Today.DayOfWeek + 1)
+        Dim grid As DataGridView = dravevia.My.MyProject.Forms.Form55.DataGridView1
+        Assert.True(dravevia.My.MyProject.Forms.Form55.Visible)
+        Assert.Equal({"31-12-99", "20:00", "7", "ליגת העל", "מכבי - הפועל", "1.85", "3.10", "3.60"}, Enumerable.Range(0, 8).Select(Function(c) CStr(grid.Rows(6).Cells(c).Value)))
+        Assert.Equal(day, grid.Rows(6).Cells(15).Value)
+        Assert.Equal(3.1!, Lines2(CInt(day) - 1, 7, 2))
+        ' A click on the game's "1" puts it on the slip with its day, in place of game 1 that the
+        ' programme lacks; game 8 may not join it.
+        Dim cellClick = Sub(row As Integer)
+                            grid.CurrentCell = grid.Rows(row).Cells(5)
+                            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(5, row)})
+                        End Sub
+        cellClick(6)
+        Assert.Equal("7 " & day, f.Label33.Text)
+        Assert.True(Mark(f, 1, 8).Checked And Mark(f, 1, 18 - CInt(day)).Checked)
+        cellClick(7)
+        Assert.Equal("7 צירוף חסום עם משחק ", dravevia.My.MyProject.Forms.Form55.Label4.Text)
+        ' Today's box of the day row (positions 21 to 27 of the first row, days 7 to 1) chooses the day.
+        Click(f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC))(28 - CInt(day) - 1))
+        Dim colour = Function(n As String) f.Controls.OfType(Of Button)().First(Function(b) b.Text = n).BackColor
+        Assert.Equal(Color.LightGreen, colour("7"))
+        Assert.NotEqual(Color.LightGreen, colour("9"))
+        Click(f.Controls.OfType(Of Button)().First(Function(b) b.Text = "7"))
+        Dim game As Form59 = dravevia.My.MyProject.Forms.Form59
+        Assert.True(game.Visible)
+        Assert.Equal("7 " & day, game.Label1.Text)
+        Assert.Equal(day, game.Label5.Text)
     End Sub
 End Class
