@@ -120,5 +120,31 @@ Public Class WinnerTests
         Assert.True(game.Visible)
         Assert.Equal("7 " & day, game.Label1.Text)
         Assert.Equal(day, game.Label5.Text)
+        ' The internet button turns the internet off again: the programme goes.
+        DraveviaTests.Press(f.Button9, 1500)
+        Assert.Equal(0, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "InterNet", Nothing))
+        Assert.Equal(0!, Lines2(CInt(day) - 1, 7, 2))
+    End Sub
+    ' Form54 over the forms of a Winner system of games 7 and 8 (T0Dat: a sign a game, 1, X = 2
+    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three.
+    <Fact>
+    Public Sub ProfitsOddsFilterKeepsTheFormsInRangeAndRestoreBringsThemBack()
+        Winner()
+        MaxGame = 2 : LastForm = 3 : T0Dat = "111233"
+        ShkalimPerForm = {0, 10, 10, 10}
+        For g As Integer = 1 To 2
+            WinerGame2(g, 1) = 6 + g : WinerGame2(g, 2) = 3
+            Lines2(2, 6 + g, 1) = 1.85 : Lines2(2, 6 + g, 2) = 3.2 : Lines2(2, 6 + g, 3) = 3.6
+        Next
+        Dim screen As Form54 = dravevia.My.MyProject.Forms.Form54
+        screen.Show()
+        Dim rows = Function() Enumerable.Range(0, screen.DataGridView1.RowCount).Select(Function(r) CStr(screen.DataGridView1.Rows(r).Cells(2).Value) & " " & CStr(screen.DataGridView1.Rows(r).Cells(3).Value))
+        Assert.Equal({"34  3.42", "59  5.92", "129  12.95"}, rows())
+        screen.TextBox1.Text = "3" : screen.TextBox2.Text = "6"
+        DraveviaTests.Press(screen.Button3)
+        Assert.Equal({"34  3.42", "59  5.92"}, rows())
+        Assert.Equal("2", screen.Label15.Text)
+        DraveviaTests.Press(screen.Button1)
+        Assert.Equal(3, screen.DataGridView1.RowCount)
     End Sub
 End Class
