@@ -1,0 +1,150 @@
+' 007_dravevia: the Winner Line editor Form58 on bmp50003 (type 5, made by turbo06: game 1 on day
+' 3), the week's programme that Form1.Read7wPrograms reads from a server on this machine and
+' Form55 shows, and the profits screen Form54.
+Imports dravevia
+Imports Microsoft.Win32
+Imports System.Reflection
+
+Public Class WinnerTests
+    Implements IDisposable
+    Const Bmp As String = "c:\turbo\bmp\"
+    ReadOnly Servers As New List(Of Process)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each p In Servers
+            p.Kill()
+        Next
+    End Sub
+
+    ' The main window with bmp50003 the top program in flow, open in Form58; the internet is off.
+    Private Shared Function Winner() As Form58
+        Dim main As Form1 = DraveviaTests.Programs()
+        File.Move(Bmp & "bmp50001.bmp", Bmp & "svd50001.bmp")
+        File.Move(Bmp & "bmp50002.bmp", Bmp & "svd50002.bmp")
+        InterNet = 0 : TimeWinnerData = ""
+        ' The cues of a refused game or mark.
+        For Each cue In {"216.wav", "219.wav", "293.wav"}
+            File.Copy(Path.Combine(Run.Bin, "data", cue), "C:\turbo007\" & cue)
+        Next
+        main.Show()
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        DraveviaTests.Pump(1500)
+        Return dravevia.My.MyProject.Forms.Form58
+    End Function
+
+    ' A click of the mouse as Windows gives it: a check box changes first, then MouseClick.
+    Private Shared Sub Click(c As Control)
+        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = Not CType(c, CheckBox).Checked
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        DraveviaTests.Pump(200)
+    End Sub
+
+    ' Form58's mark of game slot n (1 to 32) at position p (1 to 8 marks, 11 to 17 days 7 to 1).
+    Private Shared Function Mark(f As Form58, n As Integer, p As Integer) As CheckBox
+        Return f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC)).Cast(Of CheckBox)()(40 + (n - 1) * 18 + If(p > 10, p - 3, p - 1))
+    End Function
+
+    ' The record's byte of game slot n at position p, as UpdateData writes it.
+    Private Shared Function Stored(n As Integer, p As Integer) As Byte
+        Dim b As Byte() = File.ReadAllBytes(Bmp & "bmp50003.bmp")
+        Return b(BitConverter.ToInt32(b, 2) + 173 + 40 + (n - 1) * 20 + If(p > 17, p - 21, p - 1))
+    End Function
+
+    <Fact>
+    Public Sub ChangedMarksAreWrittenBackAndClearEmptiesTheSlip()
+        Dim f As Form58 = Winner()
+        Assert.Equal("1 ", f.Label33.Text)
+        Assert.Equal("#", f.Label34.Text)
+        Assert.True(Mark(f, 1, 15).Checked)
+        Click(Mark(f, 1, 8))
+        DraveviaTests.Press(f.Button2, 4000)
+        Assert.Equal(1, Stored(1, 8))
+        Assert.Equal(1, Stored(1, 9))
+        ' The window opened again on the record holds the mark.
+        f = dravevia.My.MyProject.Forms.Form58
+        Assert.True(Mark(f, 1, 8).Checked)
+        DraveviaTests.Press(f.Button4, 4000)
+        Assert.Equal(0, Stored(1, 8))
+        Assert.Equal(0, Stored(1, 9))
+        Assert.Equal("#", dravevia.My.MyProject.Forms.Form58.Label33.Text)
+    End Sub
+    ' Serves the week's programme from this machine: the list names today's Line programme
+    ' (template 11, programme 77), whose day file holds games 7 and 8 (8 may not go with 7).
+    Private Sub Serve()
+        Dim served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(served)
+        Dim today As Integer = Date.Today.DayOfWeek + 1
+        File.WriteAllText(Path.Combine(served, "RPMProgrammList_1.json"), "{""array"":[{""gameName"":""Line"",""rpmProgrammeTemplates"":[{""templateId"":11,""templateIndex"":" & today & ",""rpmProgrammes"":[{""rpmProgrammeId"":77,""closeDateTime"":""2099-12-31T20:00:00""}]}]}]}")
+        Dim game = Function(n As Integer, name As String, x As String, restricted As Integer) "{""index"":" & n & ",""eventStartDateTime"":""2099-12-31T20:00:00"",""eventPaths"":[{""eventPathDescription"":""כדורגל""},{""eventPathDescription"":""ישראל""},{""eventPathDescription"":""ליגת העל""}],""eventDescription"":""" & name & """,""market"":{""outcomes"":[{""index"":1,""price"":{""formattedPrice"":""1.85""},""result"":null},{""index"":2,""price"":{""formattedPrice"":""" & x & """},""result"":null},{""index"":3,""price"":{""formattedPrice"":""3.60""},""result"":null}],""allowSingleBets"":true,""allowDoubleBets"":true,""marketStatus"":""OPEN""},""restrictedEntries"":[" & restricted & "]}"
+        File.WriteAllText(Path.Combine(served, "RPMWinnerLinePresentData_11_77.json"), "{""gameId"":1,""programmeTemplateId"":11,""programmeId"":77,""exportedProgrammeEntries"":[" & game(7, "מכבי - הפועל", "3.10", 8) & "," & game(8, "בני יהודה - אשדוד", "3.20", 7) & "]}")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server " & port & " --bind 127.0.0.1 -d " & served))
+        Threading.Thread.Sleep(1500)
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", "http://127.0.0.1:" & port & "/RPMProgrammList_1.json")
+    End Sub
+
+    ' The programme button turns the internet on and reads the week's programme: Form55 shows
+    ' today's games with their prices, and a game button opens Form59 on that game of the day.
+    <Fact>
+    Public Sub WeekProgrammeFromTheServerShowsInForm55AndItsGameOpensForm59()
+        Dim f As Form58 = Winner()
+        Serve()
+        DraveviaTests.Press(f.Button6, 1000)
+        Dim day As String = CStr(Date.Today.DayOfWeek + 1)
+        Dim grid As DataGridView = dravevia.My.MyProject.Forms.Form55.DataGridView1
+        Assert.True(dravevia.My.MyProject.Forms.Form55.Visible)
+        Assert.Equal({"31-12-99", "20:00", "7", "ליגת העל", "מכבי - הפועל", "1.85", "3.10", "3.60"}, Enumerable.Range(0, 8).Select(Function(c) CStr(grid.Rows(6).Cells(c).Value)))
+        Assert.Equal(day, grid.Rows(6).Cells(15).Value)
+        Assert.Equal(3.1!, Lines2(CInt(day) - 1, 7, 2))
+        ' A click on the game's "1" puts it on the slip with its day, in place of game 1 that the
+        ' programme lacks; game 8 may not join it.
+        Dim cellClick = Sub(row As Integer)
+                            grid.CurrentCell = grid.Rows(row).Cells(5)
+                            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(5, row)})
+                        End Sub
+        cellClick(6)
+        Assert.Equal("7 " & day, f.Label33.Text)
+        Assert.True(Mark(f, 1, 8).Checked And Mark(f, 1, 18 - CInt(day)).Checked)
+        cellClick(7)
+        Assert.Equal("7 צירוף חסום עם משחק ", dravevia.My.MyProject.Forms.Form55.Label4.Text)
+        ' Today's box of the day row (positions 21 to 27 of the first row, days 7 to 1) chooses the day.
+        Click(f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC))(28 - CInt(day) - 1))
+        Dim colour = Function(n As String) f.Controls.OfType(Of Button)().First(Function(b) b.Text = n).BackColor
+        Assert.Equal(Color.LightGreen, colour("7"))
+        Assert.NotEqual(Color.LightGreen, colour("9"))
+        Click(f.Controls.OfType(Of Button)().First(Function(b) b.Text = "7"))
+        Dim game As Form59 = dravevia.My.MyProject.Forms.Form59
+        Assert.True(game.Visible)
+        Assert.Equal("7 " & day, game.Label1.Text)
+        Assert.Equal(day, game.Label5.Text)
+        ' The internet button turns the internet off again: the programme goes.
+        DraveviaTests.Press(f.Button9, 1500)
+        Assert.Equal(0, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "InterNet", Nothing))
+        Assert.Equal(0!, Lines2(CInt(day) - 1, 7, 2))
+    End Sub
+    ' Form54 over the forms of a Winner system of games 7 and 8 (T0Dat: a sign a game, 1, X = 2
+    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three.
+    <Fact>
+    Public Sub ProfitsOddsFilterKeepsTheFormsInRangeAndRestoreBringsThemBack()
+        Winner()
+        MaxGame = 2 : LastForm = 3 : T0Dat = "111233"
+        ShkalimPerForm = {0, 10, 10, 10}
+        For g As Integer = 1 To 2
+            WinerGame2(g, 1) = 6 + g : WinerGame2(g, 2) = 3
+            Lines2(2, 6 + g, 1) = 1.85 : Lines2(2, 6 + g, 2) = 3.2 : Lines2(2, 6 + g, 3) = 3.6
+        Next
+        Dim screen As Form54 = dravevia.My.MyProject.Forms.Form54
+        screen.Show()
+        Dim rows = Function() Enumerable.Range(0, screen.DataGridView1.RowCount).Select(Function(r) CStr(screen.DataGridView1.Rows(r).Cells(2).Value) & " " & CStr(screen.DataGridView1.Rows(r).Cells(3).Value))
+        Assert.Equal({"34  3.42", "59  5.92", "129  12.95"}, rows())
+        screen.TextBox1.Text = "3" : screen.TextBox2.Text = "6"
+        DraveviaTests.Press(screen.Button3)
+        Assert.Equal({"34  3.42", "59  5.92"}, rows())
+        Assert.Equal("2", screen.Label15.Text)
+        DraveviaTests.Press(screen.Button1)
+        Assert.Equal(3, screen.DataGridView1.RowCount)
+    End Sub
+End Class
