@@ -8,6 +8,8 @@ Public Class DraveviaTests
     Const Bmp As String = "c:\turbo\bmp\"
 
     Shared Made As String
+    ' The week's programme is asked of this machine, where no server answers.
+    Const NoServer As String = "http://127.0.0.1:9/RPMProgrammList_1.json"
 
     ' Programs bmp50001 (grid, type 1), bmp50002 (coded, 16) and bmp50003 (winner, 5), made once
     ' by turbo06 from its start, in a new folder; PathName points at them. The main window stays
@@ -30,6 +32,7 @@ Public Class DraveviaTests
             File.Copy(Path.Combine(Made, Bmp & "bmp5000" & i & ".bmp"), Bmp & "bmp5000" & i & ".bmp")
         Next
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "PathName", "c:\turbo\bmp")
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", NoServer)
         Return dravevia.My.MyProject.Forms.Form1
     End Function
 
