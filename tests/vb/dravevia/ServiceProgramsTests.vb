@@ -1,0 +1,61 @@
+' Form12, the service screen: the programs it starts. The licence agreement is Contract.exe,
+' started by Shell; remote help and the web pages are host programs (TeamViewer, the browser).
+Imports dravevia
+Imports System.Reflection
+
+Public Class ServiceProgramsTests
+    Private Shared Function Service() As Form12
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.WindowState = FormWindowState.Normal
+        main.Show()
+        DraveviaTests.Press(main.Button1)
+        Return dravevia.My.MyProject.Forms.Form12
+    End Function
+
+    ' Whether the main window was minimized. Xvfb has no window manager to do it, and WindowState
+    ' asks X, so this reads the state the code gave, Mono's field behind WindowState.
+    Private Shared Function Minimized() As Boolean
+        Return GetType(Form).GetField("window_state", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dravevia.My.MyProject.Forms.Form1) = FormWindowState.Minimized
+    End Function
+
+    ' Button19 starts c:\turbo007\Contract.exe (the recorder installed under that name).
+    <Fact>
+    Public Sub LicenceAgreementStartsContract()
+        Dim screen As Form12 = Service()
+        Install("c:\turbo007\Contract.exe")
+        DraveviaTests.Press(screen.Button19)
+        Assert.Equal("", Started("Contract.exe"))
+    End Sub
+
+    ' Button24 starts C:\turbo007\TeamViewer12.exe through Process.Start, which fails here as on a
+    ' station without it: Form32 then points at the internet support button, with cue 0.
+    <Fact>
+    Public Sub RemoteHelpThatDoesNotStartPointsToTheInternetSupport()
+        Dim screen As Form12 = Service()
+        File.Copy(Path.Combine(Bin, "data", "0.wav"), "C:\turbo007\0.wav")
+        DraveviaTests.Press(screen.Button24)
+        Assert.True(dravevia.My.MyProject.Forms.Form32.Visible)
+        Assert.Equal(".חפש תמיכה מהאינטרנט בכפתור מעל ", dravevia.My.MyProject.Forms.Form32.Label1.Text)
+        Assert.False(Minimized())
+    End Sub
+
+    ' Button11 (our site, closing the screen) and Button23 (internet support) open their address
+    ' in the browser (the stand-in records it in IExplore.txt) and minimize the windows.
+    <Fact>
+    Public Sub WebPagesOpenInTheBrowserAndMinimizeTheWindows()
+        Dim screen As Form12 = Service()
+        File.Copy(Path.Combine(Bin, "IExplore.exe"), "IExplore.exe")
+        For Each page In {(screen.Button23, "http://www.remote-help.example"), (screen.Button11, "http://www.lottery-support.example")}
+            File.Delete("IExplore.txt")
+            DraveviaTests.Press(page.Item1)
+            Assert.True(Minimized())
+            For i As Integer = 1 To 100
+                If File.Exists("IExplore.txt") Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal(page.Item2 & vbLf, File.ReadAllText("IExplore.txt"))
+        Next
+        Assert.True(screen.IsDisposed)
+        dravevia.My.MyProject.Forms.Form1.WindowState = FormWindowState.Normal
+    End Sub
+End Class
