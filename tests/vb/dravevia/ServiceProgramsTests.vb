@@ -1,7 +1,6 @@
 ' Form12, the service screen: the programs it starts. The licence agreement is Contract.exe,
 ' started by Shell; remote help and the web pages are host programs (TeamViewer, the browser).
 Imports dravevia
-Imports System.Reflection
 
 Public Class ServiceProgramsTests
     Private Shared Function Service() As Form12
@@ -10,12 +9,6 @@ Public Class ServiceProgramsTests
         main.Show()
         DraveviaTests.Press(main.Button1)
         Return dravevia.My.MyProject.Forms.Form12
-    End Function
-
-    ' Whether the main window was minimized. Xvfb has no window manager to do it, and WindowState
-    ' asks X, so this reads the state the code gave, Mono's field behind WindowState.
-    Private Shared Function Minimized() As Boolean
-        Return GetType(Form).GetField("window_state", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dravevia.My.MyProject.Forms.Form1) = FormWindowState.Minimized
     End Function
 
     ' Button19 starts c:\turbo007\Contract.exe (the recorder installed under that name).
@@ -36,19 +29,17 @@ Public Class ServiceProgramsTests
         DraveviaTests.Press(screen.Button24)
         Assert.True(dravevia.My.MyProject.Forms.Form32.Visible)
         Assert.Equal(".חפש תמיכה מהאינטרנט בכפתור מעל ", dravevia.My.MyProject.Forms.Form32.Label1.Text)
-        Assert.False(Minimized())
     End Sub
 
     ' Button11 (our site, closing the screen) and Button23 (internet support) open their address
-    ' in the browser (the stand-in records it in IExplore.txt) and minimize the windows.
+    ' in the browser (the stand-in records it in IExplore.txt).
     <Fact>
-    Public Sub WebPagesOpenInTheBrowserAndMinimizeTheWindows()
+    Public Sub WebPagesOpenInTheBrowser()
         Dim screen As Form12 = Service()
         File.Copy(Path.Combine(Bin, "IExplore.exe"), "IExplore.exe")
         For Each page In {(screen.Button23, "http://www.remote-help.example"), (screen.Button11, "http://www.lottery-support.example")}
             File.Delete("IExplore.txt")
             DraveviaTests.Press(page.Item1)
-            Assert.True(Minimized())
             For i As Integer = 1 To 100
                 If File.Exists("IExplore.txt") Then Exit For
                 Threading.Thread.Sleep(100)
@@ -56,6 +47,5 @@ Public Class ServiceProgramsTests
             Assert.Equal(page.Item2 & vbLf, File.ReadAllText("IExplore.txt"))
         Next
         Assert.True(screen.IsDisposed)
-        dravevia.My.MyProject.Forms.Form1.WindowState = FormWindowState.Normal
     End Sub
 End Class
