@@ -59,6 +59,13 @@ Public Class DraveviaTests
         Pump(ms)
     End Sub
 
+    ' A click of the mouse as Windows gives it: a check box changes first, then MouseClick.
+    Friend Shared Sub Click(c As Control)
+        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = Not CType(c, CheckBox).Checked
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Pump(200)
+    End Sub
+
     Private Shared Function Shown(name As String) As Boolean
         Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name And f.Visible)
     End Function

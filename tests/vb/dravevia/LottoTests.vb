@@ -31,12 +31,6 @@ Public Class LottoTests
         Return f.Controls.OfType(Of checkboxC)().ElementAt((row - 1) * 32 + col - 1)
     End Function
 
-    ' A click on a box: it turns, then MouseClick runs the editor's rules.
-    Private Shared Sub Tick(box As CheckBox)
-        box.Checked = Not box.Checked
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-    End Sub
-
     ' The program's record: the type byte, then the 13 rows of 32 marks from byte 174 on.
     Private Shared Function Record() As (Type As Byte, Marks As Byte())
         Dim b As Byte() = File.ReadAllBytes(Program)
@@ -55,8 +49,8 @@ Public Class LottoTests
         Dim f As Form35 = Editor()
         Assert.True(Box(f, 27, 1).Checked)
         Assert.True(Box(f, 11, 2).Checked)
-        Tick(Box(f, 12, 2))
-        Tick(Box(f, 1, 12))
+        DraveviaTests.Click(Box(f, 12, 2))
+        DraveviaTests.Click(Box(f, 1, 12))
         DraveviaTests.Press(f.Button2, 500)
         Dim rec = Record()
         Assert.Equal(116, rec.Type)
@@ -80,7 +74,7 @@ Public Class LottoTests
         Dim f As Form35 = Editor()
         Assert.True(f.Button5.Visible And f.Button6.Visible And f.Button7.Visible)
         Assert.False(f.Button2.Visible)
-        Tick(Box(f, 22, 1))
+        DraveviaTests.Click(Box(f, 22, 1))
         Assert.True(Box(f, 22, 1).Checked)
         Assert.False(Box(f, 27, 1).Checked)
         Assert.Equal({0, -1}, {XYmarks(27, 1), XYmarks(22, 1)})

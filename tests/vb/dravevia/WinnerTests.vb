@@ -32,13 +32,6 @@ Public Class WinnerTests
         Return dravevia.My.MyProject.Forms.Form58
     End Function
 
-    ' A click of the mouse as Windows gives it: a check box changes first, then MouseClick.
-    Private Shared Sub Click(c As Control)
-        If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = Not CType(c, CheckBox).Checked
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-        DraveviaTests.Pump(200)
-    End Sub
-
     ' Form58's mark of game slot n (1 to 32) at position p (1 to 8 marks, 11 to 17 days 7 to 1).
     Private Shared Function Mark(f As Form58, n As Integer, p As Integer) As CheckBox
         Return f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC)).Cast(Of CheckBox)()(40 + (n - 1) * 18 + If(p > 10, p - 3, p - 1))
@@ -56,7 +49,7 @@ Public Class WinnerTests
         Assert.Equal("1 ", f.Label33.Text)
         Assert.Equal("#", f.Label34.Text)
         Assert.True(Mark(f, 1, 15).Checked)
-        Click(Mark(f, 1, 8))
+        DraveviaTests.Click(Mark(f, 1, 8))
         DraveviaTests.Press(f.Button2, 4000)
         Assert.Equal(1, Stored(1, 8))
         Assert.Equal(1, Stored(1, 9))
@@ -111,11 +104,11 @@ Public Class WinnerTests
         cellClick(7)
         Assert.Equal("7 צירוף חסום עם משחק ", dravevia.My.MyProject.Forms.Form55.Label4.Text)
         ' Today's box of the day row (positions 21 to 27 of the first row, days 7 to 1) chooses the day.
-        Click(f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC))(28 - CInt(day) - 1))
+        DraveviaTests.Click(f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC))(28 - CInt(day) - 1))
         Dim colour = Function(n As String) f.Controls.OfType(Of Button)().First(Function(b) b.Text = n).BackColor
         Assert.Equal(Color.LightGreen, colour("7"))
         Assert.NotEqual(Color.LightGreen, colour("9"))
-        Click(f.Controls.OfType(Of Button)().First(Function(b) b.Text = "7"))
+        DraveviaTests.Click(f.Controls.OfType(Of Button)().First(Function(b) b.Text = "7"))
         Dim game As Form59 = dravevia.My.MyProject.Forms.Form59
         Assert.True(game.Visible)
         Assert.Equal("7 " & day, game.Label1.Text)
