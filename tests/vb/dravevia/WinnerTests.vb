@@ -44,7 +44,7 @@ Public Class WinnerTests
     End Function
 
     <Fact>
-    Public Sub ChangedMarksAreWrittenBackAndClearEmptiesTheSlip()
+    Public Sub ChangedMarksAreWrittenBackAndDeleteAndClearEmptyTheSlip()
         Dim f As Form58 = Winner()
         Assert.Equal("1 ", f.Label33.Text)
         Assert.Equal("#", f.Label34.Text)
@@ -56,6 +56,10 @@ Public Class WinnerTests
         ' The window opened again on the record holds the mark.
         f = dravevia.My.MyProject.Forms.Form58
         Assert.True(Mark(f, 1, 8).Checked)
+        ' Deleting game 1, the one marked, moves the empty slot 2 up with its marks.
+        DraveviaTests.Press(f.Button17)
+        Assert.Equal("#", f.Label33.Text)
+        Assert.False(Mark(f, 1, 8).Checked)
         DraveviaTests.Press(f.Button4, 4000)
         Assert.Equal(0, Stored(1, 8))
         Assert.Equal(0, Stored(1, 9))
