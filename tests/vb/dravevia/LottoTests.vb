@@ -5,17 +5,7 @@ Imports dravevia
 Imports Microsoft.Win32
 
 Public Class LottoTests
-    Implements IDisposable
     Const Program As String = "c:\turbo\bmp\bmp50002.bmp"
-
-    ' The main window stays from test to test: its systems buttons, which Form35's load hides
-    ' (and nothing shows again), are given back as its start shows them.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
-        For Each b In {main.Button39, main.Button41, main.Button42, main.Button43}
-            b.Visible = True
-        Next
-    End Sub
 
     ' The main window with bmp50002 the top program, opened by it in Form35.
     Private Shared Function Editor() As Form35

@@ -65,7 +65,7 @@ Public Class SystemsTests
     Public Sub MillionaireSystemsOfSevenGamesALine()
         Dim main As Form1 = DraveviaTests.Programs()
         main.Show()
-        ' As at start: a Lotto slip opened before hides the button (Form35.2.vb:152) for good.
+        ' As the next program's opening does: a Lotto slip opened before hid it (Form35.2.vb:152).
         main.Button41.Visible = True
         Dim systems = Press(Press(main, "Button41", "Form40"), "Button1", "Form40")
         Dim shown = Rows(systems)

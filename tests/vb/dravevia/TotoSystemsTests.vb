@@ -78,7 +78,6 @@ Public Class TotoSystemsTests
 
         ' Form47 sums the program's plan: 3 triples, 2 doubles, one error.
         Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
-        main.Button42.Visible = True
         DraveviaTests.Press(main.Button42)
         Dim summary As DataGridView = dravevia.My.MyProject.Forms.Form47.DataGridView1
         Assert.Equal(1, summary.RowCount)
@@ -89,6 +88,7 @@ Public Class TotoSystemsTests
     Public Sub Form39ShowsEachTable()
         Dim main As Form1 = DraveviaTests.Programs()
         main.Show()
+        ' As the next program's opening does: a Lotto slip opened before hid it.
         main.Button39.Visible = True
         DraveviaTests.Press(main.Button39)
         Dim tables As Form39 = dravevia.My.MyProject.Forms.Form39
