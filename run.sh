@@ -29,15 +29,16 @@ chmod +x "$run"/*.exe
 cp "$root/stubs/IExplore/bin/Debug/net48/IExplore.exe" "$run/"
 cd "$run"
 export HOME=$run
-# ./run.sh chain: the whole run. turbo04 gets a page made by its tests' generator (the scanner
-# model that the install sets is stored first) and starts turbo06, which starts dravevia.
+# ./run.sh chain: the whole run. turbo04 gets a Winner slip made by turbo06's tests' generator
+# (the scanner model that the install sets is stored first) and starts turbo06, which starts
+# dravevia.
 if [ "$1" = chain ]; then
-  dotnet build "$root/tests/vb/turbo04/Turbo04Tests.vbproj" -nologo -v q >/dev/null
+  dotnet build "$root/tests/vb/turbo06/Turbo06Tests.vbproj" -nologo -v q >/dev/null
   key=.mono/registry/CurrentUser/software/pritanex/007_001
   mkdir -p $key
   [ -f $key/values.xml ] || echo '<values></values>' > $key/values.xml
   grep -q '"Scaner"' $key/values.xml || sed -i 's#</values>#<value name="Scaner" type="string">CanoScan LiDE 200</value></values>#' $key/values.xml
-  mono "$root/tests/vb/turbo04/bin/Debug/net48/Turbo04Tests.exe" page 'c:\turbo\bmp\page.bmp' 886 0
+  mono "$root/tests/vb/turbo06/bin/Debug/net48/Turbo06Tests.exe" page 'c:\turbo\bmp\page.bmp' winner
   set -- turbo04 'c:\turbo\bmp\page.bmp'
 fi
 # On a display of one's own (DISPLAY set) the window can be looked at; else a new Xvfb.

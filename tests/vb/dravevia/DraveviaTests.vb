@@ -432,8 +432,9 @@ Public Class ServiceTests
     End Sub
 End Class
 
-' The programs as one: turbo04 hands a page to turbo06, which starts turbo06b and dravevia and
-' makes the page a program; dravevia takes it up (it deletes turbo06's c:\turbo\NewBmp).
+' The programs as one: turbo04 hands a scanned Winner slip to turbo06, which starts turbo06b and
+' dravevia and makes the page a program of type 5; dravevia takes it up (it deletes turbo06's
+' c:\turbo\NewBmp) and opens it in its editor Form58, whose Load writes the type back as 105.
 Public Class ChainTests
     <Fact>
     Public Sub PageFromTurbo04EndsAsAProgramInDravevia()
@@ -448,15 +449,16 @@ Public Class ChainTests
             Next
             Process.Start("chmod", "+x ""c:\turbo007\" & Path.GetFileName(f) & """").WaitForExit()
         Next
-        Pages.Page("c:\turbo\bmp\page.bmp", Long150, 0)
+        Page.Sample("winner").Save("c:\turbo\bmp\page.bmp")
         Try
             Assert.Equal(0, Run.Start("turbo04.exe", """c:\turbo\bmp\page.bmp"""))
             For i As Integer = 1 To 300
-                If File.Exists("c:\turbo\bmp\bmp50001.bmp") And Not File.Exists("c:\turbo\NewBmp") Then Exit For
+                If File.Exists("c:\turbo\bmp\bmp50001.bmp") And Not File.Exists("c:\turbo\NewBmp") AndAlso TypeByte() = 105 Then Exit For
                 Threading.Thread.Sleep(100)
             Next
             Assert.True(File.Exists("c:\turbo\bmp\bmp50001.bmp"), String.Join(" ", Directory.GetFiles(".")) & " | " & String.Join(" ; ", Started().Values))
             Assert.False(File.Exists("c:\turbo\NewBmp"))
+            Assert.Equal(105, TypeByte())
             Assert.Contains(Started().Values, Function(c) c.Contains("dravevia.exe"))
         Finally
             For Each p In Started()
@@ -464,6 +466,16 @@ Public Class ChainTests
             Next
         End Try
     End Sub
+
+    ' The type byte of bmp50001.bmp, the byte after the image (0 while it is not there).
+    Private Shared Function TypeByte() As Integer
+        Try
+            Dim b As Byte() = File.ReadAllBytes("c:\turbo\bmp\bmp50001.bmp")
+            Return b(BitConverter.ToInt32(b, 2))
+        Catch
+            Return 0
+        End Try
+    End Function
 
     ' The programs running with this folder as HOME (the environment Run.Start gives), by id.
     Private Shared Function Started() As Dictionary(Of Integer, String)
