@@ -272,7 +272,7 @@ End Class
 Public Class InternetTests
     Implements IDisposable
     ReadOnly Servers As New List(Of Process)
-    ReadOnly Served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
+    Friend ReadOnly Served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         Directory.CreateDirectory(Served)
@@ -286,7 +286,7 @@ Public Class InternetTests
     ReadOnly FtpUrl, HttpUrl As String
 
     ' The main window, started, with the servers in place of those its start read.
-    Private Function Connected() As Form1
+    Friend Function Connected() As Form1
         Dim window As Form1 = DraveviaTests.Programs()
         window.Show()
         Ftp1Public = FtpUrl : Ftp2Plans = FtpUrl : Ftp3Mails = FtpUrl

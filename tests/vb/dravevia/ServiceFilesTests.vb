@@ -1,0 +1,133 @@
+' The jobs of the service screen and of the comments screen that ask through a dialog: backup of
+' the customers, 5000 random Lotto lines, a program's import and export, the ID of station 00000.
+Imports dravevia
+Imports Microsoft.Win32
+
+Public Class ServiceFilesTests
+    ' Answers the modal dialogs that open next, one text each (Nothing: only accept): typed into the
+    ' dialog's box (Mono's file dialogs: the editable ComboBox of the file name; InputBox: its
+    ' TextBox), then its AcceptButton is clicked. Dialogs still open after 10 seconds are cancelled,
+    ' so a test cannot hang.
+    Friend Shared Sub Answer(ParamArray texts As String())
+        Dim answered As New List(Of Form)
+        Dim deadline As Date = Now.AddSeconds(10)
+        Dim watch As New Timer With {.Interval = 100}
+        Dim busy As Boolean
+        AddHandler watch.Tick,
+            Sub()
+                Dim open As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal And f.Visible).ToArray()
+                If open.Length = 0 And (answered.Count = texts.Length Or Now > deadline) Then watch.Stop()
+                Dim dialog As Form = open.LastOrDefault(Function(f) Now > deadline Or (answered.Count < texts.Length And Not answered.Contains(f)))
+                If dialog Is Nothing Or busy Then Exit Sub
+                ' Answered after this tick, so that the timer also answers a dialog the answer opens.
+                busy = True
+                dialog.BeginInvoke(Sub()
+                                       busy = False
+                                       Reply(dialog, If(Now > deadline, Nothing, texts), answered)
+                                   End Sub)
+            End Sub
+        watch.Start()
+    End Sub
+
+    Private Shared Sub Reply(dialog As Form, texts As String(), answered As List(Of Form))
+        ' Mono's file dialog makes thumbnails of the images it lists in a thread that holds a lock
+        ' while it waits for this one; closing the dialog waits for that lock, so it is taken first.
+        Dim view As Control = Controls(dialog).FirstOrDefault(Function(c) c.GetType().Name = "MWFFileView")
+        Dim thumbnails As Object = If(view Is Nothing, Nothing, Field(Field(view, "thumbCreator"), "lockobject"))
+        If thumbnails IsNot Nothing AndAlso Not Threading.Monitor.TryEnter(thumbnails) Then Exit Sub
+        Try
+            If texts Is Nothing Then
+                dialog.DialogResult = DialogResult.Cancel
+            Else
+                answered.Add(dialog)
+                Dim box As Control = Controls(dialog).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+                If box IsNot Nothing Then box.Text = texts(answered.Count - 1)
+                dialog.AcceptButton.PerformClick()
+            End If
+        Finally
+            If thumbnails IsNot Nothing Then Threading.Monitor.Exit(thumbnails)
+        End Try
+    End Sub
+
+    Private Shared Function Field(owner As Object, name As String) As Object
+        Return If(owner Is Nothing, Nothing, owner.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner))
+    End Function
+
+    Private Shared Function Controls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+
+    Private Shared Function Service() As Form12
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        DraveviaTests.Press(main.Button1)
+        Return dravevia.My.MyProject.Forms.Form12
+    End Function
+
+    ' Button22 writes 5000 lines of six different numbers 1-37 and a seventh 1-7; Button13 copies
+    ' the customers' file.
+    <Fact>
+    Public Sub RandomLinesAndTheCustomersBackupGoToTheChosenFiles()
+        Dim screen As Form12 = Service()
+        Answer(Path.GetFullPath("lines.txt"))
+        DraveviaTests.Press(screen.Button22)
+        Dim lines As String() = File.ReadAllLines("lines.txt")
+        Assert.Equal(5000, lines.Length)
+        For Each line In lines
+            Dim n As Integer() = line.Split(","c).Select(Function(s) CInt(s)).ToArray()
+            Assert.Equal(7, n.Length)
+            Assert.Equal(6, n.Take(6).Where(Function(x) x >= 1 And x <= 37).Distinct().Count())
+            Assert.InRange(n(6), 1, 7)
+        Next
+        File.WriteAllText("c:\turbo\names.txt", "Cohen;050-1234567")
+        Answer(Path.GetFullPath("names.bak"))
+        DraveviaTests.Press(screen.Button13)
+        Assert.Equal("Cohen;050-1234567", File.ReadAllText("names.bak"))
+    End Sub
+
+    ' Button27 brings a program file into the flow after the last one; Button30 writes out the
+    ' program in the editor (the top of the flow, bmp50001).
+    <Fact>
+    Public Sub ProgramIsImportedIntoTheFlowAndTheOneInTheEditorExported()
+        Dim screen As Form12 = Service()
+        File.Copy("c:\turbo\bmp\bmp50002.bmp", "program.bmp")
+        Answer(Path.GetFullPath("program.bmp"))
+        DraveviaTests.Press(screen.Button27)
+        Assert.Equal(File.ReadAllBytes("program.bmp"), File.ReadAllBytes("c:\turbo\bmp\bmp50004.bmp"))
+        Assert.Equal("(4) תוכניות בזרימה", dravevia.My.MyProject.Forms.Form1.Button8.Text)
+        Answer(Path.GetFullPath("out.bmp"))
+        DraveviaTests.Press(screen.Button30)
+        Assert.Equal(File.ReadAllBytes("c:\turbo\bmp\bmp50001.bmp"), File.ReadAllBytes("out.bmp"))
+    End Sub
+
+    ' Station 00000 is asked for an Israeli ID: a wrong check digit is refused and asked again;
+    ' the good one is kept (its last eight digits, the key of the station's messages) and sent.
+    <Fact>
+    Public Sub CommentOfStation00000CarriesACheckedId()
+        Using servers As New InternetTests()
+            Dim main As Form1 = servers.Connected()
+            DraveviaTests.Press(main.Button2)
+            Dim screen As comments = dravevia.My.MyProject.Forms.comments
+            screen.TextBox4.Text = "Call me"
+            Answer("123456789", Nothing, "123456782")
+            DraveviaTests.Press(screen.Button1)
+            Assert.Equal("23456782", File.ReadAllText("c:\turbo\idnum.txt"))
+            Assert.Contains("23456782", File.ReadAllText(Path.Combine(servers.Served, "comment10000.txt")))
+            Assert.True(screen.Label8.Visible)
+        End Using
+    End Sub
+
+    ' Button8 looks for the device: the first port that opens (the main window ON-LINE), else COM0;
+    ' Button3 tells it.
+    <Fact>
+    Public Sub LookingForTheDeviceKeepsThePortThatOpensElseCom0()
+        Dim screen As Form12 = Service()
+        PortName = "COM9"
+        DraveviaTests.Press(screen.Button8)
+        Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
+        Assert.Equal(If(PortName = "COM0", "OFF-LINE", "ON-LINE"), main.Label28.Text)
+        Assert.Contains(PortName, IO.Ports.SerialPort.GetPortNames().Concat({"COM0"}))
+        Assert.Equal(PortName & " : יציאת תקשורת", screen.Button3.Text)
+        Assert.Equal(PortName, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "portName", Nothing))
+    End Sub
+End Class
