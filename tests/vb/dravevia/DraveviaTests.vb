@@ -132,10 +132,10 @@ Public Class ListTests
     ' (none without n). Form2 lists n as n - 50000, the others as 50000 - n.
     Private Shared Function List(main As Form1, button As Button, Optional n As Integer? = Nothing) As Form
         DraveviaTests.Press(button)
-        Dim name As String = {"Form2", "Form4", "Form5", "Form26"}(Array.IndexOf({main.Button8, main.Button15, main.Button17, main.Button3}, button))
+        Dim name As String = {"Form2", "Form4", "Form5", "Form26", "Form17"}(Array.IndexOf({main.Button8, main.Button15, main.Button17, main.Button3, main.Button29}, button))
         Dim screen As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
         Dim items As ListBox = screen.Controls("ListBox1")
-        Dim sign As Integer = If(button Is main.Button8, 1, -1)
+        Dim sign As Integer = If(button Is main.Button8 Or button Is main.Button29, 1, -1)
         items.SelectedIndex = If(n Is Nothing, -1, Enumerable.Range(0, items.Items.Count).First(Function(i) 50000 + sign * Val(Mid(items.Items(i), 1, 11)) = n))
         Return screen
     End Function
@@ -168,6 +168,26 @@ Public Class ListTests
         Press(List(main, main.Button8), "Button4")
         Assert.Empty(Files("bmp"))
         Assert.Equal("(0) תוכניות בזרימה", main.Button8.Text)
+    End Sub
+
+    ' Form17, the programs received (int), copies or moves one to the top of the flow and deletes.
+    <Fact>
+    Public Sub ReceivedProgramsGoToTheFlowOrAway()
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.Show()
+        For Each f In Files("bmp")
+            File.Move(Bmp & f, Bmp & "int" & f.Substring(3))
+        Next
+        Press(List(main, main.Button29, 50002), "Button5")
+        Assert.Equal({"bmp50001.bmp"}, Files("bmp"))
+        Assert.Equal(3, Files("int").Length)
+        Press(List(main, main.Button29, 50002), "Button2")
+        Assert.Equal({"bmp50000.bmp", "bmp50001.bmp"}, Files("bmp"))
+        Assert.Equal({"int50001.bmp", "int50003.bmp"}, Files("int"))
+        Press(List(main, main.Button29, 50001), "Button3")
+        Assert.Equal({"int50003.bmp"}, Files("int"))
+        Press(List(main, main.Button29), "Button4")
+        Assert.Empty(Files("int"))
     End Sub
 
     ' A button pressed with nothing selected blinks (Form1's Tmr3) and changes no file.
