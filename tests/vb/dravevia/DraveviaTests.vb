@@ -361,7 +361,8 @@ Public Class InternetTests
     End Sub
 
     ' A message for all (key 14000001) stays on the server, one for this station (00000 at 3 to
-    ' 7 of the key) is deleted there; both are kept in c:\turbo\messages and fill the grid.
+    ' 7 of the key) is deleted there; both are kept in c:\turbo\messages and fill the grid, where
+    ' a click shows one.
     <Fact>
     Public Sub MessagesForAllAndForThisStationShowInTheGrid()
         Dim main As Form1 = Connected()
@@ -377,6 +378,11 @@ Public Class InternetTests
         Assert.True(File.Exists("c:\turbo\messages\msg0002AB00000C.txt"))
         Assert.True(File.Exists(Path.Combine(Served, "msg000114000001.txt")))
         Assert.False(File.Exists(Path.Combine(Served, "msg0002AB00000C.txt")))
+        ' A click on a message shows it.
+        grid.CurrentCell = grid.Rows(1).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, 1)})
+        Assert.Equal(grid.Rows(1).Cells(1).Value, dravevia.My.MyProject.Forms.messages.TextBox1.Text)
+        Assert.Equal("Text", dravevia.My.MyProject.Forms.messages.TextBox2.Text)
     End Sub
 
     ' A comment goes to the mail folder as comment10000.txt; an empty one only blinks Button1.
