@@ -31,12 +31,12 @@ Public Module Run
 
     ' Starts a program of Bin in the current folder, with HOME there so that its registry is the
     ' folder's; gives its exit code, or Nothing when it still runs after ms (it is then killed).
+    ' Its output and that of the programs it starts go to this console: a pipe would close when it
+    ' ends, and the programs it started (turbo06, dravevia) would end at their next write.
     Public Function Program(args As String, Optional ms As Integer = 15000) As Integer?
-        Dim start As New ProcessStartInfo("mono", args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Directory.GetCurrentDirectory()}
+        Dim start As New ProcessStartInfo("mono", args) With {.UseShellExecute = False, .WorkingDirectory = Directory.GetCurrentDirectory()}
         start.EnvironmentVariables("HOME") = Directory.GetCurrentDirectory()
         Using p As Process = Process.Start(start)
-            p.BeginOutputReadLine()
-            p.BeginErrorReadLine()
             If p.WaitForExit(ms) Then Return p.ExitCode
             p.Kill()
             p.WaitForExit()
