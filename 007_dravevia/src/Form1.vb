@@ -31,7 +31,6 @@ Public Class Form1
         End Try
         VersionChr = Chr256(Version(0)) & Chr256(Version(1))
         VersionStr = Version(0) & "." & Version(1)
-        FillTotoTables()
 
         PathName = Setting("PathName")
         If PathName = "" Then
@@ -111,12 +110,8 @@ Public Class Form1
         Dim Type As Integer
         Try
             FileOpen(FreeFl, BmpFile, OpenMode.Random, , , 1)
-            Dim chr = " ", Size As Integer = 0
-            For j As Integer = 6 To 3 Step -1
-                FileGet(FreeFl, chr, j, True)
-                Size = Size * 256 + Asc(chr)
-            Next
-            FileGet(FreeFl, chr, Size + 1, True)
+            Dim chr = " "
+            FileGet(FreeFl, chr, RecordAt(FreeFl) + 1, True)
             Type = Asc(chr) Mod 100
         Catch
         End Try
@@ -543,6 +538,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button39_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button39.Click
+        FillTotoTables()
         Form39.Show()
     End Sub
 
@@ -551,6 +547,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button42_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button42.Click
+        FillTotoTables()
         Form47.Show()
     End Sub
 

@@ -9,6 +9,7 @@ Public Class Form7
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
+        FillTotoTables()
         Form46.Show()
     End Sub
 End Class

@@ -65,15 +65,6 @@ Public Class MarksEditor
         FileClose(FreeFl)
     End Sub
 
-    ' The size of the image (bytes 3 to 6, low byte first): the record starts after it.
-    Private Function RecordAt(ByVal FreeFl As Integer) As Integer
-        Dim Chr As String = " "
-        For j As Integer = 6 To 3 Step -1
-            FileGet(FreeFl, Chr, j, True)
-            RecordAt = RecordAt * 256 + Asc(Chr)
-        Next
-    End Function
-
     ' The marks of the slip's record into XYmarks and the boxes; a record shorter than the grid
     ' (turbo06's Toto grid of 20 rows) leaves the rest unmarked.
     Private Sub MarksEditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load

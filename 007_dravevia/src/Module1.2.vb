@@ -4,14 +4,14 @@
 ' one that differs from the result in k games.
 Partial Module Module1
     ' The most work a system is worked out with (the results to cover times the results one column
-    ' covers, and the results of the base), so that the tables are filled in about a second at the
-    ' start: a larger system stays 0, which the screens show as no system.
+    ' covers, and the results of the base), so that the tables are filled in about a second when a
+    ' screen that reads them first opens: a larger system stays 0, which the screens show as no system.
     Const TotoWork As Integer = 300000
 
     Private TotoRadix(15), TotoPlace(15), TotoGames As Integer
 
     ''' <summary>
-    ''' Fills the tables once. tbl(f, t, d, 1) is the number of columns of a system of t triples
+    ''' Fills the tables once, before the first of the screens that read them opens. tbl(f, t, d, 1) is the number of columns of a system of t triples
     ''' and d doubles: f = 5 the full system (3^t * 2^d), f = 1 to 4 a reduction that keeps every
     ''' result within f errors of one of its columns, f = 0 the one-error reduction "1:3", a third
     ''' of the full system (the columns whose triple signs add up to a multiple of 3: changing one

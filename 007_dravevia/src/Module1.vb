@@ -52,7 +52,11 @@ Module Module1
     Public Groups, Groups4 As Integer
     Public tblT(16, 16, 0, 2), tblT4(11, 11, 0, 2) As Integer
     Public MaxErrorsT(0), MaxErrorsT4(0), MinErrorsT4(0) As Integer
-    Public gMax, GaseMax, Get1Min, SignMin, SignMax As Integer
+    ' The limits of the systems that the screens list: g up to 33 games or signs (Form40's
+    ' Millionaire, 11 games of 3 signs; a Winner slip holds 32), guess up to 11 (Form49's boxes 1
+    ' to 11; Form38's 10 games a form needs guess 10 and 11), get from 2 (Form38 and Form40 begin
+    ' there), 2 to 12 numbers a line (Form40's 2 games a line, Form45's 12-number Lotto).
+    Public gMax As Integer = 33, GaseMax As Integer = 11, Get1Min As Integer = 2, SignMin As Integer = 2, SignMax As Integer = 12
 
     ' The terminal and the expiry date that printing checks (Form35.4.vb).
     Public Terminal, YearOff, MonthOff, DayOff, YearNow, MonthNow, DayNow As Integer
@@ -67,14 +71,6 @@ Module Module1
             Return Global.default1.My.MyProject.Forms.form1
         End Get
     End Property
-
-    ' The limits of the systems that the screens list: g up to 33 games or signs (Form40's
-    ' Millionaire, 11 games of 3 signs; a Winner slip holds 32), guess up to 11 (Form49's boxes 1
-    ' to 11; Form38's 10 games a form needs guess 10 and 11), get from 2 (Form38 and Form40 begin
-    ' there), 2 to 12 numbers a line (Form40's 2 games a line, Form45's 12-number Lotto).
-    Sub New()
-        gMax = 33 : GaseMax = 11 : Get1Min = 2 : SignMin = 2 : SignMax = 12
-    End Sub
 
     ' The number of forms of a system of g games with Sign signs, guess Gase, get get1: lines of
     ' Sign out of the g so that, when Gase of the g come right, some line holds get1 of them. 0
@@ -158,5 +154,14 @@ Module Module1
     ' nor the order of its systems ships with the code, so there is none: Form50 shows its notice.
     Public Function FirstRecNituh(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer) As Integer
         Return 0
+    End Function
+
+    ' The size of the image (bytes 3 to 6, low byte first): the record starts after it.
+    Public Function RecordAt(ByVal FreeFl As Integer) As Integer
+        Dim Chr As String = " "
+        For j As Integer = 6 To 3 Step -1
+            FileGet(FreeFl, Chr, j, True)
+            RecordAt = RecordAt * 256 + Asc(Chr)
+        Next
     End Function
 End Module

@@ -67,9 +67,7 @@ Public Class TotoSystemsTests
         Assert.True(systems.DataGridView2.RowCount > 0)
 
         ' The row of one error ticks row 1 column 22; its record is written and the editor opens again.
-        grid.CurrentCell = grid.Rows(2).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(grid, {New DataGridViewCellEventArgs(0, 2)})
+        DraveviaTests.CellClick(grid, 2, 0)
         DraveviaTests.Pump(500)
         Assert.False(systems.Visible)
         Assert.Equal(1, Mark(22, 1))
@@ -109,7 +107,7 @@ Public Class TotoSystemsTests
     ' cover all; with priority 000, the results with at most 2 changes need 100 and 011.
     <Fact>
     Public Sub TheTablesHoldTheSmallSystems()
-        Toto()
+        FillTotoTables()
         Assert.Equal(9, tbl(5, 2, 0, 1))
         Assert.Equal(3, tbl(0, 2, 0, 1))
         Assert.Equal(3, tbl(1, 2, 0, 1))
