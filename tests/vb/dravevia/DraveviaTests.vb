@@ -66,6 +66,12 @@ Public Class DraveviaTests
         Pump(200)
     End Sub
 
+    ' A click on a cell of a grid, as the mouse gives it: the cell turns current, then CellClick.
+    Friend Shared Sub CellClick(grid As DataGridView, row As Integer, column As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
     Private Shared Function Shown(name As String) As Boolean
         Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name And f.Visible)
     End Function
@@ -313,7 +319,8 @@ Public Class InternetTests
         FtpUrl = "ftp://127.0.0.1:" & ftp & "/" : HttpUrl = "http://127.0.0.1:" & http & "/"
     End Sub
 
-    ReadOnly FtpUrl, HttpUrl As String
+    ReadOnly FtpUrl As String
+    Friend ReadOnly HttpUrl As String
 
     ' The main window, started, with the servers in place of those its start read.
     Friend Function Connected() As Form1
@@ -379,8 +386,7 @@ Public Class InternetTests
         Assert.True(File.Exists(Path.Combine(Served, "msg000114000001.txt")))
         Assert.False(File.Exists(Path.Combine(Served, "msg0002AB00000C.txt")))
         ' A click on a message shows it.
-        grid.CurrentCell = grid.Rows(1).Cells(1)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, 1)})
+        DraveviaTests.CellClick(grid, 1, 1)
         Assert.Equal(grid.Rows(1).Cells(1).Value, dravevia.My.MyProject.Forms.messages.TextBox1.Text)
         Assert.Equal("Text", dravevia.My.MyProject.Forms.messages.TextBox2.Text)
     End Sub
@@ -404,16 +410,19 @@ End Class
 
 ' Form12, the service screen: prices and toggles kept in the registry, and the device's port.
 Public Class ServiceTests
-    Private Shared Function Service(main As Form1) As Form12
+    ' The main window, started (not minimized, as the web page buttons leave it), and its service
+    ' screen.
+    Friend Shared Function Service() As Form12
+        Dim main As Form1 = DraveviaTests.Programs()
+        main.WindowState = FormWindowState.Normal
+        main.Show()
         DraveviaTests.Press(main.Button1)
         Return dravevia.My.MyProject.Forms.Form12
     End Function
 
     <Fact>
     Public Sub PricesAreKeptBetween0And99AndTogglesFlip()
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.Show()
-        Dim screen As Form12 = Service(main)
+        Dim screen As Form12 = Service()
         For Each price In {(screen.Button4, "TotoPrice"), (screen.Button1, "Toto17Price"), (screen.Button17, "LotoPrice")}
             price.Item1.PerformClick()
             screen.TextBox1.Text = "123"
@@ -435,9 +444,8 @@ Public Class ServiceTests
     ' open leaves the main window OFF-LINE.
     <Fact>
     Public Sub ChosenPortIsKeptAndCom0IsOffLine()
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.Show()
-        Dim screen As Form12 = Service(main)
+        Dim screen As Form12 = Service()
+        Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
         screen.Button3.PerformClick()
         Assert.Equal("COM0", screen.ListBox1.Items(0))
         screen.ListBox1.Items.Add("COM9")
@@ -454,9 +462,7 @@ Public Class ServiceTests
     ' Form53 keeps the scanner that turbo04 scans from (Scaner); the service screen tells it.
     <Fact>
     Public Sub ScannerChosenInForm53IsTheOneTurbo04Reads()
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.Show()
-        Dim screen As Form12 = Service(main)
+        Dim screen As Form12 = Service()
         Assert.Equal("סריקה מהתוכנה : לא", screen.Button20.Text)
         screen.Button20.PerformClick()
         dravevia.My.MyProject.Forms.Form53.ListBox1.SelectedIndex = 2

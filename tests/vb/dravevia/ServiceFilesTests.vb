@@ -57,18 +57,11 @@ Public Class ServiceFilesTests
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
     End Function
 
-    Private Shared Function Service() As Form12
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.Show()
-        DraveviaTests.Press(main.Button1)
-        Return dravevia.My.MyProject.Forms.Form12
-    End Function
-
     ' Button22 writes 5000 lines of six different numbers 1-37 and a seventh 1-7; Button13 copies
     ' the customers' file.
     <Fact>
     Public Sub RandomLinesAndTheCustomersBackupGoToTheChosenFiles()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         Answer(Path.GetFullPath("lines.txt"))
         DraveviaTests.Press(screen.Button22)
         Dim lines As String() = File.ReadAllLines("lines.txt")
@@ -89,7 +82,7 @@ Public Class ServiceFilesTests
     ' program in the editor (the top of the flow, bmp50001).
     <Fact>
     Public Sub ProgramIsImportedIntoTheFlowAndTheOneInTheEditorExported()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         File.Copy("c:\turbo\bmp\bmp50002.bmp", "program.bmp")
         Answer(Path.GetFullPath("program.bmp"))
         DraveviaTests.Press(screen.Button27)
@@ -121,7 +114,7 @@ Public Class ServiceFilesTests
     ' Button3 tells it.
     <Fact>
     Public Sub LookingForTheDeviceKeepsThePortThatOpensElseCom0()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         PortName = "COM9"
         DraveviaTests.Press(screen.Button8)
         Dim main As Form1 = dravevia.My.MyProject.Forms.Form1

@@ -3,18 +3,10 @@
 Imports dravevia
 
 Public Class ServiceProgramsTests
-    Private Shared Function Service() As Form12
-        Dim main As Form1 = DraveviaTests.Programs()
-        main.WindowState = FormWindowState.Normal
-        main.Show()
-        DraveviaTests.Press(main.Button1)
-        Return dravevia.My.MyProject.Forms.Form12
-    End Function
-
     ' Button19 starts c:\turbo007\Contract.exe (the recorder installed under that name).
     <Fact>
     Public Sub LicenceAgreementStartsContract()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         Install("c:\turbo007\Contract.exe")
         DraveviaTests.Press(screen.Button19)
         Assert.Equal("", Started("Contract.exe"))
@@ -24,7 +16,7 @@ Public Class ServiceProgramsTests
     ' station without it: Form32 then points at the internet support button, with cue 0.
     <Fact>
     Public Sub RemoteHelpThatDoesNotStartPointsToTheInternetSupport()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         File.Copy(Path.Combine(Bin, "data", "0.wav"), "C:\turbo007\0.wav")
         DraveviaTests.Press(screen.Button24)
         Assert.True(dravevia.My.MyProject.Forms.Form32.Visible)
@@ -35,7 +27,7 @@ Public Class ServiceProgramsTests
     ' in the browser (the stand-in records it in IExplore.txt).
     <Fact>
     Public Sub WebPagesOpenInTheBrowser()
-        Dim screen As Form12 = Service()
+        Dim screen As Form12 = ServiceTests.Service()
         File.Copy(Path.Combine(Bin, "IExplore.exe"), "IExplore.exe")
         For Each page In {(screen.Button23, "http://www.remote-help.example"), (screen.Button11, "http://www.lottery-support.example")}
             File.Delete("IExplore.txt")

@@ -1,7 +1,6 @@
 ' The systems screens of 007_dravevia: the number of forms of a "guess, get" system
 ' (Module1.FirstRecNew) and the screens that list the systems and tick the chosen one in its editor.
 Imports dravevia
-Imports System.Reflection
 
 Public Class SystemsTests
     Const Bmp As String = "c:\turbo\bmp\"
@@ -37,8 +36,7 @@ Public Class SystemsTests
     ' Clicks row r of the screen's list, as the mouse does.
     Private Shared Sub Choose(screen As Form, r As Integer)
         Dim grid = screen.Controls.Find("DataGridView1", True).OfType(Of DataGridView)().First()
-        grid.CurrentCell = grid.Rows(r).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, r)})
+        DraveviaTests.CellClick(grid, r, 0)
         DraveviaTests.Pump(500)
     End Sub
 

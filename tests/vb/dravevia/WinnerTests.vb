@@ -3,17 +3,14 @@
 ' Form55 shows, and the profits screen Form54.
 Imports dravevia
 Imports Microsoft.Win32
-Imports System.Reflection
 
 Public Class WinnerTests
     Implements IDisposable
     Const Bmp As String = "c:\turbo\bmp\"
-    ReadOnly Servers As New List(Of Process)
+    Dim Servers As InternetTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each p In Servers
-            p.Kill()
-        Next
+        Servers?.Dispose()
     End Sub
 
     ' The main window with bmp50003 the top program in flow, open in Form58; the internet is off.
@@ -68,19 +65,13 @@ Public Class WinnerTests
     ' Serves the week's programme from this machine: the list names today's Line programme
     ' (template 11, programme 77), whose day file holds games 7 and 8 (8 may not go with 7).
     Private Sub Serve()
-        Dim served As String = Path.Combine(Path.GetTempPath(), "served" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(served)
+        Servers = New InternetTests()
+        Dim served As String = Servers.Served
         Dim today As Integer = Date.Today.DayOfWeek + 1
         File.WriteAllText(Path.Combine(served, "RPMProgrammList_1.json"), "{""array"":[{""gameName"":""Line"",""rpmProgrammeTemplates"":[{""templateId"":11,""templateIndex"":" & today & ",""rpmProgrammes"":[{""rpmProgrammeId"":77,""closeDateTime"":""2099-12-31T20:00:00""}]}]}]}")
         Dim game = Function(n As Integer, name As String, x As String, restricted As Integer) "{""index"":" & n & ",""eventStartDateTime"":""2099-12-31T20:00:00"",""eventPaths"":[{""eventPathDescription"":""כדורגל""},{""eventPathDescription"":""ישראל""},{""eventPathDescription"":""ליגת העל""}],""eventDescription"":""" & name & """,""market"":{""outcomes"":[{""index"":1,""price"":{""formattedPrice"":""1.85""},""result"":null},{""index"":2,""price"":{""formattedPrice"":""" & x & """},""result"":null},{""index"":3,""price"":{""formattedPrice"":""3.60""},""result"":null}],""allowSingleBets"":true,""allowDoubleBets"":true,""marketStatus"":""OPEN""},""restrictedEntries"":[" & restricted & "]}"
         File.WriteAllText(Path.Combine(served, "RPMWinnerLinePresentData_11_77.json"), "{""gameId"":1,""programmeTemplateId"":11,""programmeId"":77,""exportedProgrammeEntries"":[" & game(7, "מכבי - הפועל", "3.10", 8) & "," & game(8, "בני יהודה - אשדוד", "3.20", 7) & "]}")
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Servers.Add(Process.Start("/usr/bin/python3", "-m http.server " & port & " --bind 127.0.0.1 -d " & served))
-        Threading.Thread.Sleep(1500)
-        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", "http://127.0.0.1:" & port & "/RPMProgrammList_1.json")
+        Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", Servers.HttpUrl & "RPMProgrammList_1.json")
     End Sub
 
     ' The programme button turns the internet on and reads the week's programme: Form55 shows
@@ -98,14 +89,10 @@ Public Class WinnerTests
         Assert.Equal(3.1!, Lines2(CInt(day) - 1, 7, 2))
         ' A click on the game's "1" puts it on the slip with its day, in place of game 1 that the
         ' programme lacks; game 8 may not join it.
-        Dim cellClick = Sub(row As Integer)
-                            grid.CurrentCell = grid.Rows(row).Cells(5)
-                            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(5, row)})
-                        End Sub
-        cellClick(6)
+        DraveviaTests.CellClick(grid, 6, 5)
         Assert.Equal("7 " & day, f.Label33.Text)
         Assert.True(Mark(f, 1, 8).Checked And Mark(f, 1, 18 - CInt(day)).Checked)
-        cellClick(7)
+        DraveviaTests.CellClick(grid, 7, 5)
         Assert.Equal("7 צירוף חסום עם משחק ", dravevia.My.MyProject.Forms.Form55.Label4.Text)
         ' Today's box of the day row (positions 21 to 27 of the first row, days 7 to 1) chooses the day.
         DraveviaTests.Click(f.Controls.Cast(Of Control)().Where(Function(c) c.GetType() Is GetType(checkboxC))(28 - CInt(day) - 1))
