@@ -88,7 +88,7 @@ Public Class Form12
             Button6.Visible = False
             Button7.Visible = False
             Label1.Visible = False
-            Label1.Visible = False
+            Label2.Visible = False
             TextBox1.Visible = False
             Button4.Enabled = True   'enable toto price change button
         Else
@@ -113,7 +113,7 @@ Public Class Form12
             Button6.Visible = False
             Button7.Visible = False
             Label1.Visible = False
-            Label1.Visible = False
+            Label2.Visible = False
             TextBox1.Visible = False
             Button4.Enabled = True   'enable toto price change button
         Else
@@ -878,7 +878,7 @@ Public Class Form12
             Button6.Visible = False
             Button7.Visible = False
             Label1.Visible = False
-            Label1.Visible = False
+            Label2.Visible = False
             TextBox1.Visible = False
             Button4.Enabled = True   'enable toto price change button
         Else

@@ -176,6 +176,29 @@ Public Class ListTests
         Assert.Equal("(0) תוכניות בזרימה", main.Button8.Text)
     End Sub
 
+    ' Dir gives the names in name order, as Windows does, whatever the folder's own order: Form2
+    ' lists the top program first, and deleting that row deletes the program in the editor, whose
+    ' place the next one takes.
+    <Fact>
+    Public Sub FlowIsListedInNameOrderAndItsTopRowIsTheEditorsProgram()
+        Dim main As Form1 = DraveviaTests.Programs()
+        For n As Integer = 50004 To 50012
+            File.Copy(Bmp & "bmp50001.bmp", Bmp & "bmp" & n & ".bmp")
+        Next
+        main.Show()
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        DraveviaTests.Pump(1500)
+        Assert.Equal(Bmp & "bmp50001.bmp", FormFileName)
+        Dim screen As Form = List(main, main.Button8)
+        Dim items As ListBox = screen.Controls("ListBox1")
+        Assert.Equal(Enumerable.Range(1, 12), Enumerable.Range(0, 12).Select(Function(i) CInt(Val(Mid(items.Items(i), 1, 11)))))
+        items.SelectedIndex = 0
+        Press(screen, "Button3")
+        DraveviaTests.Pump(1000)
+        Assert.False(File.Exists(Bmp & "bmp50001.bmp"))
+        Assert.Equal(Bmp & "bmp50002.bmp", FormFileName)
+    End Sub
+
     ' Form17, the programs received (int), copies or moves one to the top of the flow and deletes.
     <Fact>
     Public Sub ReceivedProgramsGoToTheFlowOrAway()
@@ -429,6 +452,10 @@ Public Class ServiceTests
             screen.Button6.PerformClick()
             Assert.True(screen.Label2.Visible)
             Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\" & Key, price.Item2, Nothing))
+            ' The same button closes the box, and its refusal with it.
+            price.Item1.PerformClick()
+            Assert.False(screen.Label2.Visible)
+            price.Item1.PerformClick()
             screen.TextBox1.Text = "2.5"
             screen.Button6.PerformClick()
             Assert.Equal("2.5", CStr(Registry.GetValue("HKEY_CURRENT_USER\" & Key, price.Item2, Nothing)))
