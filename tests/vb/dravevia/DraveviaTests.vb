@@ -382,12 +382,19 @@ Public Class InternetTests
         Dim sent As String = Path.Combine(Served, "1234550001.bmp")
         Assert.True(File.Exists(sent))
         Assert.Equal(File.ReadAllBytes("c:\turbo\tmp.bmp"), File.ReadAllBytes(sent))
+        ' The 246-byte header, one byte a character as on Windows: BM, then the record's place.
+        Assert.Equal({&H42, &H4D, 246, 0, 0, 0}, File.ReadAllBytes(sent).Take(6).Select(Function(b) CInt(b)))
 
         File.Copy(sent, Path.Combine(Served, "0000050001.bmp"))
         DraveviaTests.Press(screen.Button6)
         Assert.Equal(File.ReadAllBytes(sent), File.ReadAllBytes("c:\turbo\bmp\int50001.bmp"))
         Assert.False(File.Exists(Path.Combine(Served, "0000050001.bmp")))
         Assert.Equal("(1) אינטרנט-שלח/קבל", main.Button29.Text)
+        ' Moved to the flow, it is the top program and opens in the Toto editor (type 101).
+        screen.ListBox1.SelectedIndex = 0
+        DraveviaTests.Press(screen.Button2, 1000)
+        Assert.Equal("c:\turbo\bmp\bmp50000.bmp", FormFileName)
+        Assert.True(dravevia.My.MyProject.Forms.Form7.Visible)
     End Sub
 
     ' A message for all (key 14000001) stays on the server, one for this station (00000 at 3 to
@@ -414,7 +421,8 @@ Public Class InternetTests
         Assert.Equal("Text", dravevia.My.MyProject.Forms.messages.TextBox2.Text)
     End Sub
 
-    ' A comment goes to the mail folder as comment10000.txt; an empty one only blinks Button1.
+    ' A comment goes to the mail folder as comment10000.txt, with the program attached; an empty
+    ' one only blinks Button1.
     <Fact>
     Public Sub CommentIsSentUnlessEmpty()
         Dim main As Form1 = Connected()
@@ -424,6 +432,9 @@ Public Class InternetTests
         screen.Button1.PerformClick()
         Assert.Empty(Directory.GetFiles(Served))
         screen.TextBox4.Text = "Good work"
+        ' The program attached goes with the same 246-byte header as a program sent.
+        screen.Button5.PerformClick()
+        Assert.Equal({&H42, &H4D, 246, 0, 0, 0}, File.ReadAllBytes("c:\turbo\tmp.bmp").Take(6).Select(Function(b) CInt(b)))
         screen.Button1.PerformClick()
         Assert.True(File.Exists(Path.Combine(Served, "comment10000.txt")))
         Assert.True(screen.Label8.Visible)
