@@ -350,6 +350,8 @@ Public Class Form1
         End Using
         PictureBox2.Image = Page
         PictureBox2.Visible = True
+        ' In front of the labels and buttons that share its place.
+        PictureBox2.BringToFront()
     End Sub
 
     ''' <summary>

@@ -113,6 +113,8 @@ Public Class LottoTests
         Assert.True(dravevia.My.MyProject.Forms.Form36.Visible)
         Dim main As Form1 = dravevia.My.MyProject.Forms.Form1
         Assert.True(main.PictureBox2.Visible)
+        ' In front of the main window's labels and buttons that share its place.
+        Assert.DoesNotContain(main.Controls.Cast(Of Control)().TakeWhile(Function(c) c IsNot main.PictureBox2), Function(c) c.Visible AndAlso c.Bounds.IntersectsWith(main.PictureBox2.Bounds))
         Dim preview As Bitmap = main.PictureBox2.Image
         Assert.Contains(Enumerable.Range(0, preview.Width), Function(x) Enumerable.Range(0, preview.Height).Any(Function(y) preview.GetPixel(x, y).ToArgb() = Color.Black.ToArgb()))
     End Sub
