@@ -61,7 +61,7 @@ Partial Public Class Form58
                 Start = J - WlabelBeforeGame1
                 If Start >= 1 And Start <= 32 Then
                     I = I + 1
-                    GameNumDay(I, 0) = Val(ctxl.Text)
+                    GameNumDay(I, 0) = Val(Split(ctxl.Text)(0))
                     If GameNumDay(I, 0) > 0 Then GameNo = I
                 End If
             End If
@@ -203,7 +203,7 @@ Partial Public Class Form58
         Form59.Show()
 
     End Sub
-    Private Sub MouseClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Friend Sub MouseClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then
 
             If Form59.Visible Then Form59.Close()

@@ -104,7 +104,7 @@ Partial Public Class Form58
                 If I - WlabelBeforeGame1 >= 1 And I - WlabelBeforeGame1 <= 32 Then
                     Occu7 = Occu7 + 1
 
-                    GameNumDay(Occu7, 0) = Val(LabelikK.Text)
+                    GameNumDay(Occu7, 0) = Val(Split(LabelikK.Text)(0))
                     ' Splits the game number into a low and a high byte. For example, 300 is
                     ' stored as 44 and 1.
                     XYmarks(9, Occu7 + 1) = GameNumDay(Occu7, 0) Mod 256

@@ -157,11 +157,11 @@ Partial Public Class Form58
                 If GameNoSub01 >= 1 And GameNoSub01 <= 32 Then
                     If GameNumDay(GameNoSub01, 0) > 0 Then
                         ' Str$ puts a space before a positive number and Mid$ from 2 drops it, so
-                        ' 7 gives "7 " & name. Read_GameNumDay_XYmarks uses Val to read this
-                        ' leading number back.
+                        ' game 7 of day 3 gives "7 3". Read_GameNumDay_XYmarks reads the number
+                        ' before the space back.
                         l.Text = Mid$(Str$(GameNumDay(GameNoSub01, 0)), 2) & " " & TochniaW2(GameNumDay(GameNoSub01, 1) - 1, GameNumDay(GameNoSub01, 0), 14)
-                        ' Field 14 is the game name. Field 16 equal to "100" marks a featured
-                        ' game, which is shown in red.
+                        ' Field 14 is the day (Form55.ReadLineFileByDay). Field 16 equal to "100"
+                        ' marks a featured game, which is shown in red.
                         If TochniaW2(GameNumDay(GameNoSub01, 1) - 1, GameNumDay(GameNoSub01, 0), 16) = "100" Then
                             l.ForeColor = Color.Red
                         Else
@@ -349,9 +349,9 @@ Partial Public Class Form58
                 LabelNo += 1
                 If LabelNo - WlabelBeforeGame1 >= 1 And LabelNo - WlabelBeforeGame1 <= 32 Then
                     ControlNum += 1
-                    ' Val reads the leading number of "7 name". "#", or a label with no leading
-                    ' number, gives 0, which means no game.
-                    GameNumDay(ControlNum, 0) = Val(l.Text)
+                    ' The game is the label's text before its space ("7 3": game 7, day 3); Val
+                    ' would read on past the space. "#" gives 0, which means no game.
+                    GameNumDay(ControlNum, 0) = Val(Split(l.Text)(0))
                 End If
             End If
             ' Stops once past the last game label, because later labels are not slots.

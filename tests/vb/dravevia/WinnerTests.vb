@@ -75,7 +75,8 @@ Public Class WinnerTests
     End Sub
 
     ' The programme button turns the internet on and reads the week's programme: Form55 shows
-    ' today's games with their prices, and a game button opens Form59 on that game of the day.
+    ' today's games with their prices, and a game button opens Form59 on that game of the day,
+    ' which puts its 1, X or 2 on the slip or takes it off.
     <Fact>
     Public Sub WeekProgrammeFromTheServerShowsInForm55AndItsGameOpensForm59()
         Dim f As Form58 = Winner()
@@ -104,6 +105,25 @@ Public Class WinnerTests
         Assert.True(game.Visible)
         Assert.Equal("7 " & day, game.Label1.Text)
         Assert.Equal(day, game.Label5.Text)
+        ' Game 7 is on the slip with its 1: its X goes on too, and the refresh writes game 7 back.
+        Assert.True(game.Button4.Visible And game.CheckBox1.Checked)
+        DraveviaTests.Click(game.CheckBox2)
+        Assert.True(Mark(f, 1, 7).Checked And Not game.Visible)
+        DraveviaTests.Press(f.Button2, 4000)
+        Assert.Equal({7, 1, 1}, {Stored(1, 9), Stored(1, 8), Stored(1, 7)})
+        ' Button4 takes it off the slip; a game not on it goes on with the mark chosen.
+        f = dravevia.My.MyProject.Forms.Form58
+        Dim gameButton = Function() As Form59
+                             DraveviaTests.Click(f.Controls.OfType(Of Button)().First(Function(b) b.Text = "7"))
+                             Return dravevia.My.MyProject.Forms.Form59
+                         End Function
+        DraveviaTests.Press(gameButton().Button4)
+        Assert.Equal("#", f.Label33.Text)
+        game = gameButton()
+        Assert.False(game.Button4.Visible)
+        DraveviaTests.Click(game.CheckBox3)
+        Assert.Equal("7 " & day, f.Label33.Text)
+        Assert.True(Mark(f, 1, 6).Checked And Mark(f, 1, 18 - CInt(day)).Checked)
         ' The internet button turns the internet off again: the programme goes.
         DraveviaTests.Press(f.Button9, 1500)
         Assert.Equal(0, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "InterNet", Nothing))
