@@ -69,6 +69,7 @@ Public Class SystemsTests
         Dim shown = Rows(systems)
         ' 8 games, every 7 of them: 8 lines first; the last games are 33.
         Assert.Equal("8,7,7,8", shown(0))
+        Assert.True(DraveviaTests.Drawn(systems, 1, 0))
         Assert.StartsWith("33,", shown.Last())
     End Sub
 
@@ -79,6 +80,7 @@ Public Class SystemsTests
         Assert.Equal("3,2,2,3", shown(0))
         Assert.Equal("4,2,2,6", shown(1))
         Assert.Equal("4,3,2,2", shown(2))
+        Assert.True(DraveviaTests.Drawn(tables, 1, 0))
     End Sub
 
     <Fact>

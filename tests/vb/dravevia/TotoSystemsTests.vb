@@ -94,6 +94,7 @@ Public Class TotoSystemsTests
         DraveviaTests.Press(tables.Button1)
         Dim two As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value = "2" And r.Cells(1).Value = "0")
         Assert.Equal({"9", "3", "3"}, {CStr(two.Cells(2).Value), CStr(two.Cells(3).Value), CStr(two.Cells(4).Value)})
+        Assert.True(DraveviaTests.Drawn(tables, 1, 0))
         DraveviaTests.Press(tables.Button2)
         Assert.Equal(4, grid.ColumnCount)
         Assert.True(grid.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Value = "0" And r.Cells(1).Value = "3" And r.Cells(2).Value = "1" And r.Cells(3).Value = "2"))
