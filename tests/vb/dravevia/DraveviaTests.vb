@@ -436,6 +436,8 @@ Public Class InternetTests
     Public Sub CommentIsSentUnlessEmpty()
         Dim main As Form1 = Connected()
         Station = "12345"
+        File.WriteAllText("c:\turbo\NewBmp", "")
+        DraveviaTests.Pump(1500)
         DraveviaTests.Press(main.Button2)
         Dim screen As comments = dravevia.My.MyProject.Forms.comments
         screen.Button1.PerformClick()
