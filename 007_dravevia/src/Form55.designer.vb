@@ -153,6 +153,7 @@ Partial Class Form55
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.RowHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.DataGridView1.DefaultCellStyle.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.DataGridView1.ShowCellToolTips = False
         Me.DataGridView1.Size = New System.Drawing.Size(1017, 297)
         Me.DataGridView1.TabIndex = 31
@@ -182,6 +183,7 @@ Partial Class Form55
         DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView2.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.DataGridView2.DefaultCellStyle.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.DataGridView2.ShowCellToolTips = False
         Me.DataGridView2.Size = New System.Drawing.Size(1017, 209)
         Me.DataGridView2.TabIndex = 32

@@ -80,6 +80,7 @@ Public Class TotoSystemsTests
         Dim summary As DataGridView = dravevia.My.MyProject.Forms.Form47.DataGridView1
         Assert.Equal(1, summary.RowCount)
         Assert.Equal({"3", "2", "1", CStr(tbl(1, 3, 2, 1))}, Enumerable.Range(1, 4).Select(Function(c) CStr(summary.Rows(0).Cells(c).Value)))
+        Assert.True(DraveviaTests.Drawn(dravevia.My.MyProject.Forms.Form47, 0, 1))
     End Sub
 
     <Fact>

@@ -87,6 +87,7 @@ Public Class WinnerTests
         Assert.True(dravevia.My.MyProject.Forms.Form55.Visible)
         Assert.Equal({"31-12-99", "20:00", "7", "ליגת העל", "מכבי - הפועל", "1.85", "3.10", "3.60"}, Enumerable.Range(0, 8).Select(Function(c) CStr(grid.Rows(6).Cells(c).Value)))
         Assert.Equal(day, grid.Rows(6).Cells(15).Value)
+        Assert.True(DraveviaTests.Drawn(dravevia.My.MyProject.Forms.Form55, 6, 4))
         Assert.Equal(3.1!, Lines2(CInt(day) - 1, 7, 2))
         ' A click on the game's "1" puts it on the slip with its day, in place of game 1 that the
         ' programme lacks; game 8 may not join it.
