@@ -185,7 +185,8 @@ Public Class Form50
         Next hit5
 
 
-        DataGridView1.RowCount = SortMax
+        ' The new row at the end shows no value, so it comes after the SortMax rows.
+        DataGridView1.RowCount = SortMax + 1
         For i = 0 To SortMax - 1
             DataGridView1.Rows(i).Cells(0).Value = gArr(i, 0)
             DataGridView1.Rows(i).Cells(1).Value = gArr(i, 1)

@@ -102,14 +102,39 @@ Module Module1
                 best = Math.Min(best, SystemLines(n1, k, t1, p) + SystemLines(n - n1, k, t + 1 - t1, p))
             Next
         Next
-        If n <= 16 AndAlso Binomial(n, k) * Binomial(n, t) <= 40000 Then best = Math.Min(best, GreedyLines(n, k, t, p))
+        If n <= 16 AndAlso Binomial(n, k) * Binomial(n, t) <= 40000 Then best = Math.Min(best, GreedyLines(n, k, t, p).Count)
         LinesFound(key) = best
         Return best
     End Function
 
+    ' The lines that SystemLines counts, as bit masks of the n (bit 0 the first): the first of its
+    ' choices that gives its number. A line of fewer than k (a part smaller than a line) holds the
+    ' whole part.
+    Private Function LinesOf(ByVal n As Integer, ByVal k As Integer, ByVal t As Integer, ByVal p As Integer) As List(Of Integer)
+        Dim best As Long = SystemLines(n, k, t, p), lines As New List(Of Integer)
+        If t > n Then Return lines
+        If p <= 0 Or k >= n Or k - (n - t) >= p Then lines.Add((1 << Math.Min(k, n)) - 1) : Return lines
+        If t = k And p = k Then Return Enumerable.Range(0, 1 << n).Where(Function(m) Bits(m) = k).ToList()
+        If SystemLines(n - 1, k, t, p) + SystemLines(n - 1, k - 1, t - 1, p - 1) = best Then
+            lines = LinesOf(n - 1, k, t, p)
+            lines.AddRange(LinesOf(n - 1, k - 1, t - 1, p - 1).Select(Function(m) m Or 1 << (n - 1)))
+            Return lines
+        End If
+        For n1 As Integer = 1 To n - 1
+            For t1 As Integer = 1 To t
+                If SystemLines(n1, k, t1, p) + SystemLines(n - n1, k, t + 1 - t1, p) = best Then
+                    lines = LinesOf(n1, k, t1, p)
+                    lines.AddRange(LinesOf(n - n1, k, t + 1 - t1, p).Select(Function(m) m << n1))
+                    Return lines
+                End If
+            Next
+        Next
+        Return GreedyLines(n, k, t, p)
+    End Function
+
     ' Takes line after line the one that meets most of the t-sets not yet met in p.
-    Private Function GreedyLines(ByVal n As Integer, ByVal k As Integer, ByVal t As Integer, ByVal p As Integer) As Long
-        Dim lines As New List(Of Integer), sets As New List(Of Integer)
+    Private Function GreedyLines(ByVal n As Integer, ByVal k As Integer, ByVal t As Integer, ByVal p As Integer) As List(Of Integer)
+        Dim lines As New List(Of Integer), sets As New List(Of Integer), chosen As New List(Of Integer)
         For m As Integer = 0 To (1 << n) - 1
             If Bits(m) = k Then lines.Add(m)
             If Bits(m) = t Then sets.Add(m)
@@ -124,13 +149,13 @@ Module Module1
             Next
             gain(i) = meets(i).Count
         Next
-        Dim left As Integer = sets.Count, count As Long = 0
+        Dim left As Integer = sets.Count
         Do While left > 0
             Dim top As Integer = 0
             For i As Integer = 1 To lines.Count - 1
                 If gain(i) > gain(top) Then top = i
             Next
-            count += 1
+            chosen.Add(lines(top))
             For Each j As Integer In meets(top)
                 If Not done(j) Then
                     done(j) = True : left -= 1
@@ -138,11 +163,11 @@ Module Module1
                 End If
             Next
         Loop
-        Return count
+        Return chosen
     End Function
 
     Private Function Bits(ByVal m As Integer) As Integer
-        Do While m <> 0 : Bits += m And 1 : m >>= 1 : Loop
+        Do While m <> 0 : Bits += 1 : m = m And (m - 1) : Loop
     End Function
 
     Private Function Binomial(ByVal n As Integer, ByVal k As Integer) As Long
@@ -150,11 +175,63 @@ Module Module1
         For i As Integer = 1 To k : Binomial = Binomial * (n - k + i) \ i : Next
     End Function
 
-    ' The first record of the system's analysis in c:\turbo007\tmp.msg (Form50). Neither the file
-    ' nor the order of its systems ships with the code, so there is none: Form50 shows its notice.
+    ' The most work an analysis is worked out with (the draws of the g times the lines and the
+    ' classes), about a second: a larger system has none, and Form50 shows its notice.
+    Const NituhWork As Long = 80000000
+    Private NituhOf As String = ""
+
+    ' The first record of the system's analysis in c:\turbo007\tmp.msg (Form50): 1 when Nituh
+    ' wrote it last, else 0.
     Public Function FirstRecNituh(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer) As Integer
-        Return 0
+        Return IIf(NituhOf = g & "," & Sign & "," & Gase & "," & get1, 1, 0)
     End Function
+
+    ''' <summary>
+    ''' Works out the analysis of the system from its lines (LinesOf, a short line filled up with
+    ''' the first numbers it lacks) into c:\turbo007\tmp.msg from record 1, a 5-byte record for
+    ''' each h hits of the g and each class c from 0 to the smaller of h and Sign, in Form50's order:
+    ''' the percent (cut down) of the h of the g at which a line holds c of them or more, then the
+    ''' fewest and the most such lines (2 bytes each, low byte first).
+    ''' </summary>
+    Public Sub Nituh(ByVal g As Integer, ByVal Sign As Integer, ByVal Gase As Integer, ByVal get1 As Integer)
+        Dim h, c, w, FreeFl As Integer
+        NituhOf = ""
+        If (FirstRecNew(g, Sign, Gase, get1, 1) + Sign) * 2 ^ g > NituhWork Then Exit Sub
+        Dim Lines As List(Of Integer) = LinesOf(g, Sign, Gase, get1)
+        For i As Integer = 0 To Lines.Count - 1
+            For j As Integer = 0 To g - 1
+                If Bits(Lines(i)) < Sign Then Lines(i) = Lines(i) Or 1 << j
+            Next
+        Next
+        Dim Sets(g, Sign), Least(g, Sign), Most(g, Sign), Held(Sign) As Integer
+        For h = 0 To g
+            For c = 0 To Sign : Least(h, c) = Lines.Count : Next
+        Next
+        For Draw As Integer = 0 To (1 << g) - 1
+            h = Bits(Draw)
+            Array.Clear(Held, 0, Sign + 1)
+            For Each m As Integer In Lines : Held(Bits(Draw And m)) += 1 : Next
+            w = 0
+            For c = Sign To 0 Step -1
+                w += Held(c)
+                If c <= h Then
+                    If w > 0 Then Sets(h, c) += 1
+                    Least(h, c) = Math.Min(Least(h, c), w) : Most(h, c) = Math.Max(Most(h, c), w)
+                End If
+            Next
+        Next
+        FreeFl = FreeFile()
+        FileOpen(FreeFl, "c:\turbo007\tmp.msg", OpenMode.Random, , , 5)
+        w = 0
+        For h = 0 To g
+            For c = 0 To Math.Min(h, Sign)
+                w += 1
+                FilePut(FreeFl, Chr256(100 * Sets(h, c) \ Binomial(g, h)) & Chr256(Least(h, c) Mod 256) & Chr256(Least(h, c) \ 256) & Chr256(Most(h, c) Mod 256) & Chr256(Most(h, c) \ 256), w, True)
+            Next
+        Next
+        FileClose(FreeFl)
+        NituhOf = g & "," & Sign & "," & Gase & "," & get1
+    End Sub
 
     ' The size of the image (bytes 3 to 6, low byte first): the record starts after it.
     Public Function RecordAt(ByVal FreeFl As Integer) As Integer

@@ -66,10 +66,11 @@ Public Class DraveviaTests
         Pump(200)
     End Sub
 
-    ' A click on a cell of a grid, as the mouse gives it: the cell turns current, then CellClick.
-    Friend Shared Sub CellClick(grid As DataGridView, row As Integer, column As Integer)
+    ' A click on a cell of a grid, as the mouse gives it: the cell turns current, then CellClick
+    ' (or the event named, such as CellDoubleClick).
+    Friend Shared Sub CellClick(grid As DataGridView, row As Integer, column As Integer, Optional happens As String = "CellClick")
         grid.CurrentCell = grid.Rows(row).Cells(column)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+        GetType(DataGridView).GetMethod("On" & happens, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
     Private Shared Function Shown(name As String) As Boolean

@@ -34,9 +34,9 @@ Public Class SystemsTests
     End Function
 
     ' Clicks row r of the screen's list, as the mouse does.
-    Private Shared Sub Choose(screen As Form, r As Integer)
+    Private Shared Sub Choose(screen As Form, r As Integer, Optional happens As String = "CellClick")
         Dim grid = screen.Controls.Find("DataGridView1", True).OfType(Of DataGridView)().First()
-        DraveviaTests.CellClick(grid, r, 0)
+        DraveviaTests.CellClick(grid, r, 0, happens)
         DraveviaTests.Pump(500)
     End Sub
 
@@ -97,6 +97,21 @@ Public Class SystemsTests
         ' The slip is written and opens again with boxes 3 (guess) and 2 (get) of the options.
         winner = Screen("Form58")
         Assert.Equal({2, 3}, Enumerable.Range(1, 20).Where(Function(i) Marks(winner)(i - 1).Checked).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub WinnerSystemIsAnalysedFromItsLines()
+        Editor("Form58", 50001, 50002)
+        Dim systems = Press(dravevia.My.MyProject.Forms.Form1, "Button43", "Form48")
+        Dim shown = Rows(systems)
+        Assert.Equal("ווינר", systems.Controls("Label1").Text)
+        ' 4 games, guess 3, get 2, 2 a line: the lines {1,2} and {3,4}. 2 right are a line in 2 of
+        ' their 6 pairs (33%), 3 right hold one line, 4 both; Form50 lists the whole lines.
+        Choose(systems, Array.IndexOf(shown, "4,3,2,2,2"), "CellDoubleClick")
+        Assert.Equal({"2,2,33, 0 - 1", "3,2,100, 1 - 1", "4,2,100, 2 - 2"}, Rows(Screen("Form50")))
+        ' The last system, 33 games, is too much work: Form50 keeps its notice.
+        Choose(systems, shown.Length - 1, "CellDoubleClick")
+        Assert.True(Screen("Form50").Controls("Label2").Visible)
     End Sub
 
     <Fact>
