@@ -54,7 +54,8 @@ Public Class Form50
             DataGridView2.Rows(0).Cells(ltr).Style.ForeColor = Color.Red
         Next ltr
 
-        DataGridView2.Rows(0).Height = 20
+        ' A row of 21: Mono draws no text in a cell lower than a whole line of the font.
+        DataGridView2.Rows(0).Height = 21
         DataGridView2.DefaultCellStyle.Font = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point)
         DataGridView2.RowHeadersVisible = False
         DataGridView2.EnableHeadersVisualStyles = False

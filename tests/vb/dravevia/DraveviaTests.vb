@@ -73,13 +73,14 @@ Public Class DraveviaTests
         GetType(DataGridView).GetMethod("On" & happens, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
-    ' Whether the screen's list draws the text of cell (row, column), as on the screen: dark pixels in the cell.
-    Friend Shared Function Drawn(screen As Form, row As Integer, column As Integer) As Boolean
-        Dim grid = screen.Controls.Find("DataGridView1", True).OfType(Of DataGridView)().First()
+    ' Whether the screen's list draws the text of cell (row, column), as on the screen: dark or red
+    ' pixels in the cell.
+    Friend Shared Function Drawn(screen As Form, row As Integer, column As Integer, Optional list As String = "DataGridView1") As Boolean
+        Dim grid = screen.Controls.Find(list, True).OfType(Of DataGridView)().First()
         Dim shot As New Bitmap(grid.Width, grid.Height)
         grid.DrawToBitmap(shot, New Rectangle(Point.Empty, grid.Size))
         Dim cell As Rectangle = grid.GetCellDisplayRectangle(column, row, False)
-        Return Enumerable.Range(cell.Left, cell.Width).Any(Function(x) Enumerable.Range(cell.Top, cell.Height).Any(Function(y) shot.GetPixel(x, y).GetBrightness() < 0.3))
+        Return Enumerable.Range(cell.Left, cell.Width).Any(Function(x) Enumerable.Range(cell.Top, cell.Height).Any(Function(y) shot.GetPixel(x, y).GetBrightness() < 0.55))
     End Function
 
     Private Shared Function Shown(name As String) As Boolean

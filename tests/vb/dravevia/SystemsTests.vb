@@ -111,6 +111,7 @@ Public Class SystemsTests
         ' their 6 pairs (33%), 3 right hold one line, 4 both; Form50 lists the whole lines.
         Choose(systems, Array.IndexOf(shown, "4,3,2,2,2"), "CellDoubleClick")
         Assert.Equal({"2,2,33, 0 - 1", "3,2,100, 1 - 1", "4,2,100, 2 - 2"}, Rows(Screen("Form50")))
+        Assert.True(DraveviaTests.Drawn(Screen("Form50"), 0, 0, "DataGridView2"))
         ' The last system, 33 games, is too much work: Form50 keeps its notice.
         Choose(systems, shown.Length - 1, "CellDoubleClick")
         Assert.True(Screen("Form50").Controls("Label2").Visible)
