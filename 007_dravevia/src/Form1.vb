@@ -403,7 +403,7 @@ Public Class Form1
     End Function
 
     ''' <summary>The game that row 1 of the program marks, as Form35 names it.</summary>
-    Private Function LotoGame() As String
+    Friend Function LotoGame() As String
         LotoGame = ""
         If XYmarks(8, 1) Or XYmarks(9, 1) Or XYmarks(10, 1) Or XYmarks(11, 1) Then LotoGame = "קינו"
         If XYmarks(16, 1) Or XYmarks(17, 1) Then LotoGame = "777"

@@ -33,10 +33,10 @@ Public Class Form48
         If Form9.Visible Then Label1.Text = "מיליונר" : SignFrom = 4 : SignTo = SignMax
         If Form35.Visible Then
             Form35.UpdateData()
-            If XYmarks(8, 1) Or XYmarks(9, 1) Or XYmarks(10, 1) Or XYmarks(11, 1) Then Label1.Text = "קינו" : SignFrom = 7 : SignTo = 9
-            If XYmarks(16, 1) Or XYmarks(17, 1) Then Label1.Text = "777" : SignFrom = 7 : SignTo = 9
-            If XYmarks(22, 1) Then Label1.Text = "דאבל" : SignFrom = 5 : SignTo = 12
-            If XYmarks(27, 1) Then Label1.Text = "לוטו" : SignFrom = 5 : SignTo = 12
+            ' The game that row 1 marks, as Form1 names it; Form50 names the Double "דאבל".
+            Label1.Text = Replace(Form1.LotoGame(), "דאבל לוטו", "דאבל")
+            If Label1.Text = "קינו" Or Label1.Text = "777" Then SignFrom = 7 : SignTo = 9
+            If Label1.Text = "דאבל" Or Label1.Text = "לוטו" Then SignFrom = 5 : SignTo = 12
         End If
         DataGridView1.ColumnCount = 5
         DataGridView1.Columns(0).Name = "בשיטה"
@@ -49,9 +49,10 @@ Public Class Form48
             For g = Sign + 1 To gMax
                 For get1 = IIf(Label1.Text = "ווינר", Sign, Get1Min) To Sign
                     For Gase = get1 To GaseMax
-                        If FirstRecNew(g, Sign, Gase, get1, 1) Then
+                        Dim Lines As Integer = FirstRecNew(g, Sign, Gase, get1, 1)
+                        If Lines Then
                             Systems.Add(New DataGridViewRow)
-                            Systems.Last().CreateCells(DataGridView1, g, Gase, get1, Sign, FirstRecNew(g, Sign, Gase, get1, 1))
+                            Systems.Last().CreateCells(DataGridView1, g, Gase, get1, Sign, Lines)
                         End If
                     Next
                 Next
