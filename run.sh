@@ -43,4 +43,4 @@ if [ "$1" = chain ]; then
 fi
 # On a display of one's own (DISPLAY set) the window can be looked at; else a new Xvfb.
 if [ -n "$DISPLAY" ]; then exec mono "c:/turbo007/$1.exe" "${@:2}"; fi
-exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "c:/turbo007/$1.exe" "${@:2}"
+exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "c:/turbo007/$1.exe" "${@:2}"

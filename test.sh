@@ -1,6 +1,7 @@
 #!/bin/bash
 # Builds all parts and runs the tests under Xvfb, in a fresh temporary folder, with a fresh HOME
-# for each test project (the registry lives under $HOME/.mono/registry).
+# for each test project (the registry lives under $HOME/.mono/registry). Xvfb does not reset when
+# its last client leaves: a program started just then could not open the display.
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$root/turbo.slnx" -nologo -v q
@@ -10,7 +11,7 @@ cd "$tmp"
 status=0
 for t in $(find "$root/tests" -path "*/bin/Debug/net48/*Tests.exe"); do
   home=$(mktemp -d -p "$tmp")
-  HOME=$home xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
+  HOME=$home xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
   [ "${PIPESTATUS[0]}" = 0 ] || status=1
 done
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$tmp/out.txt" | tr -dc '0-9,\n' |

@@ -7,8 +7,12 @@ Public Class ServiceFilesTests
     ' Answers the modal dialogs that open next, one text each (Nothing: only accept): typed into the
     ' dialog's box (Mono's file dialogs: the editable ComboBox of the file name; InputBox: its
     ' TextBox), then its AcceptButton is clicked. Dialogs still open after 10 seconds are cancelled,
-    ' so a test cannot hang.
+    ' so a test cannot hang. Mono's file dialogs open in the folder the last one left (its setting
+    ' LastFolder), here an empty one: of the images in a folder they make thumbnails in a thread of
+    ' their own, which can end the process when the dialog closes.
     Friend Shared Sub Answer(ParamArray texts As String())
+        Dim config As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+        config.GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Directory.CreateDirectory("dialogs").FullName})
         Dim answered As New List(Of Form)
         Dim deadline As Date = Now.AddSeconds(10)
         Dim watch As New Timer With {.Interval = 100}
@@ -30,28 +34,15 @@ Public Class ServiceFilesTests
     End Sub
 
     Private Shared Sub Reply(dialog As Form, texts As String(), answered As List(Of Form))
-        ' Mono's file dialog makes thumbnails of the images it lists in a thread that holds a lock
-        ' while it waits for this one; closing the dialog waits for that lock, so it is taken first.
-        Dim view As Control = Controls(dialog).FirstOrDefault(Function(c) c.GetType().Name = "MWFFileView")
-        Dim thumbnails As Object = If(view Is Nothing, Nothing, Field(Field(view, "thumbCreator"), "lockobject"))
-        If thumbnails IsNot Nothing AndAlso Not Threading.Monitor.TryEnter(thumbnails) Then Exit Sub
-        Try
-            If texts Is Nothing Then
-                dialog.DialogResult = DialogResult.Cancel
-            Else
-                answered.Add(dialog)
-                Dim box As Control = Controls(dialog).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
-                If box IsNot Nothing Then box.Text = texts(answered.Count - 1)
-                dialog.AcceptButton.PerformClick()
-            End If
-        Finally
-            If thumbnails IsNot Nothing Then Threading.Monitor.Exit(thumbnails)
-        End Try
+        If texts Is Nothing Then
+            dialog.DialogResult = DialogResult.Cancel
+        Else
+            answered.Add(dialog)
+            Dim box As Control = Controls(dialog).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+            If box IsNot Nothing Then box.Text = texts(answered.Count - 1)
+            dialog.AcceptButton.PerformClick()
+        End If
     End Sub
-
-    Private Shared Function Field(owner As Object, name As String) As Object
-        Return If(owner Is Nothing, Nothing, owner.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner))
-    End Function
 
     Private Shared Function Controls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
