@@ -1034,7 +1034,7 @@ ToAdd:
                                 Dat5 = Asc(V)
                             End If
 
-                            If Dat5 > Dat4 + 20 And Dat5 > Dat6 + 20 _
+                            If NoLevel = 3 And Dat5 > Dat4 + 20 And Dat5 > Dat6 + 20 _
                                 And Dat4 < 200 And Dat6 < 200 Then
                                 NoMarks = NoMarks + 1
                                 If NoMarks > 3 Then
