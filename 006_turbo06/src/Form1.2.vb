@@ -170,7 +170,11 @@ Partial Public Class Form1
             Dim pn As String
             Dim Pid As Integer
             pn = "c:\turbo007\turbo06b.exe"
-            Pid = Shell(pn, AppWinStyle.NormalFocus, False)
+            Try
+                Pid = Shell(pn, AppWinStyle.NormalFocus, False)
+            Catch ex As Exception
+                MsgBox("c:\turbo007\turbo06b.exe חסר ")
+            End Try
 
             pn = "c:\turbo007\dravevia.exe """ & PathName & """"
             Dim fileExists As Boolean = System.IO.File.Exists("c:\turbo007\dravevia.exe")
