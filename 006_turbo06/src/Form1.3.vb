@@ -594,12 +594,12 @@ Partial Public Class Form1
             Next j
             cy = 1
             ' Each position with a mark in its last three columns gets a row of its own from
-            ' row 2 on. Only 32 rows fit. A 33rd leaves through Exit Sub, so the closing,
-            ' renaming and counting at the end do not run for this file.
+            ' row 2 on. Only 32 rows fit. A 33rd ends the loop, and positions past it are
+            ' not written.
             For i = 1 To 360
                 If Bits256(5, i) Or Bits256(6, i) Or Bits256(7, i) Then
                     cy = cy + 1
-                    If cy > 33 Then Exit Sub
+                    If cy > 33 Then Exit For
                     For cx = 5 To 8
                         XYmarks(cx, cy) = Bits256(cx - 1, i)
                     Next cx
