@@ -26,6 +26,7 @@ Partial Public Class Form1
         ' All the position arithmetic below depends on this.
         FreeFl = FreeFile()
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
+        Try
 
         ' Bytes 1 and 2 of a BMP file must be "B" and "M".
         FileGet(FreeFl, ByteReadStr, 1, True)
@@ -746,6 +747,7 @@ Partial Public Class Form1
                 ' XYcordinat(63, 1) is a reference row 283.5 mm below the anchor. The column
                 ' of its reddish pixel becomes MarkXLow for the skew.
                 VerPixel = XYcordinat(0, 1) + CInt(VerticalPixelsPerMlimeter * 283.5)
+                If VerPixel > HightPixels Then Exit Do
                 XYcordinat(63, 1) = VerPixel
                 P1 = HorizPixelsPerMlimeter * 2
                 P2 = HorizPixelsPerMlimeter * 30
@@ -939,7 +941,7 @@ Partial Public Class Form1
 
                         End If
                     Next
-                    If (MarkXLow - MarkXHigh < 3 And MarkXLow - MarkXHigh > -3) Then
+                    If MarkXLow = 0 Or MarkXHigh = 0 Or (MarkXLow - MarkXHigh < 3 And MarkXLow - MarkXHigh > -3) Then
 
                     Else
                         ' x drift between the two reference rows divided by their y distance.
@@ -1114,7 +1116,7 @@ Partial Public Class Form1
 
                         End If
                     Next
-                    If (MarkXLow - MarkXHigh < 3 And MarkXLow - MarkXHigh > -3) Then
+                    If MarkXLow = 0 Or MarkXHigh = 0 Or (MarkXLow - MarkXHigh < 3 And MarkXLow - MarkXHigh > -3) Then
 
                     Else
                         Level1 = (MarkXLow - MarkXHigh) / (XYcordinat(63, 1) - XYcordinat(4, 1))
@@ -1313,6 +1315,7 @@ Start:
             Xe = jjj - CInt(VerticalPixelsPerMlimeter * 95) * WidthBytes
             For YeNext = FirstY To LastY
                 Ey = 0
+                Exc = ((FileSize - jjj) \ WidthBytes) + 1
                 ' Step -WidthBytes moves one row down per step.
                 For i = jjj To Xe Step -WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
@@ -2349,5 +2352,9 @@ Baky:
         ' Every path that reaches Baky closes the file here; the early exits close it
         ' themselves.
         FileClose(FreeFl)
+        Catch
+            FileClose(FreeFl)
+            Throw
+        End Try
     End Sub
 End Class
