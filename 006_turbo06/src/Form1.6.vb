@@ -153,10 +153,10 @@ End Sub
             ' With no match both values are 50000, so LookForFiles looks for tmp50000.bmp.
             FirstScan = 50000 : LastScan = 50000
         Else
-            NoOffFiles = NoOffFiles + 1
             FirstDotI = InStr(NameFinded, ".")
             If Mid(NameFinded, 1, 3) <> GroupOfFile Or FirstDotI < 5 Or Mid(NameFinded, FirstDotI + 1, 3) <> "bmp" Then
             Else
+                NoOffFiles = NoOffFiles + 1
                 If Val(Mid(NameFinded, 4, FirstDotI - 4)) > LastScan Then LastScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
                 If Val(Mid(NameFinded, 4, FirstDotI - 4)) < FirstScan Then FirstScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
             End If
@@ -472,6 +472,8 @@ End Sub
                         ' test.
                         If XCords(XCordCounter + 4, 2) - XCords(XCordCounter, 2) > 60 Then
                             XFoundedCordinat = XCordCounter
+                            OffsetOfLine = CheckOffset - CInt(HorizPixelsPerMlimeter * 2) * 3
+                            XCordCounter = XCordCounter - CInt(HorizPixelsPerMlimeter * 2) + 1
                             CheckOffset = CheckOffsetBackWard
                         End If
                     End If
