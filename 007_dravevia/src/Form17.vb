@@ -39,6 +39,8 @@ Public Class Form17
         Dim responseStream As IO.Stream = response.GetResponseStream
         Dim sr As StreamReader = New StreamReader(responseStream)
         GetDirectoryListing = sr.ReadToEnd
+        sr.Close()
+        response.Close()
     End Function
     ''' <summary>
     ''' Returns False only for a URI that is not ftp. A server refusal makes GetResponse throw
@@ -97,9 +99,9 @@ Public Class Form17
             NewFile = "bmp" & Str(FirstScan) & ".bmp"
         End If
         Dim intarnet As Integer
-        ' Rebuilds the file number from the list text. The first 11 characters hold the padded
-        ' offset written by BringNamesFromFiles. An offset of 7 gives int50007.bmp.
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+        ' Rebuilds the file number from the list text. All but its last 66 characters hold the
+        ' padded offset written by BringNamesFromFiles. An offset of 7 gives int50007.bmp.
+        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before
@@ -306,7 +308,7 @@ Public Class Form17
             Exit Sub
         End If
         Dim intarnet As Integer
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before
@@ -365,7 +367,7 @@ Public Class Form17
             NewFile = "bmp" & Str(FirstScan) & ".bmp"
         End If
         Dim intarnet As Integer
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before
@@ -373,9 +375,9 @@ Public Class Form17
         End If
         Try
             My.Computer.FileSystem.CopyFile(PathName & "\" & FileName, PathName & "\" & NewFile)
+            ' The count is raised only when the copy went through.
+            PlansInFlow = PlansInFlow + 1
         Catch : End Try
-        ' The count is raised after the Try, whether or not the copy went through.
-        PlansInFlow = PlansInFlow + 1
         Form1.Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") " & "תוכניות בזרימה"
         Tmr1.Interval = 100
         Tmr1.Start()
@@ -949,11 +951,16 @@ Public Class Form17
                 Titlestr = Mid(listdir, jj, 14)
                 Dim theUri As Uri = New Uri(Ftp2Plans & Titlestr)
                 ' Delete the file on the server and display the status.
-                If DeleteFileOnServer(theUri) = False Then
+                Try
+                    If DeleteFileOnServer(theUri) = False Then
+                        Label7.Visible = True
+                        Form1.Gong()
+                    Else
+                    End If
+                Catch ex As Exception
                     Label7.Visible = True
                     Form1.Gong()
-                Else
-                End If
+                End Try
             Next
         End If
     End Sub
