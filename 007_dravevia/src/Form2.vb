@@ -25,6 +25,7 @@ Public Class Form2
         End If
 
         'Move Top
+        BringList2("bmp")
         FirstScan = FirstScan - 1
         If FirstScan >= 0 Then
             ' Str puts a leading space before non-negative numbers, and Mid(...,2) strips it.
@@ -412,6 +413,7 @@ Public Class Form2
                 If Mid(CHR, 1, 3) <> GroupOfFile Or I < 5 Or _
                   Mid(CHR, I + 1, 3) <> "bmp" Then
                 Else
+                    If GroupOfFile = "don" Then BringNamesFromFiles(CHR)
                     If Val(Mid(CHR, 4, I - 4)) > LastScan Then
                         LastScan = Val(Mid(CHR, 4, I - 4))
                     End If
