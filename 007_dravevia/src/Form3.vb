@@ -171,6 +171,10 @@ Public Class Form3
                 End If
 
             Catch
+                Label9.Text = "מספר לקוח לא קיים, נקבע מספר חדש"
+                Form1.Gong()
+                Mid(InfFromFile, 48) = "המספר מהטופס לא קיים, נקבע מספר חדש"
+                ClientNo = 0
             End Try
 
         End If
