@@ -167,6 +167,7 @@ NEXT_PAIR:
 
         FreeFl = FreeFile()
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
+        Try
         Stri2 = " "
         I9 = ""
         For I1 = 3 To 6
@@ -509,8 +510,10 @@ LABEL_TOTO_BAD:
             I1 = I1 + 1
             FilePut(FreeFl, Mid(Stri1, LoopFree, 1), I1, True)
         Next LoopFree
+        Finally
         Call FileClose(FreeFl)
         Call FileClose(ST)
+        End Try
 
     End Sub
 
