@@ -248,10 +248,10 @@ NextPair:
         ' one. A longer starting value would change every read.
         FileGet(FreeFl, OneChr1Len, 1, True)    'Get one char to test length
 
-        If OneChr1Len <> "B" Then FileName = "" : FileIsEvenConverted = 0
+        If OneChr1Len <> "B" Then FileName = "" : FileIsEvenConverted = 0 : FileClose(FreeFl) : Exit Sub
         FileGet(FreeFl, OneChr1Len, 2, True)    'Get one char to test length
 
-        If OneChr1Len <> "M" Then FileName = "" : FileIsEvenConverted = 0
+        If OneChr1Len <> "M" Then FileName = "" : FileIsEvenConverted = 0 : FileClose(FreeFl) : Exit Sub
 
         StringForInteger = ""
         For NoOfKvutza = 3 To 6
@@ -436,11 +436,11 @@ NextPair:
         OneKvutzaInXY = 0
 
         For Each ctl As Control In Me.Controls
-            If ctl.GetType() Is GetType(checkboxC) Then
+            If ctl.GetType() Is GetType(checkboxC) And WidthInc > 0 Then
                 OneKvutzaInXY += 1
                 ' On load each row holds WidthInc boxes taken in Me.Controls order, so that order
-                ' decides which box shows which mark. With type 0, WidthInc is 0 and every box
-                ' starts a new row.
+                ' decides which box shows which mark. With type 0, WidthInc is 0 and no box is
+                ' loaded.
                 If OneKvutzaInXY > WidthInc Then NoOfKvutza += 1 : OneKvutzaInXY = 1
                 If XYmarks(OneKvutzaInXY, NoOfKvutza) Then
                     Dim CB As checkboxC = CType(ctl, checkboxC)
