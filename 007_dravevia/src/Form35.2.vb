@@ -181,11 +181,12 @@ Partial Public Class Form35
         ' A record length of 1 makes each record number a 1-based byte position, so FileGet and
         ' FilePut address single bytes.
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
+        Try
         FileChar = " "
         FileGet(FreeFl, FileChar, 1, True)
-        If FileChar <> "B" Then FileName = "" : BoxVers = 0
+        If FileChar <> "B" Then FileName = "" : BoxVers = 0 : GoTo 1234
         FileGet(FreeFl, FileChar, 2, True)
-        If FileChar <> "M" Then FileName = "" : BoxVers = 0
+        If FileChar <> "M" Then FileName = "" : BoxVers = 0 : GoTo 1234
 
         FileLine = ""
         ' In the BMP header, bytes 3 to 6 (1-based) hold the little-endian file size, so FStr + 1
@@ -256,7 +257,8 @@ Partial Public Class Form35
 
         ScanNumber = FStr + 1
 
-        ' The version byte is always written back, even when it is 0 and the grid read is skipped.
+        ' Once the signature matches, the version byte is always written back, even when it is 0
+        ' and the grid read is skipped.
         FileChar = Chr256(BoxVers)
         FilePut(FreeFl, FileChar, ScanNumber, True)
         If BoxVers = 0 Then GoTo 1234
@@ -291,11 +293,14 @@ Partial Public Class Form35
             Next
         Next
 1234:
+        Finally
         Dim file(0) As Integer
         file(0) = FreeFl
 
         FileClose(file)
+        End Try
 
+        Col = 32
         Line = 1
         Scan = 0
 
@@ -405,6 +410,7 @@ Partial Public Class Form35
         FreeFl = FreeFile()
 
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, , , 1)
+        Try
         FileChar = " "
         FileLine = ""
         For i As Integer = 3 To 6
@@ -423,10 +429,12 @@ Partial Public Class Form35
         Next
 
 
+        Finally
         Dim file(0) As Integer
         file(0) = FreeFl
 
         FileClose(file)
+        End Try
 
     End Sub
 
