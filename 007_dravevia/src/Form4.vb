@@ -46,7 +46,7 @@ Public Class Form4
         Dim Ovd As String
         ' The shown number maps back to the file: shown 10 gives 50000 - 10 = 49990, so the file
         ' is don49990.bmp.
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, 11)
+        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         ' Str puts a leading blank on non-negative numbers, which Mid$ from position 2 strips.
         ' Negative numbers have no blank and keep their minus sign.
@@ -82,7 +82,6 @@ Public Class Form4
             Return
         End If
         BringList("svd")
-        Form1.Button17.Text = "(" & Mid(Str$(NoOffFiles + 1), 2) & ") " & "תוכניות שמורות"
         ' With no saved file the first name is svd49999.bmp. Otherwise it is one below the lowest
         ' saved number.
         If FirstScan = 0 Then
@@ -97,7 +96,7 @@ Public Class Form4
             NewName = "svd" & Str(FirstScan) & ".bmp"
         End If
         Dim Ovd As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, 11)
+        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"
@@ -106,6 +105,7 @@ Public Class Form4
         End If
         Try
             My.Computer.FileSystem.CopyFile(PathName & "\" & Ofile, PathName & "\" & NewName)
+            Form1.Button17.Text = "(" & Mid(Str$(NoOffFiles + 1), 2) & ") " & "תוכניות שמורות"
         Catch
         End Try
     End Sub
@@ -131,8 +131,8 @@ Public Class Form4
         ItA = Str(50000 - Val(ItA))
         ItA = Space(6 - Len(ItA)) & ItA
         EnsVal = ""
-        ' Blanks are doubled and a minus sign gets a blank before it. The handlers read the first
-        ' 11 characters back with Val, which skips blanks, and subtract from 50000 again to
+        ' Blanks are doubled and a minus sign gets a blank before it. The handlers read all but the
+        ' last 66 characters back with Val, which skips blanks, and subtract from 50000 again to
         ' rebuild the file name.
         For DeStp = 1 To 6
             If Mid(ItA, DeStp, 1) = " " Then
@@ -278,7 +278,7 @@ Public Class Form4
         End If
         Dim Ovd As String
         Dim Ofile As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, 11)
+        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"
@@ -448,7 +448,7 @@ Public Class Form4
             NewName = "bmp" & Str(FirstScan) & ".bmp"
         End If
         Dim Ovd As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, 11)
+        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"
@@ -457,10 +457,10 @@ Public Class Form4
         End If
         Try
             My.Computer.FileSystem.CopyFile(PathName & "\" & Ofile, PathName & "\" & NewName)
+            PlansInFlow = PlansInFlow + 1
         Catch
         End Try
         Close()
-        PlansInFlow = PlansInFlow + 1
         Form1.Button8.Text = "(" & Mid(Str$(PlansInFlow), 2) & ") " & "תוכניות בזרימה"
         Tmr1.Interval = 100
         Tmr1.Start()
