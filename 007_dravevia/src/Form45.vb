@@ -20,7 +20,7 @@ Public Class Form45
     Private k As Integer
     Private x As Integer
     Private y As Integer
-    Private TmpTurim As Integer
+    Private TmpTurim As Double
     Private LastTurim As Integer
     Private LastGame As Integer
     ''' <summary>
@@ -426,8 +426,8 @@ Public Class Form45
             For j = 0 To i - 1
                 ' Column 6 holds price text such as "42.00", and the comparison converts it to a
                 ' number.
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
 
                 End If
@@ -449,7 +449,7 @@ Public Class Form45
         ' The grid gets exactly the rows the sort kept, in price order.
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7
-        DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
+        If Combinations > 0 Then DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
         DataGridView1.Columns(0).Name = "משחקים בשיטה"
         DataGridView1.Columns(1).Name = "עומדים בנוסף"
         DataGridView1.Columns(2).Name = "מספרים לצירוף"
@@ -517,6 +517,7 @@ Public Class Form45
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
             Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         ' The row comes from the current cell, so a click anywhere in a row selects that whole
         ' system.
         y = DataGridView1.CurrentCell.RowIndex
@@ -942,8 +943,8 @@ Public Class Form45
             TmpTurim = 0
             k = -1
             For j = 0 To i - 1
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
                 End If
             Next
@@ -963,7 +964,7 @@ Public Class Form45
         Loop
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7
-        DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
+        If Combinations > 0 Then DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
         DataGridView1.Columns(0).Name = "משחקים בשיטה"
         DataGridView1.Columns(1).Name = "עומדים בנוסף"
         DataGridView1.Columns(2).Name = "מספרים לצירוף"
