@@ -387,6 +387,7 @@ line6:
 
         ' Rows are identified by content, not by index: the text in column 2 decides which box on
         ' Form7 is ticked. i is the box row and j the box column.
+        If e.RowIndex < 0 Then Exit Sub
         y = DataGridView1.CurrentCell.RowIndex
         DataGridView1.Rows.Item(y).Selected = True
         If DataGridView1.Rows.Item(y).Cells(2).Value = "0" Then i = 2 : j = 22
