@@ -22,6 +22,7 @@ Public Class Form47
 
         'לשאוב את גרסת קובץ התוכניות
         FileOpen(fil1, FormFileName, OpenMode.Random, , , RecordLength:=1)
+        Try
 
         For j = 3 To 6
             FileGet(fil1, dat1, j, True)
@@ -63,11 +64,11 @@ Public Class Form47
         ' filled.
         Combinations = Shitot
 
-        DataGridView1.RowCount = Shitot
+        If Shitot > 0 Then DataGridView1.RowCount = Shitot
         DataGridView1.ColumnCount = 6
 
         '''''''''' בניית טבלה, כותרות ורוחבי עמודות '''''''''''''''
-        DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
+        If DataGridView1.Rows.Count > 0 Then DataGridView1.Rows(0).HeaderCell.Style.BackColor = Color.AliceBlue
         DataGridView1.Columns(0).Name = "תוכנית"
         DataGridView1.Columns(1).Name = "משולשים"
         DataGridView1.Columns(2).Name = "כפולים"
@@ -203,7 +204,9 @@ Public Class Form47
         If Total > 99 Then TmpStr = Mid$(Str(Total), 2, Len(Str(Total)) - 3) + "." + Mid$(Str(Total), Len(Str(Total)) - 1, 2)
         Label15.Text = TmpStr
 
-        FileClose(fil1)
+        Finally
+            FileClose(fil1)
+        End Try
 
 
     End Sub
