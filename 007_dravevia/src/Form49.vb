@@ -170,6 +170,11 @@ Public Class Form49
             Combinations = Combinations + 1
         Loop
 
+        If Combinations = 0 Then
+            Label2.Text = "סמן בטופס משחקים לשיטות נחש/קבל"
+            DataGridView1.Visible = False
+            Exit Sub
+        End If
 
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7
@@ -480,6 +485,11 @@ Public Class Form49
             Combinations = Combinations + 1
         Loop
 
+        If Combinations = 0 Then
+            Label2.Text = "סמן בטופס משחקים לשיטות נחש/קבל"
+            DataGridView1.Visible = False
+            Exit Sub
+        End If
 
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7
