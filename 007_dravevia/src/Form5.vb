@@ -71,6 +71,7 @@ Public Class Form5
                 ' The counter grows only when the rename succeeds.
                 PlansInFlow += 1
             Catch
+                Form1.Button17.Text = "(" & Mid(Str(ListBox1.Items.Count), 2) & ") תוכניות שמורות"
             End Try
             Form1.Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
             Tmr1.Interval = 100
@@ -336,11 +337,11 @@ Public Class Form5
             End If
             Try
                 My.Computer.FileSystem.CopyFile(PathName & "\" & oldBmpName, PathName & "\" & NewBmpName)
+                PlansInFlow += 1
              
             Catch
             End Try
             Me.Close()
-            PlansInFlow += 1
             Form1.Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
             Tmr1.Interval = 100
             Tmr1.Start()
