@@ -107,6 +107,7 @@ Public Class Form50
         ' Record length 5: byte 1 is the chance, bytes 2-3 the minimum and bytes 4-5 the maximum,
         ' both read by CvI2.
         FileOpen(FileNoTmp, FileNameTmp, OpenMode.Random, , , 5)
+        Try
 
         Dim rec5I, hit5, qual5, Nh As Integer
         ' Less one because the number is raised before each read. A first record number of 0
@@ -210,14 +211,16 @@ Public Class Form50
 
         ' Making the row 8 below the match current scrolls the match into view with rows under it.
         ' The index is held to the last row.
-        If MaxPos > 10 Then
+        If MaxPos > 10 AndAlso MaxPos < SortMax Then
             MaxPos = MaxPos + 8
             If MaxPos > SortMax - 1 Then MaxPos = SortMax - 1
             DataGridView1.CurrentCell = DataGridView1.Rows(MaxPos).Cells(0)
             DataGridView1.Rows(MaxPos).Cells(0).Selected = False
         End If
 
-        FileClose(FileNoTmp)
+        Finally
+            FileClose(FileNoTmp)
+        End Try
         DataGridView1.Select()
         DataGridView1.Rows(0).Cells(0).Selected = False
 
