@@ -150,6 +150,7 @@ Public Class Form54
                         ' ShkalimPerForm is 1-based while grid rows are 0-based, hence i + 1 and i
                         ' + 2.
                         ShkalimPerForm(i + 1) = ShkalimPerForm(i + 2)
+                        LineToForm(i + 1) = LineToForm(i + 2)
                         DataGridView1.Rows(i).Cells(1).Value = i + 1
                     Next
                     ' Shifts the following slips left by MaxGame characters. The Mid statement
@@ -246,7 +247,7 @@ Public Class Form54
     Private Sub UpDateData()
         Label1.Text = ""
         LastForm = DataGridView1.RowCount
-        ReDim LineToForm(LastForm)
+        ReDim Preserve LineToForm(LastForm)
         For i = 0 To LastForm - 1
             ShkalimPerForm(i + 1) = Val(DataGridView1.Rows(i).Cells(4).Value)
             ' Stakes must be at least 10 and a multiple of 10. The first bad stake stops the
@@ -266,8 +267,10 @@ Public Class Form54
             LineToForm(i + 1) = per
             DataGridView1.Rows(i).Cells(2).Value = Int(per * ShkalimPerForm(i + 1))
             DataGridView1.Rows(i).Cells(2).Style.ForeColor = Color.Blue
-            ' Unlike ShowData, this writes the odds as a whole number.
-            DataGridView1.Rows(i).Cells(3).Value = Int(per)
+            ' As in ShowData, the odds are written with two decimals.
+            Dim str1 = Str(Int(per * 100))
+            str1 = Mid(str1, 1, Len(str1) - 2) + "." + Mid(str1, Len(str1) - 1, 2)
+            DataGridView1.Rows(i).Cells(3).Value = str1
             DataGridView1.Rows(i).Cells(3).Style.ForeColor = Color.Blue
         Next
     End Sub
@@ -461,12 +464,15 @@ Public Class Form54
             Dim ModularSkal As Single = 0
             n = LastForm
             ' Walks the slips from the highest odds, adding each stake to a running cost. Slips
-            ' are kept until one's payout minus that cost falls below the target. Example with
-            ' target 0 and stakes of 10: odds 5 gives 40, odds 3 gives 10 and odds 1.5 gives -15,
-            ' so n = 2. Setting i to LastForm ends the For.
+            ' are kept until the smallest payout among them minus that cost falls below the target.
+            ' Example with target 0 and stakes of 10: odds 5 gives 40, odds 3 gives 10 and odds 1.5
+            ' gives -15, so n = 2. Setting i to LastForm ends the For.
             For i = 1 To LastForm
                 ModularSkal = ModularSkal + ShkalimPerForm(num(i))
                 RoyahNote = LineToForm(num(i)) * ShkalimPerForm(num(i)) - ModularSkal
+                For j = 1 To i - 1
+                    If LineToForm(num(j)) * ShkalimPerForm(num(j)) - ModularSkal < RoyahNote Then RoyahNote = LineToForm(num(j)) * ShkalimPerForm(num(j)) - ModularSkal
+                Next
                 If RoyahNote < MaxRoyah Then
                     n = i - 1
                     i = LastForm
