@@ -901,6 +901,7 @@ Partial Class Form58
         Me.CheckboxC131.Size = New System.Drawing.Size(15, 14)
         Me.CheckboxC131.TabIndex = 4296
         Me.CheckboxC131.UseVisualStyleBackColor = True
+        Me.CheckboxC131.Visible = False
         '
         'CheckboxC132
         '
