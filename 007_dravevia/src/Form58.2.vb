@@ -467,7 +467,7 @@ Partial Public Class Form58
         PayoutSum = CvI(StrTMP)
         Ptr = PayoutSum + 1
         FileGet(FreeFl, BmpMarker, Ptr, True)
-        HeaderMarker = Asc(BmpMarker)
+        If FileName <> "" Then HeaderMarker = Asc(BmpMarker)
         Ptr = PayoutSum + 1
         VersionChrIn = ""
         For I = 0 To 1
@@ -521,7 +521,8 @@ Partial Public Class Form58
             Block3 = Block3 + BmpMarker
         Next
 
-        Dim LastGame360, LastWeekNumber As Integer
+        Dim LastGame360 As Integer = 40
+        Dim LastWeekNumber As Integer = 34
         ' Header values 5 and 105 both become 105, and 2 and 102 both become 102. Any other value
         ' becomes 0 and the mark grid is not read.
         If HeaderMarker = 5 Or HeaderMarker = 105 Then
@@ -545,7 +546,7 @@ Partial Public Class Form58
 
         ' The normalized header byte is written back into the file, so an unrecognized header is
         ' stored as 0.
-        FilePut(FreeFl, BmpMarker, Ptr, True)
+        If FileName <> "" Then FilePut(FreeFl, BmpMarker, Ptr, True)
         If HeaderMarker Then
 
             ' The two day-problem integers start at offset+166 and the mark grid follows them
