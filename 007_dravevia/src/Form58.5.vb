@@ -106,7 +106,7 @@ Partial Public Class Form58
                     Form1.Label41.Visible = True : System.Windows.Forms.Application.DoEvents()
                     Form1.Read7wPrograms() : Form1.Label41.Visible = False
                 Catch ex As Exception
-                    Label41.Visible = False
+                    Form1.Label41.Visible = False
                     ' On a failed read the online tables are recreated empty and the timestamp is
                     ' cleared, so no half-loaded data stays behind.
                     ReDim TochniaW2(6, 360, 16)
@@ -464,7 +464,7 @@ Partial Public Class Form58
                 Form1.Label41.Visible = True : InterNet = 1 : System.Windows.Forms.Application.DoEvents()
                 Form1.Read7wPrograms() : Form1.Label41.Visible = False
             Catch ex As Exception
-                Label41.Visible = False
+                Form1.Label41.Visible = False
                 ReDim TochniaW2(6, 360, 16)
                 ReDim ExistFile(8)
                 ReDim NoTogetherTbl(6, 360, 1)
