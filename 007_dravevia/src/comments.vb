@@ -23,7 +23,12 @@ Public Class comments
         Dim response As FtpWebResponse = req.GetResponse()
         Dim responseStream As Stream = response.GetResponseStream()
         Dim reader As StreamReader = New StreamReader(responseStream)
-        Return reader.ReadToEnd
+        Try
+            Return reader.ReadToEnd
+        Finally
+            reader.Close()
+            response.Close()
+        End Try
     End Function
 
     ' Delete
@@ -235,6 +240,9 @@ Public Class comments
         Catch ex As Exception
 
             Form1.Label41.Visible = False
+            Label7.Visible = True
+            Label12.Visible = False
+            Exit Sub
         End Try
 
         numstr = ""
@@ -255,7 +263,7 @@ Public Class comments
             numstr = Mid(numstr, 2)
             strNameComment = "comment" & numstr & ".txt"
         Else
-            ' An empty or failed listing falls back to the first number.
+            ' An empty listing falls back to the first number.
             strNameComment = "comment10000.txt"
         End If
 
@@ -639,11 +647,11 @@ Public Class comments
 
         Else
 
-            ' A failed copy is ignored. The steps below then act on whatever tmp.bmp holds, or on
-            ' a new file.
+            ' A failed copy ends the attach step, so nothing new is attached.
             Try
                 My.Computer.FileSystem.CopyFile(FormFileName, file2)
             Catch
+                Exit Sub
             End Try
         End If
         Dim yyy As Integer
