@@ -93,6 +93,7 @@ Public Class messages
                 Input(filenum, texttodisplay)
                 FileClose(filenum)
             Catch ex As Exception
+                FileClose(filenum)
 
             End Try
         End If
@@ -182,12 +183,14 @@ Public Class messages
                         DataGridView1.Rows.Add()
                         ' New messages are shown in red. Clicking the row turns it black.
                         DataGridView1.Rows.Item(row1).DefaultCellStyle.ForeColor = Color.Red
+                        Dim downloaded As Boolean = False
 
                         Try
                             Form1.Label41.Visible = True
 
                             Application.DoEvents()
                             My.Computer.Network.DownloadFile(Http1Public & allList2, "c:\turbo\messages\" & allList2)
+                            downloaded = True
                             Form1.Label41.Visible = False
                         Catch ex As Exception
                             Form1.Label41.Visible = False
@@ -197,7 +200,7 @@ Public Class messages
                         End Try
                         ' Files with the shared key stay on the server so other stations can still
                         ' fetch them.
-                        If Not MessageKey = "14000001" Then
+                        If Not MessageKey = "14000001" And downloaded Then
                             Try
                                 Form1.Label41.Visible = True
 
@@ -226,6 +229,7 @@ Public Class messages
                         Catch ex As Exception
                             ' Removing the local copy keeps an unreadable file out of later lists.
                             FileClose(filenum)
+                            message1 = New messagerecord
                             Label4.Text = "שגיאת הורדה, נסה שוב מאוחר יותר"
                             Form1.Gong()
                             Try
@@ -271,6 +275,7 @@ Public Class messages
 
                 Catch ex As Exception
                     FileClose(filenum)
+                    message1 = New messagerecord
                     Label4.Text = "שגיאת הורדה, נסה שוב מאוחר יותר"
                     Form1.Gong()
                     Try
@@ -326,7 +331,10 @@ Public Class messages
         Dim reader As New StreamReader(response.GetResponseStream())
 
         ' Read the whole stream and return as a string.
-        Return reader.ReadToEnd()
+        Dim listing As String = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
+        Return listing
     End Function
 
 
