@@ -1,6 +1,7 @@
-' 007_dravevia: the Winner Line editor Form58 on bmp50003 (type 5, made by turbo06: game 1 on day
-' 3), the week's programme that Form1.Read7wPrograms reads from a server on this machine and
-' Form55 shows, and the profits screen Form54.
+' 007_dravevia: the Winner Line editor Form58 on bmp50003 (type 5, made by turbo06: game 1 on
+' today, the day a slip without one takes when there is no programme list), the week's programme
+' that Form1.Read7wPrograms reads from a server on this machine and Form55 shows, and the profits
+' screen Form54.
 Imports dravevia
 Imports Microsoft.Win32
 
@@ -45,7 +46,7 @@ Public Class WinnerTests
         Dim f As Form58 = Winner()
         Assert.Equal("1 ", f.Label33.Text)
         Assert.Equal("#", f.Label34.Text)
-        Assert.True(Mark(f, 1, 15).Checked)
+        Assert.True(Mark(f, 1, 17 - Date.Today.DayOfWeek).Checked)
         DraveviaTests.Click(Mark(f, 1, 8))
         DraveviaTests.Press(f.Button2, 4000)
         Assert.Equal(1, Stored(1, 8))
