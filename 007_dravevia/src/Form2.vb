@@ -37,7 +37,7 @@ Public Class Form2
 
         ' Reverses the prefix built in BringNamesFromFiles. Val skips the padding spaces, so "
         ' -2" gives -2, plus 50000 gives 49998, i.e. bmp49998.bmp.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -109,7 +109,8 @@ Public Class Form2
         X8 = Mid(MyFile, 4, X3 - 4)
         X7 = Str(Val(X8) - 50000)
         ' Pads the offset to 6 characters, so the Str form of the offset must fit in 6 characters.
-        ' Each space then becomes two and "-" becomes " -", giving an 11-character prefix.
+        ' Each space then becomes two and "-" becomes " -", giving a prefix of 12 characters less
+        ' the offset's digits.
         ' Example: bmp49998.bmp gives -2, then "    -2", then 8 spaces + " -2".
         X7 = Space(6 - Len(X7)) + X7
         X6 = ""
@@ -140,8 +141,7 @@ Public Class Form2
             Mid(DatLeght, X3, 1) = Chr
         Next
         FileClose(FreeFl)
-        ' The shown name is characters 86 to 151 of that block, after the 11-character number
-        ' prefix.
+        ' The shown name is characters 86 to 151 of that block, after the number prefix.
         ListBox1.Items.Add(X6 + Mid(DatLeght, 86, 66))
     End Sub
     Public Sub BringList()
@@ -226,7 +226,7 @@ Public Class Form2
             Exit Sub
         End If
         ' Builds the file name from the list entry, the same way as in Button2_Click.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             FN = "bmp" & Str(X1) & ".bmp"
         Else
@@ -360,7 +360,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -455,7 +455,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
