@@ -104,6 +104,7 @@ Public Class Form43
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         y = DataGridView1.CurrentCell.RowIndex
         DataGridView1.Rows(y).Selected = True
         Gase = DataGridView1.Rows(y).Cells(2).Value

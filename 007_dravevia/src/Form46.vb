@@ -439,6 +439,7 @@ line6:
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim ctrl As System.Windows.Forms.Control
 
@@ -483,6 +484,7 @@ line6:
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim ctrl As System.Windows.Forms.Control
 
         y = DataGridView3.CurrentCell.RowIndex

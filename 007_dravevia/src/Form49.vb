@@ -245,6 +245,7 @@ Public Class Form49
     End Function
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         y = DataGridView1.CurrentCell.RowIndex
         DataGridView1.Rows(y).Selected = True
 

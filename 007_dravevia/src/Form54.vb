@@ -129,6 +129,7 @@ Public Class Form54
         UpDateCheckboxC()
     End Sub
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         If Not Button2.Visible = True Then
             Button2.Visible = True
         End If

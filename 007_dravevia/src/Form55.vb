@@ -11,6 +11,7 @@ Public Class Form55
     ''' It also copies the pick into GameNumDay, XYmarks and Form58.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Label4.Text = ""
         Dim SAB As Integer
         Dim r = DataGridView1.CurrentCell.RowIndex
@@ -201,6 +202,7 @@ Public Class Form55
     ''' checkbox and in both grids.
     ''' </summary>
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim r = DataGridView2.CurrentCell.RowIndex
         Dim c = DataGridView2.CurrentCell.ColumnIndex
 

@@ -339,6 +339,7 @@ Public Class messages
 
 
     Private Sub DataGridView1_CellCClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim filenum As Integer
         Dim allmessageKey As String = ""
         Dim numberofold As Integer = 0
