@@ -11,7 +11,7 @@ Public Class Form49
     ''' what the previous one left in g, k, Sign, Gase, get1, x and y.
     ''' </summary>
     Dim Combinations As Integer
-    Dim g As Integer, Sign As Integer, Gase As Integer, get1 As Integer, i As Integer, j As Integer, k As Integer, x As Integer, y As Integer, TmpTurim As Integer, LastTurim As Integer, LastGame As Integer
+    Dim g As Integer, Sign As Integer, Gase As Integer, get1 As Integer, i As Integer, j As Integer, k As Integer, x As Integer, y As Integer, TmpTurim As Double, LastTurim As Integer, LastGame As Integer
     Dim TblToShow(1, 1) As String
     Dim TmpTblToShow(1, 1) As String
     Private Sub Form49_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -153,8 +153,8 @@ Public Class Form49
             ' of each row.
             k = -1
             For j = 0 To i - 1
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
                 End If
             Next
@@ -469,8 +469,8 @@ Public Class Form49
             TmpTurim = 0
             k = -1
             For j = 0 To i - 1
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
                 End If
             Next
