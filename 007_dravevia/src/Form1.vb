@@ -282,7 +282,9 @@ Public Class Form1
             Dim request As Net.FtpWebRequest = Net.WebRequest.Create(Ftp2Plans)
             request.Credentials = New Net.NetworkCredential(User1, Passw1)
             request.Method = Net.WebRequestMethods.Ftp.ListDirectory
-            Dim listdir As String = New IO.StreamReader(request.GetResponse.GetResponseStream).ReadToEnd
+            Dim response As Net.WebResponse = request.GetResponse
+            Dim listdir As String = New IO.StreamReader(response.GetResponseStream).ReadToEnd
+            response.Close()
             LastPlanInInternet = 0
             For jj As Integer = 1 To Len(listdir) - 15 Step 16
                 If Mid(listdir, jj, 5) = Station Then LastPlanInInternet += 1
