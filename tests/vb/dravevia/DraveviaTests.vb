@@ -153,8 +153,13 @@ Public Class ListTests
         Dim screen As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
         Dim items As ListBox = screen.Controls("ListBox1")
         Dim sign As Integer = If(button Is main.Button8 Or button Is main.Button29, 1, -1)
-        items.SelectedIndex = If(n Is Nothing, -1, Enumerable.Range(0, items.Items.Count).First(Function(i) 50000 + sign * Val(Mid(items.Items(i), 1, 11)) = n))
+        items.SelectedIndex = If(n Is Nothing, -1, Enumerable.Range(0, items.Items.Count).First(Function(i) 50000 + sign * Number(items.Items(i)) = n))
         Return screen
+    End Function
+
+    ' The number of a list line: all but its last 66 characters, the program's text.
+    Private Shared Function Number(item As String) As Integer
+        Return Val(Mid(item, 1, Len(item) - 66))
     End Function
 
     Private Shared Sub Press(screen As Form, button As String)
@@ -189,25 +194,33 @@ Public Class ListTests
 
     ' Dir gives the names in name order, as Windows does, whatever the folder's own order: Form2
     ' lists the top program first, and deleting that row deletes the program in the editor, whose
-    ' place the next one takes.
+    ' place the next one takes. A number of two digits is read whole, though the program's text
+    ' after it starts with a digit.
     <Fact>
     Public Sub FlowIsListedInNameOrderAndItsTopRowIsTheEditorsProgram()
         Dim main As Form1 = DraveviaTests.Programs()
         For n As Integer = 50004 To 50012
             File.Copy(Bmp & "bmp50001.bmp", Bmp & "bmp" & n & ".bmp")
         Next
+        Dim program As Byte() = File.ReadAllBytes(Bmp & "bmp50012.bmp")
+        program(BitConverter.ToInt32(program, 2) + 85) = AscW("7")
+        File.WriteAllBytes(Bmp & "bmp50012.bmp", program)
         main.Show()
         File.WriteAllText("c:\turbo\NewBmp", "")
         DraveviaTests.Pump(1500)
         Assert.Equal(Bmp & "bmp50001.bmp", FormFileName)
         Dim screen As Form = List(main, main.Button8)
         Dim items As ListBox = screen.Controls("ListBox1")
-        Assert.Equal(Enumerable.Range(1, 12), Enumerable.Range(0, 12).Select(Function(i) CInt(Val(Mid(items.Items(i), 1, 11)))))
+        Assert.Equal(Enumerable.Range(1, 12), Enumerable.Range(0, 12).Select(Function(i) Number(items.Items(i))))
         items.SelectedIndex = 0
         Press(screen, "Button3")
         DraveviaTests.Pump(1000)
         Assert.False(File.Exists(Bmp & "bmp50001.bmp"))
         Assert.Equal(Bmp & "bmp50002.bmp", FormFileName)
+        screen.Close()
+        Press(List(main, main.Button8, 50012), "Button2")
+        Assert.False(File.Exists(Bmp & "bmp50012.bmp"))
+        Assert.True(File.Exists(Bmp & "bmp50001.bmp"))
     End Sub
 
     ' Form17, the programs received (int), copies or moves one to the top of the flow and deletes.

@@ -132,7 +132,8 @@ Public Class WinnerTests
         Assert.Equal(0!, Lines2(CInt(day) - 1, 7, 2))
     End Sub
     ' Form54 over the forms of a Winner system of games 7 and 8 (T0Dat: a sign a game, 1, X = 2
-    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three.
+    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three;
+    ' after a form is deleted, the filter judges each form left by its own odds.
     <Fact>
     Public Sub ProfitsOddsFilterKeepsTheFormsInRangeAndRestoreBringsThemBack()
         Winner()
@@ -152,5 +153,9 @@ Public Class WinnerTests
         Assert.Equal("2", screen.Label15.Text)
         DraveviaTests.Press(screen.Button1)
         Assert.Equal(3, screen.DataGridView1.RowCount)
+        DraveviaTests.CellClick(screen.DataGridView1, 0, 0)
+        screen.TextBox1.Text = "3" : screen.TextBox2.Text = "6"
+        DraveviaTests.Press(screen.Button3)
+        Assert.Equal({"59  5.92"}, rows())
     End Sub
 End Class
