@@ -11,8 +11,9 @@ cd "$tmp"
 status=0
 for t in $(find "$root/tests" -path "*/bin/Debug/net48/*Tests.exe"); do
   home=$(mktemp -d -p "$tmp")
-  HOME=$home xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$runner" "$t" -parallel none -noshadow 2>&1 | tee -a "$tmp/out.txt"
-  [ "${PIPESTATUS[0]}" = 0 ] || status=1
+  # Into a file, not a pipe: a server that a test started and a crash left running keeps a pipe open.
+  HOME=$home xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$runner" "$t" -parallel none -noshadow > "$tmp/one.txt" 2>&1 || status=1
+  tee -a "$tmp/out.txt" < "$tmp/one.txt"
 done
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$tmp/out.txt" | tr -dc '0-9,\n' |
   awk -F, '{ t += $1; e += $2; f += $3; s += $4 } END { print t - e - f - s " passed, " e + f " failed, " s " skipped" }'
