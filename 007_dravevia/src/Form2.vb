@@ -25,6 +25,7 @@ Public Class Form2
         End If
 
         'Move Top
+        BringList2("bmp")
         FirstScan = FirstScan - 1
         If FirstScan >= 0 Then
             ' Str puts a leading space before non-negative numbers, and Mid(...,2) strips it.
@@ -36,7 +37,7 @@ Public Class Form2
 
         ' Reverses the prefix built in BringNamesFromFiles. Val skips the padding spaces, so "
         ' -2" gives -2, plus 50000 gives 49998, i.e. bmp49998.bmp.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -108,7 +109,8 @@ Public Class Form2
         X8 = Mid(MyFile, 4, X3 - 4)
         X7 = Str(Val(X8) - 50000)
         ' Pads the offset to 6 characters, so the Str form of the offset must fit in 6 characters.
-        ' Each space then becomes two and "-" becomes " -", giving an 11-character prefix.
+        ' Each space then becomes two and "-" becomes " -", giving a prefix of 12 characters less
+        ' the offset's digits.
         ' Example: bmp49998.bmp gives -2, then "    -2", then 8 spaces + " -2".
         X7 = Space(6 - Len(X7)) + X7
         X6 = ""
@@ -139,8 +141,7 @@ Public Class Form2
             Mid(DatLeght, X3, 1) = Chr
         Next
         FileClose(FreeFl)
-        ' The shown name is characters 86 to 151 of that block, after the 11-character number
-        ' prefix.
+        ' The shown name is characters 86 to 151 of that block, after the number prefix.
         ListBox1.Items.Add(X6 + Mid(DatLeght, 86, 66))
     End Sub
     Public Sub BringList()
@@ -225,7 +226,7 @@ Public Class Form2
             Exit Sub
         End If
         ' Builds the file name from the list entry, the same way as in Button2_Click.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             FN = "bmp" & Str(X1) & ".bmp"
         Else
@@ -359,7 +360,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -412,6 +413,7 @@ Public Class Form2
                 If Mid(CHR, 1, 3) <> GroupOfFile Or I < 5 Or _
                   Mid(CHR, I + 1, 3) <> "bmp" Then
                 Else
+                    If GroupOfFile = "don" Then BringNamesFromFiles(CHR)
                     If Val(Mid(CHR, 4, I - 4)) > LastScan Then
                         LastScan = Val(Mid(CHR, 4, I - 4))
                     End If
@@ -453,7 +455,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, 11)) + 50000
+        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else

@@ -387,6 +387,7 @@ line6:
 
         ' Rows are identified by content, not by index: the text in column 2 decides which box on
         ' Form7 is ticked. i is the box row and j the box column.
+        If e.RowIndex < 0 Then Exit Sub
         y = DataGridView1.CurrentCell.RowIndex
         DataGridView1.Rows.Item(y).Selected = True
         If DataGridView1.Rows.Item(y).Cells(2).Value = "0" Then i = 2 : j = 22
@@ -438,6 +439,7 @@ line6:
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim ctrl As System.Windows.Forms.Control
 
@@ -482,6 +484,7 @@ line6:
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Dim ctrl As System.Windows.Forms.Control
 
         y = DataGridView3.CurrentCell.RowIndex

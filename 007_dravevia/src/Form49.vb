@@ -11,7 +11,7 @@ Public Class Form49
     ''' what the previous one left in g, k, Sign, Gase, get1, x and y.
     ''' </summary>
     Dim Combinations As Integer
-    Dim g As Integer, Sign As Integer, Gase As Integer, get1 As Integer, i As Integer, j As Integer, k As Integer, x As Integer, y As Integer, TmpTurim As Integer, LastTurim As Integer, LastGame As Integer
+    Dim g As Integer, Sign As Integer, Gase As Integer, get1 As Integer, i As Integer, j As Integer, k As Integer, x As Integer, y As Integer, TmpTurim As Double, LastTurim As Integer, LastGame As Integer
     Dim TblToShow(1, 1) As String
     Dim TmpTblToShow(1, 1) As String
     Private Sub Form49_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -153,8 +153,8 @@ Public Class Form49
             ' of each row.
             k = -1
             For j = 0 To i - 1
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
                 End If
             Next
@@ -170,6 +170,11 @@ Public Class Form49
             Combinations = Combinations + 1
         Loop
 
+        If Combinations = 0 Then
+            Label2.Text = "סמן בטופס משחקים לשיטות נחש/קבל"
+            DataGridView1.Visible = False
+            Exit Sub
+        End If
 
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7
@@ -240,6 +245,7 @@ Public Class Form49
     End Function
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         y = DataGridView1.CurrentCell.RowIndex
         DataGridView1.Rows(y).Selected = True
 
@@ -463,8 +469,8 @@ Public Class Form49
             TmpTurim = 0
             k = -1
             For j = 0 To i - 1
-                If TmpTblToShow(j, 6) > TmpTurim Then
-                    TmpTurim = TmpTblToShow(j, 6)
+                If Val(TmpTblToShow(j, 6)) > TmpTurim Then
+                    TmpTurim = Val(TmpTblToShow(j, 6))
                     k = j
                 End If
             Next
@@ -480,6 +486,11 @@ Public Class Form49
             Combinations = Combinations + 1
         Loop
 
+        If Combinations = 0 Then
+            Label2.Text = "סמן בטופס משחקים לשיטות נחש/קבל"
+            DataGridView1.Visible = False
+            Exit Sub
+        End If
 
         DataGridView1.RowCount = Combinations
         DataGridView1.ColumnCount = 7

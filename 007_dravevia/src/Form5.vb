@@ -60,7 +60,7 @@ Public Class Form5
             End If
             ' The row starts with the shown number 50000 - N; Val skips its padding spaces, and
             ' subtracting from 50000 gives N back. Shown 10 gives svd49990.bmp.
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else
@@ -71,6 +71,7 @@ Public Class Form5
                 ' The counter grows only when the rename succeeds.
                 PlansInFlow += 1
             Catch
+                Form1.Button17.Text = "(" & Mid(Str(ListBox1.Items.Count), 2) & ") תוכניות שמורות"
             End Try
             Form1.Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
             Tmr1.Interval = 100
@@ -269,7 +270,7 @@ Public Class Form5
 
         Else
             ' Same name recovery as in Button2; after deleting, the list and counters are rebuilt.
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else
@@ -328,7 +329,7 @@ Public Class Form5
                 NewBmpName = "bmp" & Str(FirstScan) & ".bmp"
             End If
 
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, 11))
+            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else
@@ -336,11 +337,11 @@ Public Class Form5
             End If
             Try
                 My.Computer.FileSystem.CopyFile(PathName & "\" & oldBmpName, PathName & "\" & NewBmpName)
+                PlansInFlow += 1
              
             Catch
             End Try
             Me.Close()
-            PlansInFlow += 1
             Form1.Button8.Text = "(" & Mid(Str(PlansInFlow), 2) & ") תוכניות בזרימה"
             Tmr1.Interval = 100
             Tmr1.Start()

@@ -1,6 +1,7 @@
-' 007_dravevia: the Winner Line editor Form58 on bmp50003 (type 5, made by turbo06: game 1 on day
-' 3), the week's programme that Form1.Read7wPrograms reads from a server on this machine and
-' Form55 shows, and the profits screen Form54.
+' 007_dravevia: the Winner Line editor Form58 on bmp50003 (type 5, made by turbo06: game 1 on
+' today, the day a slip without one takes when there is no programme list), the week's programme
+' that Form1.Read7wPrograms reads from a server on this machine and Form55 shows, and the profits
+' screen Form54.
 Imports dravevia
 Imports Microsoft.Win32
 
@@ -45,7 +46,7 @@ Public Class WinnerTests
         Dim f As Form58 = Winner()
         Assert.Equal("1 ", f.Label33.Text)
         Assert.Equal("#", f.Label34.Text)
-        Assert.True(Mark(f, 1, 15).Checked)
+        Assert.True(Mark(f, 1, 17 - Date.Today.DayOfWeek).Checked)
         DraveviaTests.Click(Mark(f, 1, 8))
         DraveviaTests.Press(f.Button2, 4000)
         Assert.Equal(1, Stored(1, 8))
@@ -131,7 +132,8 @@ Public Class WinnerTests
         Assert.Equal(0!, Lines2(CInt(day) - 1, 7, 2))
     End Sub
     ' Form54 over the forms of a Winner system of games 7 and 8 (T0Dat: a sign a game, 1, X = 2
-    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three.
+    ' or 2 = 3), 10 a form: the odds filter keeps the forms from 3 to below 7, restore all three;
+    ' after a form is deleted, the filter judges each form left by its own odds.
     <Fact>
     Public Sub ProfitsOddsFilterKeepsTheFormsInRangeAndRestoreBringsThemBack()
         Winner()
@@ -151,5 +153,9 @@ Public Class WinnerTests
         Assert.Equal("2", screen.Label15.Text)
         DraveviaTests.Press(screen.Button1)
         Assert.Equal(3, screen.DataGridView1.RowCount)
+        DraveviaTests.CellClick(screen.DataGridView1, 0, 0)
+        screen.TextBox1.Text = "3" : screen.TextBox2.Text = "6"
+        DraveviaTests.Press(screen.Button3)
+        Assert.Equal({"59  5.92"}, rows())
     End Sub
 End Class
