@@ -141,9 +141,9 @@ Public Class Form17
     ''' </summary>
     Public Sub BringNamesFromFiles(ByVal MyFile As String)
         Dim FirstLine As Integer
-        Dim dat3, dat4 As String
+        Dim NumberPrefix, OneChar As String
         Dim dotlocation As Integer
-        Dim c As String
+        Dim SizeChars As String
         Dim k As Integer 'counter for add zeroes before 1 or 2 digit numbers
         dotlocation = InStr(MyFile, ".")
         Dim FileNum As String
@@ -152,34 +152,34 @@ Public Class Form17
         ' "-2".
         FileNum = Str(Val(FileNum) - 50000)
         FileNum = Space$(6 - Len(FileNum)) & FileNum 'compare length of variables to include zeroes before
-        dat3 = ""
+        NumberPrefix = ""
         k = 1
         ' Each space becomes two spaces and a minus becomes " -", while digits stay single. "
         ' 7" is written as ten spaces and "7", which is 11 characters.
         Do While k <= 6
             'following line changes nathing if existing string, or "  " if space, or " -" for negative
             If Mid(FileNum, k, 1) = " " Then
-                dat3 = dat3 & "  "
+                NumberPrefix = NumberPrefix & "  "
             ElseIf Mid(FileNum, k, 1) = "-" Then
-                dat3 = dat3 & " -"
+                NumberPrefix = NumberPrefix & " -"
             Else
-                dat3 = dat3 & Mid(FileNum, k, 1)
+                NumberPrefix = NumberPrefix & Mid(FileNum, k, 1)
             End If
             k = k + 1
         Loop
         FreeFl = FreeFile() 'get a free file number
         ' Record length 1, so each record number is a 1-based byte position.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, OpenAccess.Default, OpenShare.Default, 1) 'open the file
-        dat4 = " "
-        c = ""
+        OneChar = " "
+        SizeChars = ""
         ' Bytes 3 to 6 hold the position just before the form text.
         k = 3
         Do While k <= 6
-            FileGet(FreeFl, dat4, k, True) ' read a character from the file into dat4
-            c = c & dat4 ' add the read character/characters to the Point reading
+            FileGet(FreeFl, OneChar, k, True) ' read a character from the file into OneChar
+            SizeChars = SizeChars & OneChar ' add the read character/characters to the Point reading
             k = k + 1
         Loop
-        FirstLine = CvI(c) ' convert the point reading in its string format, into integer
+        FirstLine = CvI(SizeChars) ' convert the point reading in its string format, into integer
         Dim j As Integer
         Dim FirstPart As String
         j = FirstLine
@@ -189,12 +189,12 @@ Public Class Form17
         ' shown.
         Do While k <= 165
             j = j + 1
-            FileGet(FreeFl, dat4, j, True)
-            Mid(FirstPart, k, 1) = dat4
+            FileGet(FreeFl, OneChar, j, True)
+            Mid(FirstPart, k, 1) = OneChar
             k = k + 1
         Loop
         FileClose(FreeFl)
-        ListBox1.Items.Add(dat3 & Mid(FirstPart, 86, 66))
+        ListBox1.Items.Add(NumberPrefix & Mid(FirstPart, 86, 66))
     End Sub
     ''' <summary>
     ''' Scans the plans folder for files named prefix, number, ".bmp". It keeps the lowest number in
@@ -748,7 +748,7 @@ Public Class Form17
             X = " "
             dat4 = ""
             For jj = 3 To 6
-                FileGet(file2, X, jj, True) ' read a character from the file into dat4
+                FileGet(file2, X, jj, True) ' read a character from the file into OneChar
                 dat4 = dat4 & X ' add the read character/characters to the Point reading
             Next
             FirstLine = CvI(dat4) ' convert the point reading in its string format, into integer

@@ -95,54 +95,54 @@ Public Class Form2
         CvI = B1 + B2 * 256 + B3 * 65536 + B4 * 16777216
     End Function
     Public Sub BringNamesFromFiles(ByVal MyFile As String)
-        Dim L3 As Integer
-        Dim DatLeght As String
-        Dim Chr As String, DatV As String
+        Dim FirstLine As Integer
+        Dim FirstPart As String
+        Dim OneChar As String, SizeChars As String
         Dim X3 As Integer
         Dim X4 As Integer
         Dim X5 As Integer
-        Dim X6 As String
-        Dim X7 As String
-        Dim X8 As String
+        Dim NumberPrefix As String
+        Dim FileNum As String
+        Dim NameNumber As String
 
         X3 = InStr(MyFile, ".")
-        X8 = Mid(MyFile, 4, X3 - 4)
-        X7 = Str(Val(X8) - 50000)
+        NameNumber = Mid(MyFile, 4, X3 - 4)
+        FileNum = Str(Val(NameNumber) - 50000)
         ' Pads the offset to 6 characters, so the Str form of the offset must fit in 6 characters.
         ' Each space then becomes two and "-" becomes " -", giving a prefix of 12 characters less
         ' the offset's digits.
         ' Example: bmp49998.bmp gives -2, then "    -2", then 8 spaces + " -2".
-        X7 = Space(6 - Len(X7)) + X7
-        X6 = ""
+        FileNum = Space(6 - Len(FileNum)) + FileNum
+        NumberPrefix = ""
         For X5 = 1 To 6
-            If Mid(X7, X5, 1) = " " Then
-                X6 = X6 + "  "
-            ElseIf Mid(X7, X5, 1) = "-" Then
-                X6 = X6 + " -"
+            If Mid(FileNum, X5, 1) = " " Then
+                NumberPrefix = NumberPrefix + "  "
+            ElseIf Mid(FileNum, X5, 1) = "-" Then
+                NumberPrefix = NumberPrefix + " -"
             Else
-                X6 = X6 + Mid(X7, X5, 1)
+                NumberPrefix = NumberPrefix + Mid(FileNum, X5, 1)
             End If
         Next
         FreeFl = FreeFile()
         ' Record length 1 makes each record number a 1-based byte position in the file.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, OpenAccess.Default, OpenShare.Default, 1)
-        Chr = " " : DatV = ""
+        OneChar = " " : SizeChars = ""
         ' Bytes 3 to 6 hold the offset of the 165-byte block read below.
         For X4 = 3 To 6
-            FileGet(FreeFl, Chr, X4, 1)
-            DatV = DatV + Chr
+            FileGet(FreeFl, OneChar, X4, 1)
+            SizeChars = SizeChars + OneChar
         Next
-        L3 = CvI(DatV)
-        X4 = L3
-        DatLeght = Space(165)
+        FirstLine = CvI(SizeChars)
+        X4 = FirstLine
+        FirstPart = Space(165)
         For X3 = 1 To 165
             X4 = X4 + 1
-            FileGet(FreeFl, Chr, X4, 1)
-            Mid(DatLeght, X3, 1) = Chr
+            FileGet(FreeFl, OneChar, X4, 1)
+            Mid(FirstPart, X3, 1) = OneChar
         Next
         FileClose(FreeFl)
         ' The shown name is characters 86 to 151 of that block, after the number prefix.
-        ListBox1.Items.Add(X6 + Mid(DatLeght, 86, 66))
+        ListBox1.Items.Add(NumberPrefix + Mid(FirstPart, 86, 66))
     End Sub
     Public Sub BringList()
         Dim CHR As String

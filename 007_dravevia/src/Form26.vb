@@ -70,48 +70,48 @@ Public Class Form26
         CvI = a + (b * 256) + (c * 65536) + (d * 16777216)
     End Function
     Public Sub BringNamesFromFiles(ByVal MyFile As String)
-        Dim Bt As String, Tw As String, myguest As String, itm As String
-        Dim NoLine As Integer, OPlace As Integer, I As Integer
+        Dim OneChar As String, FirstPart As String, NumberPrefix As String, FileNum As String
+        Dim FirstLine As Integer, OPlace As Integer, I As Integer
         ' The number sits between the three-character prefix and the dot. It is shown as 50000
         ' minus that number, right-aligned to six characters. Example: tot49990.bmp gives "
         ' 10".
         I = InStr(MyFile, ".")
-        itm = Mid(MyFile, 4, I - 4)
-        itm = Str(50000 - Val(itm))
-        itm = Space(6 - Len(itm)) & itm
-        myguest = ""
+        FileNum = Mid(MyFile, 4, I - 4)
+        FileNum = Str(50000 - Val(FileNum))
+        FileNum = Space(6 - Len(FileNum)) & FileNum
+        NumberPrefix = ""
         ' Each padding space is doubled and a minus sign gets a space before it. The reading code
         ' takes all but the last 66 characters with Val.
         For I = 1 To 6
-            If Mid(itm, I, 1) = " " Then
-                myguest = myguest & "  "
-            ElseIf Mid(itm, I, 1) = "-" Then
-                myguest = myguest & " -"
+            If Mid(FileNum, I, 1) = " " Then
+                NumberPrefix = NumberPrefix & "  "
+            ElseIf Mid(FileNum, I, 1) = "-" Then
+                NumberPrefix = NumberPrefix & " -"
             Else
-                myguest = myguest & Mid(itm, I, 1)
+                NumberPrefix = NumberPrefix & Mid(FileNum, I, 1)
             End If
         Next I
         FreeFl = FreeFile()
         ' With a record length of 1, each record number in FileGet is a 1-based byte position.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, , , 1)
-        Bt = " "
-        Tw = ""
+        OneChar = " "
+        FirstPart = ""
         ' Bytes 3 to 6 hold the offset of the 165-byte block. The list shows characters 86 to 151
         ' of that block.
         For I = 3 To 6
-            FileGet(FreeFl, Bt, I, True)
-            Tw += Bt
+            FileGet(FreeFl, OneChar, I, True)
+            FirstPart += OneChar
         Next I
-        NoLine = CvI(Tw)
-        OPlace = NoLine
-        Tw = Space(165)
+        FirstLine = CvI(FirstPart)
+        OPlace = FirstLine
+        FirstPart = Space(165)
         For I = 1 To 165
             OPlace = OPlace + 1
-            FileGet(FreeFl, Bt, OPlace, True)
-            Mid(Tw, I, 1) = (Bt)
+            FileGet(FreeFl, OneChar, OPlace, True)
+            Mid(FirstPart, I, 1) = (OneChar)
         Next I
         FileClose(FreeFl)
-        Me.ListBox1.Items.Add(myguest & Mid(Tw, 86, 66))
+        Me.ListBox1.Items.Add(NumberPrefix & Mid(FirstPart, 86, 66))
     End Sub
     Public Sub BringList(ByVal GroupOfFile As String)
         Dim imgName As String, I As Integer

@@ -121,26 +121,26 @@ Public Class Form4
     Sub BringNamesFromFiles(ByVal MyFile As String)
         Dim MvStp As Integer
         Dim DeStp As Integer
-        Dim EnsVal As String
+        Dim NumberPrefix As String
         Dim DotLc As Integer
-        Dim ItA As String
+        Dim FileNum As String
         DotLc = InStr(MyFile, ".")
-        ItA = Mid(MyFile, 4, DotLc - 4)
+        FileNum = Mid(MyFile, 4, DotLc - 4)
         ' The list shows 50000 minus the number in the file name, so don49990.bmp appears as 10.
         ' Padding to six keeps short numbers right-aligned.
-        ItA = Str(50000 - Val(ItA))
-        ItA = Space(6 - Len(ItA)) & ItA
-        EnsVal = ""
+        FileNum = Str(50000 - Val(FileNum))
+        FileNum = Space(6 - Len(FileNum)) & FileNum
+        NumberPrefix = ""
         ' Blanks are doubled and a minus sign gets a blank before it. The handlers read all but the
         ' last 66 characters back with Val, which skips blanks, and subtract from 50000 again to
         ' rebuild the file name.
         For DeStp = 1 To 6
-            If Mid(ItA, DeStp, 1) = " " Then
-                EnsVal = EnsVal & "  "
-            ElseIf Mid(ItA, DeStp, 1) = "-" Then
-                EnsVal = EnsVal & " -"
+            If Mid(FileNum, DeStp, 1) = " " Then
+                NumberPrefix = NumberPrefix & "  "
+            ElseIf Mid(FileNum, DeStp, 1) = "-" Then
+                NumberPrefix = NumberPrefix & " -"
             Else
-                EnsVal = EnsVal & Mid(ItA, DeStp, 1)
+                NumberPrefix = NumberPrefix & Mid(FileNum, DeStp, 1)
             End If
         Next
         FreeFl = FreeFile()
@@ -148,26 +148,26 @@ Public Class Form4
         ' are bytes 2-5, the BMP header's file-size field, so the 165 characters read next begin
         ' just past the bitmap.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, OpenAccess.Default, OpenShare.Default, 1)
-        Dim Ens0 As String
-        ' Ens1 starts as one blank so each fixed-length FileGet reads exactly one character.
-        Dim Ens1 As String = " "
-        Dim Ans As Integer
-        Dim Ens2 As String = ""
+        Dim FirstPart As String
+        ' OneChar starts as one blank so each fixed-length FileGet reads exactly one character.
+        Dim OneChar As String = " "
+        Dim FirstLine As Integer
+        Dim SizeChars As String = ""
         For DeStp = 3 To 6
-            FileGet(FreeFl, Ens1, DeStp, True)
-            Ens2 = Ens2 & Ens1
+            FileGet(FreeFl, OneChar, DeStp, True)
+            SizeChars = SizeChars & OneChar
         Next
-        Ans = CvI(Ens2)
-        MvStp = Ans
-        Ens0 = Space(165)
+        FirstLine = CvI(SizeChars)
+        MvStp = FirstLine
+        FirstPart = Space(165)
         For DeStp = 1 To 165
             MvStp = MvStp + 1
-            FileGet(FreeFl, Ens1, MvStp, True)
+            FileGet(FreeFl, OneChar, MvStp, True)
 
-            Mid(Ens0, DeStp, 1) = Ens1
+            Mid(FirstPart, DeStp, 1) = OneChar
         Next
         FileClose(FreeFl)
-        ListBox1.Items.Add(EnsVal & Mid(Ens0, 86, 66))
+        ListBox1.Items.Add(NumberPrefix & Mid(FirstPart, 86, 66))
     End Sub
     Sub BringList(ByVal GroupOfFile As String)
         PathName = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", Nothing)

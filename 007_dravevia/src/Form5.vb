@@ -102,39 +102,39 @@ Public Class Form5
     End Function
 
     Public Sub BringNamesFromFiles(ByVal MyFile As String)
-        Dim Lng4 As Integer
-        Dim Strng As String
-        Dim CS4 As String
+        Dim FirstLine As Integer
+        Dim OneChar As String
+        Dim SizeChars As String
         Dim Ptr As Integer
-        Dim NameOfLink As String
+        Dim NumberPrefix As String
         Dim Ips As Integer
-        Dim Cost As String
-        Dim Lbl1 As String
+        Dim FirstPart As String
+        Dim PadSpaces As String
         Dim XX(0) As Integer
         Dim P1 As Integer
         Dim p2 As Integer
-        Dim RName As String
+        Dim FileNum As String
         P1 = InStr(MyFile, ".", CompareMethod.Binary)
 
-        ' Takes the digits between "svd" and the dot; for svd49990.bmp RName becomes " 10", then
+        ' Takes the digits between "svd" and the dot; for svd49990.bmp FileNum becomes " 10", then
         ' is padded on the left to 6 characters.
-        RName = Mid(MyFile, 4, P1 - 4)
-        RName = Str(50000 - Val(RName))
-        Lbl1 = Space(6 - Len(RName))
-        RName = Lbl1 & RName
+        FileNum = Mid(MyFile, 4, P1 - 4)
+        FileNum = Str(50000 - Val(FileNum))
+        PadSpaces = Space(6 - Len(FileNum))
+        FileNum = PadSpaces & FileNum
          
-        NameOfLink = ""
+        NumberPrefix = ""
         ' Each space becomes two and "-" becomes " -", so the shown number is spread wider than
         ' the 6 characters.
         p2 = 1
         While p2 <= 6
-            If Mid(RName, p2, 1) = " " Then
-                NameOfLink += "  "
+            If Mid(FileNum, p2, 1) = " " Then
+                NumberPrefix += "  "
             Else
-                If Mid(RName, p2, 1) = "-" Then
-                    NameOfLink = NameOfLink + " -"
+                If Mid(FileNum, p2, 1) = "-" Then
+                    NumberPrefix = NumberPrefix + " -"
                 Else
-                    NameOfLink += Mid(RName, p2, 1)
+                    NumberPrefix += Mid(FileNum, p2, 1)
                 End If
             End If
             p2 += 1
@@ -144,27 +144,27 @@ Public Class Form5
         ' Record length 1 makes each FileGet position a 1-based byte offset.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, , , 1)
 
-        Strng = " "
-        CS4 = ""
+        OneChar = " "
+        SizeChars = ""
         ' Bytes 3 to 6 hold, via CvI, the offset of a 165-byte block.
         Ips = 3
         While Ips <= 6
-            FileGet(FreeFl, Strng, Ips, True)
-            CS4 = CS4 & Strng
+            FileGet(FreeFl, OneChar, Ips, True)
+            SizeChars = SizeChars & OneChar
             Ips += 1
         End While
 
-        Lng4 = CvI(CS4)
-        Ptr = Lng4
+        FirstLine = CvI(SizeChars)
+        Ptr = FirstLine
 
-        Cost = Space(165)
+        FirstPart = Space(165)
         Ips = 1
 
         ' Ptr is raised before each read, so the block starts at byte Ptr + 1.
         While Ips <= 165
             Ptr = Ptr + 1
-            FileGet(FreeFl, Strng, Ptr, True)
-            Mid$(Cost, Ips, 1) = Strng
+            FileGet(FreeFl, OneChar, Ptr, True)
+            Mid$(FirstPart, Ips, 1) = OneChar
             Ips = Ips + 1
         End While
 
@@ -172,7 +172,7 @@ Public Class Form5
 
         FileClose(XX)
         ' Only characters 86 to 151 of the block are shown after the number.
-        ListBox1.Items.Add(NameOfLink & Mid(Cost, 86, 66))
+        ListBox1.Items.Add(NumberPrefix & Mid(FirstPart, 86, 66))
 
     End Sub
     ''' <summary>
