@@ -944,8 +944,7 @@ namespace default1
             // If the stored folder is missing, the code does not create that folder. It creates
             // the fixed default and rewrites the registry to point there, so a custom path that
             // disappears is silently replaced by "c:\turbo\bmp".
-            var exists = System.IO.Directory.Exists(PathName);
-            if (exists == false)
+            if (!System.IO.Directory.Exists(PathName))
             {
                 // MkDir throws when the folder can't be created, for example when the drive is
                 // missing or access is denied. The error is swallowed and PathName still switches
@@ -1148,12 +1147,8 @@ namespace default1
         {
             Button8.BackColor = Color.GreenYellow;
             Button8.Text = "בוצע";
-            object Expression = 1;
-            object Expression2 = 0;
-            // RuntimeHelpers.GetObjectValue returns the boxed value as it is for these ints. It
-            // does not change what is written.
-            default1.My.MyProject.Computer.Registry.SetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "InterNet", RuntimeHelpers.GetObjectValue(Expression));
-            default1.My.MyProject.Computer.Registry.SetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "TotoPrice", RuntimeHelpers.GetObjectValue(Expression2));
+            default1.My.MyProject.Computer.Registry.SetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "InterNet", 1);
+            default1.My.MyProject.Computer.Registry.SetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "TotoPrice", 0);
         }
     }
 }
