@@ -27,8 +27,6 @@ namespace turbo06b
             // Disabled first so a second click cannot start another kill-and-launch pass while
             // DoEvents pumps messages.
             Button1.Enabled = false;
-            string PROGRAM = null;
-            int PID;
             global::System.Diagnostics.Process[] processes = global::System.Diagnostics.Process.GetProcessesByName("turbo06");
             foreach (var process in processes)
             {
@@ -45,10 +43,9 @@ namespace turbo06b
                 global::System.Windows.Forms.Application.DoEvents();
             }
 
-            PROGRAM = @"C:\turbo007\default1.exe";
             // Shell does not wait (false, -1), so this program exits while the launched one
             // starts.
-            PID = Interaction.Shell(PROGRAM, global::Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);
+            Interaction.Shell(@"C:\turbo007\default1.exe", global::Microsoft.VisualBasic.AppWinStyle.NormalFocus, false, -1);
             global::System.Windows.Forms.Application.DoEvents();
             global::System.Windows.Forms.Application.DoEvents();
             // EndApp ends the process here, so the DoEvents and second EndApp after it are not
