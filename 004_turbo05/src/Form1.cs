@@ -61,10 +61,10 @@ public class Form1 : global::System.Windows.Forms.Form
         Label4.Text = "";
         int FileNr;
         string ChrChr;
-        string SvyRowString = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "Audio", null));
+        string Value = Conversions.ToString(MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\Pritanex\\007_001", "Audio", null));
         // An absent registry value converts to an empty string, which triggers writing the
         // default.
-        if (Operators.CompareString(SvyRowString, "", false) == 0)
+        if (Operators.CompareString(Value, "", false) == 0)
         {
             Audio = -1;
             try
@@ -74,7 +74,6 @@ public class Form1 : global::System.Windows.Forms.Form
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var Problem = ex;
                 Interaction.MsgBox("turbo05 - הווינדוס מונע כתיבה לזיכרון - 1", MsgBoxStyle.OkOnly, null);
                 ProjectData.ClearProjectError();
             }
@@ -83,7 +82,7 @@ public class Form1 : global::System.Windows.Forms.Form
         {
             // Val returns 0 for non-numeric text, disabling sound; checked rounding throws on
             // values outside the int range.
-            Audio = checked((int)Math.Round(Conversion.Val(SvyRowString)));
+            Audio = checked((int)Math.Round(Conversion.Val(Value)));
         }
 
         Application.DoEvents();
@@ -125,11 +124,10 @@ public class Form1 : global::System.Windows.Forms.Form
             ProjectData.ClearProjectError();
         }
 
-        var Commands = Environment.GetCommandLineArgs();
         string ArgumentsString = "";
         // Joining with ", " puts the executable path first, so the text after the first separator
         // is the argument list; with no arguments the result is empty and the app ends.
-        string Arguments = string.Join(", ", Commands);
+        string Arguments = string.Join(", ", Environment.GetCommandLineArgs());
         if (Arguments.IndexOf(", ") > 0)
             ArgumentsString = Strings.Mid(Arguments, Arguments.IndexOf(", ") + 3);
         if (Operators.CompareString(ArgumentsString, "", false) == 0)
@@ -273,14 +271,14 @@ public class Form1 : global::System.Windows.Forms.Form
         {
             // Rebinding the button moves the Click handler from the old instance to the new one,
             // so the handler is attached exactly once.
-            EventHandler value_Click = Button1_Click;
-            var argthis = _Button1;
-            if (argthis != null)
-                argthis.Click -= value_Click;
+            EventHandler handler = Button1_Click;
+            var withEventsField = _Button1;
+            if (withEventsField != null)
+                withEventsField.Click -= handler;
             _Button1 = value;
-            argthis = _Button1;
-            if (argthis != null)
-                argthis.Click += value_Click;
+            withEventsField = _Button1;
+            if (withEventsField != null)
+                withEventsField.Click += handler;
         }
     }
 
