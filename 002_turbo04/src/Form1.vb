@@ -458,13 +458,13 @@ FileLoop2:
     ''' </summary>
     Private Sub cordinat(ByRef FileName As String, ByRef XYmarks(,) As Integer, ByVal XYcordinat(,) As Integer)
 
-        Dim LenWord, X1, No4Blake, VerticalPixelsPerMlimeter, DpiHorizPixelsPerMlimeter, NextWidthPixels, WidthFromNextL As Integer
-        Dim VerPixel, VerPixel1, VerPixel2, HorizPixel, HorizPixel1, Offset, Offset1, Colum, ReplacerT, N As Integer
+        Dim FileSize, Offset, WidthPixels, HightPixels, HorizPixelsPerMeter, VerticalPixelsPerMeter, WidthBytes As Integer
+        Dim VerPixel, VerPixel1, VerPixel2, HorizPixel, HorizPixel1, OffsetOfLine, CheckOffsetBackWard, Colum, ReplacerT, N As Integer
         Dim NoMark1, NoMark2, NoMark3, NoMark4, NoMark5, NoMark6, FirstK As Integer
         Dim BarX, BarY, FirstX, FirstY, NoMarks, NoLevel, W, Ht, X0, Y0 As Integer
         Dim Dat4, Dat5, Dat6 As Integer
         Dim i, J, k, s, c, u, y As Integer
-        Dim a, b, DoubleVal, DoubleVal1, C1, FirstBlake, SecoundBlake, EndSerial, HeightMm As Single
+        Dim HorizPixelsPerMlimeter, VerticalPixelsPerMlimeter, DoubleVal, DoubleVal1, C1, FirstBlake, SecoundBlake, EndSerial, HeightMm As Single
         Dim Buf As String
         Dim V As Char
         Dim mtx(,) As Short
@@ -472,8 +472,6 @@ FileLoop2:
 
         ' Header fields by 1-based record: 3–6 file size, 11–14 pixel data offset, 19–22 width and
         ' 23–26 height. Records 39–42 and 43–46 hold the horizontal and vertical pixels per metre.
-        ' So VerticalPixelsPerMlimeter holds the height in pixels, and DpiHorizPixelsPerMlimeter
-        ' holds the horizontal pixels per metre.
         Dim FreeFl1 As Integer = FreeFile()
         FileOpen(FreeFl1, FileName, OpenMode.Random, , , 1)
         Buf = ""
@@ -482,37 +480,37 @@ FileLoop2:
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        LenWord = CvI(Buf)
+        FileSize = CvI(Buf)
         Buf = ""
         For i = 11 To 14
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        X1 = CvI(Buf)
+        Offset = CvI(Buf)
 
         Buf = ""
         For i = 19 To 22
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        No4Blake = CvI(Buf)
+        WidthPixels = CvI(Buf)
         Buf = ""
         For i = 23 To 26
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        VerticalPixelsPerMlimeter = CvI(Buf)
+        HightPixels = CvI(Buf)
         Buf = ""
         For i = 39 To 42
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        DpiHorizPixelsPerMlimeter = CvI(Buf)
+        HorizPixelsPerMeter = CvI(Buf)
         ' 150 dpi is about 5906 pixels per metre and 200 dpi about 7874. Any other resolution
         ' leaves Dpi at its current value, which is 150 by default.
-        If DpiHorizPixelsPerMlimeter > 5800 And DpiHorizPixelsPerMlimeter < 6000 Then
+        If HorizPixelsPerMeter > 5800 And HorizPixelsPerMeter < 6000 Then
             Dpi = 150
-        ElseIf DpiHorizPixelsPerMlimeter > 7700 And DpiHorizPixelsPerMlimeter < 7970 Then
+        ElseIf HorizPixelsPerMeter > 7700 And HorizPixelsPerMeter < 7970 Then
             Dpi = 200
         End If
         Buf = ""
@@ -520,36 +518,36 @@ FileLoop2:
             FileGet(FreeFl1, V, i, True)
             Buf = Buf & V
         Next
-        NextWidthPixels = CvI(Buf)
+        VerticalPixelsPerMeter = CvI(Buf)
 
-        ' WidthFromNextL is the bytes per row including padding: pixel bytes divided by height. A
-        ' 1240-pixel-wide 24-bit image gives 3720. a and b are pixels per millimetre, so 5906 px/m
-        ' gives 5.906.
-        WidthFromNextL = (LenWord - X1) / VerticalPixelsPerMlimeter
-        a = DpiHorizPixelsPerMlimeter / 1000
-        b = NextWidthPixels / 1000
-        ReDim mtx(No4Blake, 2)
+        ' WidthBytes is the bytes per row including padding: pixel bytes divided by height. A
+        ' 1240-pixel-wide 24-bit image gives 3720. HorizPixelsPerMlimeter and
+        ' VerticalPixelsPerMlimeter are pixels per millimetre, so 5906 px/m gives 5.906.
+        WidthBytes = (FileSize - Offset) / HightPixels
+        HorizPixelsPerMlimeter = HorizPixelsPerMeter / 1000
+        VerticalPixelsPerMlimeter = VerticalPixelsPerMeter / 1000
+        ReDim mtx(WidthPixels, 2)
 
         DoubleVal = 11
 
         ' Tries rows 11, 14, 17, 20, 23 and 26 mm from the top, each scanned from the right edge
         ' leftwards to 163 mm.
         Do
-            VerPixel = b * DoubleVal
-            HorizPixel = No4Blake - 1
-            HorizPixel1 = a * 163
+            VerPixel = VerticalPixelsPerMlimeter * DoubleVal
+            HorizPixel = WidthPixels - 1
+            HorizPixel1 = HorizPixelsPerMlimeter * 163
 
             ' This addresses a pixel as a 1-based record in a bottom-up 24-bit bitmap. Rows count
             ' from the top starting at 1, columns from the left starting at 1, and each pixel is 3
-            ' bytes in blue, green, red order. Row 1, column 1 gives LenWord - WidthFromNextL + 1,
+            ' bytes in blue, green, red order. Row 1, column 1 gives FileSize - WidthBytes + 1,
             ' the first byte of the last row stored in the file. This relies on the pixel data
             ' running to the end of the file.
-            Offset = LenWord - VerPixel * WidthFromNextL + (HorizPixel - 1) * 3 + 1
-            Offset1 = LenWord - VerPixel * WidthFromNextL + (HorizPixel1 - 1) * 3 + 1
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + (HorizPixel - 1) * 3 + 1
+            CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (HorizPixel1 - 1) * 3 + 1
             Colum = HorizPixel
             N = 37
             ReplacerT = 0
-            For c = Offset To Offset1 Step -3
+            For c = OffsetOfLine To CheckOffsetBackWard Step -3
                 FileGet(FreeFl1, V, c, True)
                 mtx(0, 0) = Asc(V)
                 FileGet(FreeFl1, V, c + 1, True)
@@ -617,16 +615,16 @@ FileLoop2:
 
         ' Looks for a dark block 1.4–2.6 mm wide in rows 6, 3, 9, 12 and 15 mm from the top,
         ' scanning from 30 mm leftwards. NoMark2 and NoMark1 are byte offsets within the row, so
-        ' the width is bytes / 3 / a: 36 bytes at a = 5.906 give about 2.03 mm.
+        ' the width is bytes / 3 / HorizPixelsPerMlimeter: 36 bytes at 5.906 give about 2.03 mm.
         DoubleVal = 6
         Do
-            VerPixel = b * DoubleVal 'Midat ygia bmm shel ANetby
-            HorizPixel = a * 30 'Midat ygia haanetb hachyzI bmm
-            HorizPixel1 = a * 0.4
-            Offset = LenWord - VerPixel * WidthFromNextL + (HorizPixel) * 3 + 1
-            Offset1 = LenWord - VerPixel * WidthFromNextL + (HorizPixel1) * 3 + 1
+            VerPixel = VerticalPixelsPerMlimeter * DoubleVal 'Midat ygia bmm shel ANetby
+            HorizPixel = HorizPixelsPerMlimeter * 30 'Midat ygia haanetb hachyzI bmm
+            HorizPixel1 = HorizPixelsPerMlimeter * 0.4
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + (HorizPixel) * 3 + 1
+            CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (HorizPixel1) * 3 + 1
             ReplacerT = 0
-            For c = Offset To Offset1 Step -3
+            For c = OffsetOfLine To CheckOffsetBackWard Step -3
                 FileGet(FreeFl1, V, c, True)
                 mtx(0, 0) = Asc(V)
                 FileGet(FreeFl1, V, c + 1, True)
@@ -635,21 +633,21 @@ FileLoop2:
                 mtx(0, 2) = Asc(V)
                 If mtx(0, 0) < 140 And mtx(0, 1) < 140 And mtx(0, 2) < 140 Then
                     If ReplacerT = 0 Then       'Krisat alef b-rishona
-                        NoMark2 = c - (LenWord - VerPixel * WidthFromNextL)
+                        NoMark2 = c - (FileSize - VerPixel * WidthBytes)
                     End If
                     ReplacerT = ReplacerT + 1
                 ElseIf mtx(0, 0) > 180 And mtx(0, 1) > 180 And mtx(0, 2) > 180 Then
                     If ReplacerT > 0 Then      'Krisat acharona b-Siom Bechol Soref
-                        NoMark1 = c - (LenWord - VerPixel * WidthFromNextL)
+                        NoMark1 = c - (FileSize - VerPixel * WidthBytes)
                         ReplacerT = 0
-                        FirstBlake = (NoMark2 - NoMark1) / 3 / a
+                        FirstBlake = (NoMark2 - NoMark1) / 3 / HorizPixelsPerMlimeter
                         If FirstBlake > 1.4 And FirstBlake < 2.6 Then
                             Exit For
                         End If
                     End If
                 End If
             Next
-            FirstBlake = (NoMark2 - NoMark1) / 3 / a
+            FirstBlake = (NoMark2 - NoMark1) / 3 / HorizPixelsPerMlimeter
             If FirstBlake < 1.4 Or FirstBlake > 2.6 Then
                 If DoubleVal = 6 Then
                     DoubleVal = 3
@@ -672,14 +670,14 @@ ToAdd1:
         ' FirstK is the block's centre column; (offset + 2) / 3 turns each byte offset into a
         ' 1-based column.
         FirstK = ((NoMark1 + 2) / 3 + (NoMark2 + 2) / 3) / 2
-        VerPixel1 = b * (DoubleVal + 5)
-        VerPixel2 = b * 1
-        Offset = LenWord - VerPixel1 * WidthFromNextL + (FirstK - 1) * 3 + 1
-        Offset1 = LenWord - VerPixel2 * WidthFromNextL + (FirstK - 1) * 3 + 1
+        VerPixel1 = VerticalPixelsPerMlimeter * (DoubleVal + 5)
+        VerPixel2 = VerticalPixelsPerMlimeter * 1
+        OffsetOfLine = FileSize - VerPixel1 * WidthBytes + (FirstK - 1) * 3 + 1
+        CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + (FirstK - 1) * 3 + 1
         ReplacerT = 0
-        ' Stepping by +WidthFromNextL moves one row up, from DoubleVal + 5 mm down to row 1 at the
+        ' Stepping by +WidthBytes moves one row up, from DoubleVal + 5 mm down to row 1 at the
         ' top. The block's height must be 3.4–4.7 mm.
-        For c = Offset To Offset1 Step WidthFromNextL
+        For c = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
             FileGet(FreeFl1, V, c, True)
             mtx(0, 0) = Asc(V)
             FileGet(FreeFl1, V, c + 1, True)
@@ -689,23 +687,23 @@ ToAdd1:
             If mtx(0, 0) < 140 And mtx(0, 1) < 140 And mtx(0, 2) < 140 Then
                 If ReplacerT = 0 Then       'Krisat alef b-rishona
 
-                    ' (LenWord - c) \ WidthFromNextL + 1 is the row number counted from the top.
-                    NoMark3 = (LenWord - c) \ WidthFromNextL + 1
+                    ' (FileSize - c) \ WidthBytes + 1 is the row number counted from the top.
+                    NoMark3 = (FileSize - c) \ WidthBytes + 1
 
                 End If
                 ReplacerT = ReplacerT + 1
             ElseIf mtx(0, 0) > 180 And mtx(0, 1) > 180 And mtx(0, 2) > 180 Then
                 If ReplacerT > 0 Then      'Krisat acharona b-Siom Bechol Soref
-                    NoMark6 = (LenWord - c) \ WidthFromNextL
+                    NoMark6 = (FileSize - c) \ WidthBytes
                     ReplacerT = 0
-                    SecoundBlake = (NoMark3 - (NoMark6 - 1)) / b
+                    SecoundBlake = (NoMark3 - (NoMark6 - 1)) / VerticalPixelsPerMlimeter
                     If SecoundBlake > 3.4 And SecoundBlake < 4.7 Then
                         Exit For
                     End If
                 End If
             End If
         Next
-        SecoundBlake = (NoMark3 - (NoMark6 - 1)) / b
+        SecoundBlake = (NoMark3 - (NoMark6 - 1)) / VerticalPixelsPerMlimeter
 
         If SecoundBlake < 3.4 Or SecoundBlake > 4.7 Then
             GoTo ToAdd
@@ -713,13 +711,13 @@ ToAdd1:
 
         ' A second block 104 mm to the right, 1.4–2.6 mm high, confirms FormNo 52. Failing either
         ' test falls through to ToAdd.
-        FirstK = ((NoMark1 + 2) / 3 + (NoMark2 + 2) / 3) / 2 + CInt(a * 104)
-        VerPixel1 = b * (DoubleVal + 10)
-        VerPixel2 = b * 1
-        Offset = LenWord - VerPixel1 * WidthFromNextL + (FirstK - 1) * 3 + 1
-        Offset1 = LenWord - VerPixel2 * WidthFromNextL + (FirstK - 1) * 3 + 1
+        FirstK = ((NoMark1 + 2) / 3 + (NoMark2 + 2) / 3) / 2 + CInt(HorizPixelsPerMlimeter * 104)
+        VerPixel1 = VerticalPixelsPerMlimeter * (DoubleVal + 10)
+        VerPixel2 = VerticalPixelsPerMlimeter * 1
+        OffsetOfLine = FileSize - VerPixel1 * WidthBytes + (FirstK - 1) * 3 + 1
+        CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + (FirstK - 1) * 3 + 1
         ReplacerT = 0
-        For c = Offset To Offset1 Step WidthFromNextL
+        For c = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
             FileGet(FreeFl1, V, c, True)
             mtx(0, 0) = Asc(V)
             FileGet(FreeFl1, V, c + 1, True)
@@ -729,14 +727,14 @@ ToAdd1:
             If mtx(0, 0) < 140 And mtx(0, 1) < 140 And mtx(0, 2) < 140 Then
 
                 If ReplacerT = 0 Then       'Krisat alef b-rishona
-                    NoMark5 = (LenWord - c) \ WidthFromNextL + 1
+                    NoMark5 = (FileSize - c) \ WidthBytes + 1
                 End If
                 ReplacerT = ReplacerT + 1
             ElseIf mtx(0, 0) > 180 And mtx(0, 1) > 180 And mtx(0, 2) > 180 Then
                 If ReplacerT > 0 Then      'Krisat acharona b-Siom Bechol Soref
-                    NoMark4 = (LenWord - c) \ WidthFromNextL
+                    NoMark4 = (FileSize - c) \ WidthBytes
                     ReplacerT = 0
-                    EndSerial = (NoMark5 - (NoMark4 - 1)) / b
+                    EndSerial = (NoMark5 - (NoMark4 - 1)) / VerticalPixelsPerMlimeter
                     If EndSerial > 1.4 And EndSerial < 2.6 Then
                         Exit For
                     End If
@@ -744,7 +742,7 @@ ToAdd1:
             End If
 
         Next
-        EndSerial = (NoMark5 - (NoMark4 - 1)) / b
+        EndSerial = (NoMark5 - (NoMark4 - 1)) / VerticalPixelsPerMlimeter
         If EndSerial < 1.4 Or EndSerial > 2.6 Then
             GoTo ToAdd
         End If
@@ -756,33 +754,33 @@ ToAdd1:
         Exit Sub
 
 ToAdd:
-        HeightMm = VerticalPixelsPerMlimeter / b
-        HorizPixel = a * 111
-        VerPixel = b * 110
+        HeightMm = HightPixels / VerticalPixelsPerMlimeter
+        HorizPixel = HorizPixelsPerMlimeter * 111
+        VerPixel = VerticalPixelsPerMlimeter * 110
         FirstX = 23
         LastX = 23
         XYcordinat(23, 0) = 0
-        XcordinatBlake(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstX, WidthFromNextL, a, No4Blake, LenWord, b)
+        XcordinatBlake(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize, VerticalPixelsPerMlimeter)
         ' Rows 110 and 108 mm down are both probed from 111 mm leftwards, and the smaller column
         ' is kept in XYcordinat(23, 0). XYcordinat(0, 0) only holds the first result in the
         ' meantime.
         XYcordinat(0, 0) = XYcordinat(23, 0)
-        VerPixel = b * 108
+        VerPixel = VerticalPixelsPerMlimeter * 108
         FirstX = 23
         LastX = 23
         XYcordinat(23, 0) = 0
-        XcordinatBlake(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstX, WidthFromNextL, a, No4Blake, LenWord, b)
+        XcordinatBlake(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize, VerticalPixelsPerMlimeter)
         If XYcordinat(23, 0) > XYcordinat(0, 0) Then XYcordinat(23, 0) = XYcordinat(0, 0)
         XYcordinat(0, 0) = 0
         ' 555 is a column in pixels and is not scaled by Dpi.
         If XYcordinat(23, 0) > 555 Then
-            XYcordinat(23, 0) = XYcordinat(23, 0) + CInt(a * 2)
+            XYcordinat(23, 0) = XYcordinat(23, 0) + CInt(HorizPixelsPerMlimeter * 2)
             HorizPixel = XYcordinat(23, 0)
-            VerPixel = b * 30
+            VerPixel = VerticalPixelsPerMlimeter * 30
             FirstY = 0
             LastY = 51
             XYcordinat(0, 1) = 0
-            YcordinatBlake(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstY, WidthFromNextL, b, VerticalPixelsPerMlimeter, LenWord)
+            YcordinatBlake(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
             If XYcordinat(14, 1) <> 0 Then
                 FormNo = 54
                 Dim FileNumber11(0) As Integer
@@ -792,28 +790,28 @@ ToAdd:
             End If
         End If
 
-        HorizPixel = a * 15
-        VerPixel = b * 95
+        HorizPixel = HorizPixelsPerMlimeter * 15
+        VerPixel = VerticalPixelsPerMlimeter * 95
         FirstX = 0
         LastX = 0
         XYcordinat(0, 0) = 0
-        XcordinatBlake(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstX, WidthFromNextL, a, No4Blake, LenWord, b)
+        XcordinatBlake(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize, VerticalPixelsPerMlimeter)
         ' Requires an edge more than 2 mm plus one pixel in, so the probe column 2 mm to its left
         ' stays inside the image.
-        If XYcordinat(0, 0) - CInt(a * 2) > 1 Then
-            HorizPixel = XYcordinat(0, 0) - CInt(a * 2)
+        If XYcordinat(0, 0) - CInt(HorizPixelsPerMlimeter * 2) > 1 Then
+            HorizPixel = XYcordinat(0, 0) - CInt(HorizPixelsPerMlimeter * 2)
             VerPixel = 10
             ' VerPixel here is 10 pixels, not millimetres, and ReplacerT starts at 10 so that it
             ' equals the row number of the pixel being read. It is not reset between passes, and
-            ' after an edge it jumps three rows together with Offset.
+            ' after an edge it jumps three rows together with OffsetOfLine.
             ReplacerT = 10
             FirstY = 0
             LastY = 6
-            Offset = LenWord - VerPixel * WidthFromNextL + (HorizPixel - 1) * 3 + 1
-            Offset1 = Offset - CInt(b * 25) * WidthFromNextL
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + (HorizPixel - 1) * 3 + 1
+            CheckOffsetBackWard = OffsetOfLine - CInt(VerticalPixelsPerMlimeter * 25) * WidthBytes
             For J = FirstY To LastY
                 Colum = 0
-                For c = Offset To Offset1 Step -WidthFromNextL
+                For c = OffsetOfLine To CheckOffsetBackWard Step -WidthBytes
                     FileGet(FreeFl1, V, c, True)
                     mtx(ReplacerT, 0) = Asc(V)
                     FileGet(FreeFl1, V, c + 1, True)
@@ -826,9 +824,9 @@ ToAdd:
                         If mtx(ReplacerT - 2, 0) - mtx(ReplacerT, 0) > 60 And mtx(ReplacerT - 2, 1) - mtx(ReplacerT, 1) > 60 _
                             And mtx(ReplacerT - 2, 2) - mtx(ReplacerT, 2) > 60 Then
                             XYcordinat(J, 1) = ReplacerT
-                            Offset = c - WidthFromNextL * 3
+                            OffsetOfLine = c - WidthBytes * 3
                             ReplacerT = ReplacerT + 2
-                            c = Offset1
+                            c = CheckOffsetBackWard
                         End If
                     End If
                     ReplacerT = ReplacerT + 1
@@ -859,7 +857,7 @@ ToAdd:
         ' below that pixel and stays 0 when nothing is found.
         For HorizPixel = 5 To 30
             For VerPixel = 70 To 250
-                c = LenWord - VerPixel * WidthFromNextL + (HorizPixel - 1) * 3 + 1
+                c = FileSize - VerPixel * WidthBytes + (HorizPixel - 1) * 3 + 1
                 FileGet(FreeFl1, V, c, True)
                 mtx(ReplacerT, 0) = Asc(V)
                 FileGet(FreeFl1, V, c + 1, True)
@@ -877,7 +875,7 @@ ToAdd:
         ' Moves right along BarY, up to column 50, to the first pixel with any channel above 150.
         If BarY <> 0 Then
             For HorizPixel = BarX To 50
-                c = LenWord - BarY * WidthFromNextL + (HorizPixel - 1) * 3 + 1
+                c = FileSize - BarY * WidthBytes + (HorizPixel - 1) * 3 + 1
                 FileGet(FreeFl1, V, c, True)
                 mtx(ReplacerT, 0) = Asc(V)
                 FileGet(FreeFl1, V, c + 1, True)
@@ -910,7 +908,7 @@ ToAdd:
         Bar(13) = BarX + 458
         BarCode = ""
         For y = 0 To 13
-            c = LenWord - BarY * WidthFromNextL + (Bar(y) - 1) * 3 + 1
+            c = FileSize - BarY * WidthBytes + (Bar(y) - 1) * 3 + 1
             FileGet(FreeFl1, V, c, True)
             mtx(ReplacerT, 0) = Asc(V)
             FileGet(FreeFl1, V, c + 1, True)
@@ -949,18 +947,18 @@ ToAdd:
         ' Walks down column 75 mm, then column 137 mm, for the first edge row; if neither has one,
         ' FormNo is 0.
         DoubleVal1 = 75
-        HorizPixel = a * DoubleVal1
+        HorizPixel = HorizPixelsPerMlimeter * DoubleVal1
         VerPixel = 1
         FirstY = 0
         LastY = 0
-        Ycordinat(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstY, WidthFromNextL, b, VerticalPixelsPerMlimeter, LenWord)
+        Ycordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
         If XYcordinat(0, 1) = 0 Then
             DoubleVal1 = 137
-            HorizPixel = a * DoubleVal1
+            HorizPixel = HorizPixelsPerMlimeter * DoubleVal1
             VerPixel = 1
             FirstY = 0
             LastY = 0
-            Ycordinat(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstY, WidthFromNextL, b, VerticalPixelsPerMlimeter, LenWord)
+            Ycordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
 
             If XYcordinat(0, 1) = 0 Then
                 Dim FileNumber3(0) As Integer
@@ -970,11 +968,11 @@ ToAdd:
                 Exit Sub
             End If
         End If
-        VerPixel = XYcordinat(0, 1) + CInt(b * 10)
+        VerPixel = XYcordinat(0, 1) + CInt(VerticalPixelsPerMlimeter * 10)
         HorizPixel = 1
         FirstX = 0
         LastX = 0
-        Xcordinat(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstX, WidthFromNextL, a, No4Blake, LenWord)
+        Xcordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize)
         If XYcordinat(0, 0) = 0 Then
             Dim FileNumber6(0) As Integer
             FileNumber6(0) = FreeFl1
@@ -986,25 +984,25 @@ ToAdd:
         ' 2 mm below the edge row, up to six column edges go to XYcordinat(0..5, 0). The column 2
         ' mm right of the first is then walked for two row edges. Only columns 1–5 and row 1 are
         ' used for the mark boxes.
-        VerPixel = XYcordinat(0, 1) + CInt(b * 2.0)
+        VerPixel = XYcordinat(0, 1) + CInt(VerticalPixelsPerMlimeter * 2.0)
         HorizPixel = 1
         FirstX = 0
         LastX = 5
-        Xcordinat(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstX, WidthFromNextL, a, No4Blake, LenWord)
-        HorizPixel = XYcordinat(0, 0) + CInt(a * 2.0)
+        Xcordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize)
+        HorizPixel = XYcordinat(0, 0) + CInt(HorizPixelsPerMlimeter * 2.0)
         VerPixel = 1
         FirstY = 0
         LastY = 1
-        Ycordinat(FreeFl1, X1, XYcordinat, VerPixel, HorizPixel, FirstY, WidthFromNextL, b, VerticalPixelsPerMlimeter, LenWord)
+        Ycordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
 
-        ' Each slot is a box of a * 2 by b * 2 pixels around its column and row, about 13 × 13 at
+        ' Each slot is a box of 2 mm by 2 mm around its column and row, about 13 × 13 at
         ' 150 dpi. Dat4, Dat6 and Dat5 hold blue, green and red. More than three reddish readings
         ' (red above both others by over 20, blue and green below 200) mark the slot.
         For i = 1 To 5
             For J = 1 To 1
                 C1 = 2
-                W = a * C1
-                Ht = b * C1
+                W = HorizPixelsPerMlimeter * C1
+                Ht = VerticalPixelsPerMlimeter * C1
                 X0 = XYcordinat(i, 0) - W \ 2
                 Y0 = XYcordinat(J, 1) - Ht \ 2
 
@@ -1014,10 +1012,10 @@ ToAdd:
                 For y = Y0 To s
                     For u = X0 To k
                         For NoLevel = 1 To 3
-                            c = LenWord - (y) * WidthFromNextL + (u - 1) * 3 + NoLevel
+                            c = FileSize - (y) * WidthBytes + (u - 1) * 3 + NoLevel
                             ' A box reaching before the pixel data start abandons classification
                             ' with FormNo 0.
-                            If c < X1 Then
+                            If c < Offset Then
                                 XYcordinat(0, 0) = 0
                                 Dim FileNumber4(0) As Integer
                                 FileNumber4(0) = FreeFl1
