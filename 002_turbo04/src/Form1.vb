@@ -801,9 +801,9 @@ ToAdd:
         If XYcordinat(0, 0) - CInt(HorizPixelsPerMlimeter * 2) > 1 Then
             HorizPixel = XYcordinat(0, 0) - CInt(HorizPixelsPerMlimeter * 2)
             VerPixel = 10
-            ' VerPixel here is 10 pixels, not millimetres, and ReplacerT starts at 10 so that it
-            ' equals the row number of the pixel being read. It is not reset between passes, and
-            ' after an edge it jumps three rows together with OffsetOfLine.
+            ' VerPixel here is 10 pixels, not millimetres, and ReplacerT is the row number of the
+            ' pixel being read: each pass starts it at the row of OffsetOfLine, and after an edge it
+            ' jumps three rows together with OffsetOfLine.
             ReplacerT = 10
             FirstY = 0
             LastY = 6
@@ -811,6 +811,7 @@ ToAdd:
             CheckOffsetBackWard = OffsetOfLine - CInt(VerticalPixelsPerMlimeter * 25) * WidthBytes
             For J = FirstY To LastY
                 Colum = 0
+                ReplacerT = ((FileSize - OffsetOfLine) \ WidthBytes) + 1
                 For c = OffsetOfLine To CheckOffsetBackWard Step -WidthBytes
                     FileGet(FreeFl1, V, c, True)
                     mtx(ReplacerT, 0) = Asc(V)
