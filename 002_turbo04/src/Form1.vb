@@ -52,9 +52,7 @@ Public Class Form1
                 Chr256(j - 54) = Buf1
 
                 If (Asc(Buf1) <> (j - 54)) Then
-                    Dim FileNumber(0) As Integer
-                    FileNumber(0) = FreeFl4
-                    FileClose(FileNumber)
+                    FileClose(FreeFl4)
                     Label1.Text = "turbo04.bmp בעייה בקובץ"
                     Label1.Visible = True
                     Tmr1.Interval = 30000
@@ -63,13 +61,9 @@ Public Class Form1
 
                 End If
             Next
-            Dim FileNumber2(0) As Integer
-            FileNumber2(0) = FreeFl4
-            FileClose(FileNumber2)
+            FileClose(FreeFl4)
         Catch
-            Dim FileNumber1(0) As Integer
-            FileNumber1(0) = FreeFl4
-            FileClose(FileNumber1)
+            FileClose(FreeFl4)
             Label1.Text = "turbo04.bmp חסר"
             Label1.Visible = True
             Tmr1.Interval = 30000
@@ -152,9 +146,7 @@ Public Class Form1
                 End
             End Try
             FileGet(FreeFl4, bu, 1, True)
-            Dim FileNumber4(0) As Integer
-            FileNumber4(0) = FreeFl4
-            FileClose(FileNumber4)
+            FileClose(FreeFl4)
             If bu = "BM" Then GoTo ScanProcess
         End If
 
@@ -228,9 +220,7 @@ ScanProcess:
         Dat2 = CvI(Dat3)
         ScanLen = Dat2 / 1000
         ShortScan = Dat1 / ScanLen
-        Dim FileNumber7(0) As Integer
-        FileNumber7(0) = FreeFl4
-        FileClose(FileNumber7)
+        FileClose(FreeFl4)
         ' Y receives the mark flags and X the coordinates: columns in X(n, 0) and rows in X(n, 1).
         ' Index 51 is needed because YcordinatBlake fills up to LastY = 51. X is passed ByVal, but
         ' cordinat writes into the caller's array elements.
@@ -328,9 +318,7 @@ ScanProcess:
         FileName = "c:\turbo\NewTmp"
         Try
             FileOpen(FreeFl4, FileName, OpenMode.Output)
-            Dim FileNumber1(0) As Integer
-            FileNumber1(0) = FreeFl4
-            FileClose(FileNumber1)
+            FileClose(FreeFl4)
 
         Catch
 
@@ -592,9 +580,7 @@ FileLoop2:
                 Or BarCode = "212121" Or BarCode = "221211" Or BarCode = "212211" Or BarCode = "122121" Then
 
                 FormNo = 51
-                Dim FileNumber5(0) As Integer
-                FileNumber5(0) = FreeFl1
-                FileClose(FileNumber5)
+                FileClose(FreeFl1)
                 Exit Sub
             End If
             If DoubleVal = 11 Then
@@ -748,9 +734,7 @@ ToAdd1:
         End If
 
         FormNo = 52
-        Dim FileNumber10(0) As Integer
-        FileNumber10(0) = FreeFl1
-        FileClose(FileNumber10)
+        FileClose(FreeFl1)
         Exit Sub
 
 ToAdd:
@@ -783,9 +767,7 @@ ToAdd:
             YcordinatBlake(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
             If XYcordinat(14, 1) <> 0 Then
                 FormNo = 54
-                Dim FileNumber11(0) As Integer
-                FileNumber11(0) = FreeFl1
-                FileClose(FileNumber11)
+                FileClose(FreeFl1)
                 Exit Sub
             End If
         End If
@@ -845,9 +827,7 @@ ToAdd:
             Next
             If BarCode = "221111" Or BarCode = "212111" Then
                 FormNo = 53
-                Dim FileNumber12(0) As Integer
-                FileNumber12(0) = FreeFl1
-                FileClose(FileNumber12)
+                FileClose(FreeFl1)
                 Exit Sub
             End If
         End If
@@ -939,9 +919,7 @@ ToAdd:
         End If
 
         If FormNo = 66 Or FormNo = 67 Or FormNo = 68 Then
-            Dim FileNumber15(0) As Integer
-            FileNumber15(0) = FreeFl1
-            FileClose(FileNumber15)
+            FileClose(FreeFl1)
             Exit Sub
         End If
 
@@ -962,9 +940,7 @@ ToAdd:
             Ycordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstY, WidthBytes, VerticalPixelsPerMlimeter, HightPixels, FileSize)
 
             If XYcordinat(0, 1) = 0 Then
-                Dim FileNumber3(0) As Integer
-                FileNumber3(0) = FreeFl1
-                FileClose(FileNumber3)
+                FileClose(FreeFl1)
                 FormNo = 0
                 Exit Sub
             End If
@@ -975,9 +951,7 @@ ToAdd:
         LastX = 0
         Xcordinat(FreeFl1, Offset, XYcordinat, VerPixel, HorizPixel, FirstX, WidthBytes, HorizPixelsPerMlimeter, WidthPixels, FileSize)
         If XYcordinat(0, 0) = 0 Then
-            Dim FileNumber6(0) As Integer
-            FileNumber6(0) = FreeFl1
-            FileClose(FileNumber6)
+            FileClose(FreeFl1)
             FormNo = 0
             Exit Sub
         End If
@@ -1018,9 +992,7 @@ ToAdd:
                             ' with FormNo 0.
                             If c < Offset Then
                                 XYcordinat(0, 0) = 0
-                                Dim FileNumber4(0) As Integer
-                                FileNumber4(0) = FreeFl1
-                                FileClose(FileNumber4)
+                                FileClose(FreeFl1)
                                 FormNo = 0
                                 Exit Sub
                             End If
@@ -1061,9 +1033,7 @@ ToAdd:
         If XYmarks(3, 1) <> 0 Then FormNo = FormNo Or 4
         If XYmarks(4, 1) <> 0 Then FormNo = FormNo Or 8
         If XYmarks(5, 1) <> 0 Then FormNo = FormNo Or 16
-        Dim FileNumber14(0) As Integer
-        FileNumber14(0) = FreeFl1
-        FileClose(FileNumber14)
+        FileClose(FreeFl1)
     End Sub
     ''' <summary>
     ''' Walks right along row VerPixel from column HorizPixel. It stores in
@@ -1321,13 +1291,9 @@ ToAdd:
         Try
             FileOpen(FreeFl, "c:\turbo\NewLength", OpenMode.Output)
             Print(FreeFl, LongScan1)
-            Dim FileNumber11(0) As Integer
-            FileNumber11(0) = FreeFl
-            FileClose(FileNumber11)
+            FileClose(FreeFl)
         Catch
-            Dim FileNumber8(0) As Integer
-            FileNumber8(0) = FreeFl
-            FileClose(FileNumber8)
+            FileClose(FreeFl)
         End Try
 
     End Sub

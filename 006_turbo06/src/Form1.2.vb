@@ -87,21 +87,15 @@ Partial Public Class Form1
                 FileGet(FreeFl, chr, j, True)
                 Chr256(j - 54) = chr
                 If Asc(chr) <> j - 54 Then
-                    Dim a(0) As Integer
-                    a(0) = FreeFl
-                    FileClose(a)
+                    FileClose(FreeFl)
 
                     MsgBox("turbo06.bmp בעייה בקובץ")
                     End
                 End If
             Next
-            Dim b(0) As Integer
-            b(0) = FreeFl
-            FileClose(b)
+            FileClose(FreeFl)
         Catch
-            Dim aa(0) As Integer
-            aa(0) = FreeFl
-            FileClose(aa)
+            FileClose(FreeFl)
             MsgBox("turbo06.bmp חסר")
             End
         End Try

@@ -179,9 +179,7 @@ Public Class Form3
 
         End If
         If ClientNo = 0 Then
-            Dim FileNums(0) As Integer
-            FileNums(0) = FreeFl2
-            FileClose(FileNums)
+            FileClose(FreeFl2)
             FileName2 = "c:\turbo\names.txt"
             FreeFl2 = FreeFile()   ' file handle
             '''  open the file for random access
@@ -239,12 +237,8 @@ Public Class Form3
             TextBox5.Text = ""
             TextBox6.Text = ""
         End If
-        Dim fileNums2(0) As Integer
-        fileNums2(0) = FreeFl2
-        FileClose(fileNums2)
-        Dim fileNums1(0) As Integer
-        fileNums1(0) = FreeFl
-        FileClose(fileNums1)
+        FileClose(FreeFl2)
+        FileClose(FreeFl)
     End Sub
 
 
@@ -378,9 +372,7 @@ Public Class Form3
         ''''''''''''''''''   put the record
         FilePut(FreeFl2, rec, ClientNo, True)
 
-        Dim fileNums3(0) As Integer
-        fileNums3(0) = FreeFl2
-        FileClose(fileNums3)
+        FileClose(FreeFl2)
         ''''''''''''''''''''''''''''''''   END   save client name and address to file
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' saving to the file of Client number
@@ -457,9 +449,7 @@ Public Class Form3
             ByteNo = ByteNo + 1
             FilePut(FreeFl, Mid(InfFromFile, j, 1), ByteNo, True)
         Next j
-        Dim fileNums6(0) As Integer
-        fileNums6(0) = FreeFl
-        FileClose(fileNums6)
+        FileClose(FreeFl)
 
         '''''''''''''''delete club number from screen
         If Mid(InfFromFile, 25, 1) = Chr256(0) Then

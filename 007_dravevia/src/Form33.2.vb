@@ -16,7 +16,6 @@ Partial Public Class Form33
         Dim ll As Integer
         Dim i As Integer
         Dim str1 As String
-        Dim Intsocket() As Integer
 
         DOTplace = InStr(MyFile, ".")
         ' Needs the dot after the third character. For "abc50123.dat", "50123" becomes 123 and Str
@@ -64,9 +63,7 @@ Partial Public Class Form33
             Mid$(str1, j, 1) = sBuffer
 
         Next j
-        ReDim Intsocket(0)
-        Intsocket(0) = FreeFl
-        FileClose(Intsocket)
+        FileClose(FreeFl)
     End Sub
 
     Private Function CvI(ByRef dat4 As String) As Integer

@@ -424,9 +424,7 @@ NextPair:
                 DataGridView1.Rows(NoOfKvutza).Cells(OneKvutzaInXY * 5 + 3).Value = IIf(WinBig100(OneKvutzaInXY * 3 + 3, NoOfKvutza), "+", " ")
             Next
         Next
-        Dim FileNoFlX() As Integer = {FreeFl}
-
-        FileClose(FileNoFlX)
+        FileClose(FreeFl)
 
         '--------------
         'Load form with XYmarks

@@ -294,10 +294,7 @@ Partial Public Class Form35
         Next
 1234:
         Finally
-        Dim file(0) As Integer
-        file(0) = FreeFl
-
-        FileClose(file)
+        FileClose(FreeFl)
         End Try
 
         Col = 32
@@ -430,10 +427,7 @@ Partial Public Class Form35
 
 
         Finally
-        Dim file(0) As Integer
-        file(0) = FreeFl
-
-        FileClose(file)
+        FileClose(FreeFl)
         End Try
 
     End Sub

@@ -110,7 +110,6 @@ Public Class Form5
         Dim Ips As Integer
         Dim FirstPart As String
         Dim PadSpaces As String
-        Dim XX(0) As Integer
         Dim P1 As Integer
         Dim p2 As Integer
         Dim FileNum As String
@@ -168,9 +167,7 @@ Public Class Form5
             Ips = Ips + 1
         End While
 
-        XX(0) = FreeFl
-
-        FileClose(XX)
+        FileClose(FreeFl)
         ' Only characters 86 to 151 of the block are shown after the number.
         ListBox1.Items.Add(NumberPrefix & Mid(FirstPart, 86, 66))
 

@@ -104,9 +104,7 @@ Partial Public Class Form58
             FileGet(FreeFl, dat2, NoOfScan2, True)
             Mid(dat4, n, 1) = dat2
         Next n
-        Dim filenu(0) As Integer
-        filenu(0) = FreeFl
-        FileClose(filenu)
+        FileClose(FreeFl)
     End Sub
     ''' <summary>
     ''' Builds a little-endian integer from the first four characters, one byte each; characters 1,
