@@ -29,18 +29,18 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim i, j, LongScan, NewScan As Integer
-        Dim ShortScan As Single
-        Dim ScanLen As Single
-        Dim files() As String
-        Dim arg0 As String
-        Dim Dat1, Dat2 As Integer
-        Dim X(,), Y(,) As Integer
+        Dim HeightMm As Single
+        Dim VerticalPixelsPerMlimeter As Single
+        Dim CmdLine() As String
+        Dim BmpFileName As String
+        Dim HightPixels, VerticalPixelsPerMeter As Integer
+        Dim XYcordinat(,), XYmarks(,) As Integer
         Dim Buf1, bu, Dat3 As String
         Dim RunFl
         Label1.Visible = False
 
         Dim ScanerFl As Boolean = False
-        Dim FreeFl4 As String = FreeFile()
+        Dim FreeFl4 As Integer = FreeFile()
         Try
             FileOpen(FreeFl4, "c:\turbo007\turbo04.bmp", OpenMode.Random, , , 1)
             Buf1 = " "
@@ -71,9 +71,9 @@ Public Class Form1
             Return
         End Try
 
-        files = Environment.GetCommandLineArgs()
+        CmdLine = Environment.GetCommandLineArgs()
         FileName = ""
-        Dim joined As String = String.Join(", ", files)
+        Dim joined As String = String.Join(", ", CmdLine)
 
         ' GetCommandLineArgs puts the executable path first, so FileName becomes every later
         ' argument joined by ", ", and no argument leaves it empty. For "a.exe, b.bmp", IndexOf
@@ -202,7 +202,7 @@ ScanProcess:
         FileOpen(FreeFl4, FileName, OpenMode.Random, , , 1)
 
         ' Header bytes 23–26 hold the height in pixels and 43–46 the vertical pixels per metre.
-        ' ShortScan is therefore the scan length in millimetres: 797 rows at 5906 px/m give 797 /
+        ' HeightMm is therefore the scan length in millimetres: 797 rows at 5906 px/m give 797 /
         ' 5.906 ≈ 135 mm.
         Buf1 = " "
         Dat3 = ""
@@ -210,27 +210,28 @@ ScanProcess:
             FileGet(FreeFl4, Buf1, j, True)
             Dat3 = Dat3 + Buf1
         Next
-        Dat1 = CvI(Dat3)
+        HightPixels = CvI(Dat3)
         Buf1 = " "
         Dat3 = ""
         For j = 43 To 46
             FileGet(FreeFl4, Buf1, j, True)
             Dat3 = Dat3 + Buf1
         Next
-        Dat2 = CvI(Dat3)
-        ScanLen = Dat2 / 1000
-        ShortScan = Dat1 / ScanLen
+        VerticalPixelsPerMeter = CvI(Dat3)
+        VerticalPixelsPerMlimeter = VerticalPixelsPerMeter / 1000
+        HeightMm = HightPixels / VerticalPixelsPerMlimeter
         FileClose(FreeFl4)
-        ' Y receives the mark flags and X the coordinates: columns in X(n, 0) and rows in X(n, 1).
-        ' Index 51 is needed because YcordinatBlake fills up to LastY = 51. X is passed ByVal, but
-        ' cordinat writes into the caller's array elements.
-        ReDim Y(50, 51)
-        ReDim X(51, 1)
-        Call cordinat(FileName, Y, X)
+        ' XYmarks receives the mark flags and XYcordinat the coordinates: columns in
+        ' XYcordinat(n, 0) and rows in XYcordinat(n, 1). Index 51 is needed because YcordinatBlake
+        ' fills up to LastY = 51. XYcordinat is passed ByVal, but cordinat writes into the caller's
+        ' array elements.
+        ReDim XYmarks(50, 51)
+        ReDim XYcordinat(51, 1)
+        Call cordinat(FileName, XYmarks, XYcordinat)
         ' Short scans of the listed forms are deleted and -1 is stored as the length setting. The
         ' form is then scanned again, either through CancelFile or by handing over to turbo05 with
         ' argument 2 when no device was connected.
-        If ShortScan < 135 Then
+        If HeightMm < 135 Then
 
 
             If FormNo = 2 Or FormNo = 52 Or FormNo = 4 Or FormNo = 54 Or FormNo = 55 _
@@ -295,15 +296,15 @@ ScanProcess:
         ' 50001".
         LastScan = LastScan + 1
         If LastScan >= 0 Then
-            arg0 = "\tmp" + Mid(Str(LastScan), 2) + ".bmp"
+            BmpFileName = "\tmp" + Mid(Str(LastScan), 2) + ".bmp"
         Else
-            arg0 = "\tmp" + Str(LastScan) + ".bmp"
+            BmpFileName = "\tmp" + Str(LastScan) + ".bmp"
         End If
 
         Try
             ' A failed rename, such as one onto an existing name, is ignored and the scan keeps
             ' its name.
-            Rename(FileName, PathName & arg0)
+            Rename(FileName, PathName & BmpFileName)
         Catch
 
         End Try
