@@ -13,13 +13,13 @@ Partial Public Class Form1
         Dim ByteReadStr As Char
         Dim buto, AlphaS As String
         Dim SensColor(,) As Short
-        Dim i, j, v, hh, P1, P2, Xe, XeNext, YeNext, PanelYNext As Integer
-        Dim jjj, Exc, Ey As Object
-        Dim Level, WidthPnleOld, Sapir, WidthMlimeter, MagneticHight, MagneticHight1 As Single
+        Dim i, j, v, hh, P1, P2, CheckOffsetBackWard, XeNext, YeNext, PanelYNext As Integer
+        Dim OffsetOfLine, Exc, Ey As Object
+        Dim Level, HeightMm, Sapir, WidthMlimeter, MagneticHight, MagneticHight1 As Single
         Dim Level1, Sens, PointAngle, Angle, Radius As Double
-        Dim Space, SpaceNext, YEndLine, YEndSaya As Integer
+        Dim VerPixel1, VerPixel2, YEndLine, YEndSaya As Integer
         Dim Ex1, Ex2, EyStart, EyEnd, Ey1, Ey1C, MarkXLow, MarkXHigh As Integer
-        Dim RowOffset, ColOffset, XStart, YStart, LastYTemp, HorizSquare, LinesFound As Integer
+        Dim RowOffset, ColOffset, XStart, YStart, LastYTemp, NoMarks, LinesFound As Integer
         Dim hees, SapirBlak, sapir3 As Integer
 
         ' With record length 1 in Random mode, each record number is a 1-based byte position.
@@ -128,7 +128,7 @@ Partial Public Class Form1
         VerticalPixelsPerMlimeter = VerticalPixelsPerMeter / 1000
         ' Image height in millimetres. Example: 1654 rows at 5.906 pixels per mm give about
         ' 280 mm. Only images taller than 245 mm reach the second and third detectors.
-        WidthPnleOld = HightPixels / VerticalPixelsPerMlimeter
+        HeightMm = HightPixels / VerticalPixelsPerMlimeter
         Level = 11
 
         ' First detector: looks for a bar pattern near the right edge, on a row Level
@@ -142,14 +142,14 @@ Partial Public Class Form1
             ' starting at 1. Example: with WidthBytes 1240, row 10, column 5 starts at
             ' FileSize - 12400 + 13. The three bytes there are blue, green and red, in that
             ' order.
-            jjj = FileSize - VerPixel * WidthBytes + ((P1 - 1) * 3) + 1
-            Xe = FileSize - VerPixel * WidthBytes + ((P2 - 1) * 3) + 1
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + ((P1 - 1) * 3) + 1
+            CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + ((P2 - 1) * 3) + 1
             Ey = P1
             YEndLine = 37
             Exc = 0
             ' Walks the row leftwards from the right edge to the column 163 mm from the left.
             ' Ey holds the column of the byte position i and must move with it.
-            For i = jjj To Xe Step -3
+            For i = OffsetOfLine To CheckOffsetBackWard Step -3
                 FileGet(FreeFl, ByteReadStr, i, True)
                 SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -200,21 +200,21 @@ Partial Public Class Form1
             ' All eight accepted codes lead to layout 51. The code stays in BarCode and
             ' decides the columns below and the cell set at Baky.
             If (BarCode = "212112") Or (BarCode = "121212") Or (BarCode = "222111") Or (BarCode = "122211") Or (BarCode = "212121") Or (BarCode = "221211") Or (BarCode = "212211") Or (BarCode = "122121") Then
-                Space = VerticalPixelsPerMlimeter * (Level + 10)
-                SpaceNext = VerticalPixelsPerMlimeter * (Level - 4)
+                VerPixel1 = VerticalPixelsPerMlimeter * (Level + 10)
+                VerPixel2 = VerticalPixelsPerMlimeter * (Level - 4)
 
                 ' XYcordinat(30, 0) keeps this column, 10 mm left of the leftmost edge, as the
                 ' right end of the skew baseline.
                 P1 = XYcordinat(31, 0) - CInt(HorizPixelsPerMlimeter * 10)
                 XYcordinat(30, 0) = P1
-                jjj = FileSize - Space * WidthBytes + ((P1 - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((P1 - 1) * 3) + 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((P1 - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((P1 - 1) * 3) + 1
                 YEndSaya = 0
 
                 ' Scans this column upwards, from Level + 10 mm to Level - 4 mm. Each step
                 ' adds WidthBytes to the position, which moves one row up. Only blue and green
                 ' are tested, so a red pixel also counts as dark here.
-                For i = jjj To Xe Step WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -236,14 +236,14 @@ Partial Public Class Form1
                 ' Second vertical scan, 154 mm further left. It runs from 25 mm below the
                 ' first hit up to 10 mm from the top, and its hit is the y of the anchor
                 ' point.
-                Space = YEndSaya + CInt(VerticalPixelsPerMlimeter * 25)
-                SpaceNext = VerticalPixelsPerMlimeter * 10
+                VerPixel1 = YEndSaya + CInt(VerticalPixelsPerMlimeter * 25)
+                VerPixel2 = VerticalPixelsPerMlimeter * 10
                 P1 = XYcordinat(31, 0) - CInt(HorizPixelsPerMlimeter * 154)
-                jjj = FileSize - Space * WidthBytes + ((P1 - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((P1 - 1) * 3) + 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((P1 - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((P1 - 1) * 3) + 1
                 XYcordinat(0, 1) = 0
 
-                For i = jjj To Xe Step WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -263,18 +263,18 @@ Partial Public Class Form1
                 ' The next scan runs along a row just above the hit. The row and the start
                 ' column must both stay at least 1, or the position would fall outside that
                 ' row.
-                Space = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 2)
-                If Space < 1 Then Exit Do
+                VerPixel1 = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 2)
+                If VerPixel1 < 1 Then Exit Do
                 P1 = XYcordinat(31, 0) - CInt(HorizPixelsPerMlimeter * 160)
                 If P1 < 1 Then Exit Do
                 P2 = XYcordinat(31, 0) - CInt(HorizPixelsPerMlimeter * 157)
-                jjj = FileSize - Space * WidthBytes + ((P1 - 1) * 3) + 1
-                Xe = FileSize - Space * WidthBytes + ((P2 - 1) * 3) + 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((P1 - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel1 * WidthBytes + ((P2 - 1) * 3) + 1
                 XYcordinat(0, 0) = 0
 
                 ' Scans rightwards from 160 mm to 157 mm left of the bar edge. The first dark
                 ' pixel gives the anchor x.
-                For i = jjj To Xe Step 3
+                For i = OffsetOfLine To CheckOffsetBackWard Step 3
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -285,7 +285,7 @@ Partial Public Class Form1
                     SensColor(0, 2) = Asc(ByteReadStr)
 
                     If (SensColor(0, 0) < 170 And SensColor(0, 1) < 170) Then
-                        XYcordinat(0, 0) = ((i - (FileSize - Space * WidthBytes) - 1) / 3) + 1
+                        XYcordinat(0, 0) = ((i - (FileSize - VerPixel1 * WidthBytes) - 1) / 3) + 1
                         Exit For
                     End If
                 Next
@@ -294,16 +294,16 @@ Partial Public Class Form1
 
                 ' Refines the anchor y by scanning the anchor column from 2 mm below to 2 mm
                 ' above the first estimate.
-                Space = XYcordinat(0, 1) + CInt(VerticalPixelsPerMlimeter * 2)
-                SpaceNext = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 2)
+                VerPixel1 = XYcordinat(0, 1) + CInt(VerticalPixelsPerMlimeter * 2)
+                VerPixel2 = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 2)
 
                 P1 = XYcordinat(0, 0)
                 ' XYcordinat(1, 0) keeps the column where the anchor y was measured. This is
                 ' the left end of the skew baseline.
                 XYcordinat(1, 0) = P1
-                jjj = FileSize - Space * WidthBytes + ((P1 - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((P1 - 1) * 3) + 1
-                For i = jjj To Xe Step WidthBytes
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((P1 - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((P1 - 1) * 3) + 1
+                For i = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -320,17 +320,17 @@ Partial Public Class Form1
                 Next
                 ' Refines the anchor x along a row 1.3 mm above the anchor y, starting 1.5 mm
                 ' left of the previous x.
-                Space = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 1.3)
-                If Space < 1 Then Exit Do
+                VerPixel1 = XYcordinat(0, 1) - CInt(VerticalPixelsPerMlimeter * 1.3)
+                If VerPixel1 < 1 Then Exit Do
                 P1 = XYcordinat(0, 0) - CInt(HorizPixelsPerMlimeter * 1.5)
                 If P1 < 1 Then Exit Do
                 P2 = XYcordinat(31, 0) - CInt(HorizPixelsPerMlimeter * 157)
 
-                jjj = FileSize - Space * WidthBytes + ((P1 - 1) * 3) + 1
-                Xe = FileSize - Space * WidthBytes + ((P2 - 1) * 3) + 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((P1 - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel1 * WidthBytes + ((P2 - 1) * 3) + 1
                 XYcordinat(0, 0) = 0
 
-                For i = jjj To Xe Step 3
+                For i = OffsetOfLine To CheckOffsetBackWard Step 3
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -341,7 +341,7 @@ Partial Public Class Form1
                     SensColor(0, 2) = Asc(ByteReadStr)
 
                     If (SensColor(0, 0) < 170 And SensColor(0, 1) < 170) Then
-                        XYcordinat(0, 0) = ((i - (FileSize - Space * WidthBytes) - 1) / 3) + 1
+                        XYcordinat(0, 0) = ((i - (FileSize - VerPixel1 * WidthBytes) - 1) / 3) + 1
                         Exit For
                     End If
                 Next
@@ -553,18 +553,18 @@ Partial Public Class Form1
         XYcordinat(0, 1) = 0
         ' Second detector, used only for images taller than 245 mm. It looks for a dark run
         ' 1.4 to 2.6 mm wide near the left edge, trying Level 6, 3, 9, 12 and 15 mm.
-        If WidthPnleOld > 245 Then
+        If HeightMm > 245 Then
             Level = 6
             Do
                 VerPixel = VerticalPixelsPerMlimeter * Level
                 P1 = HorizPixelsPerMlimeter * 30
                 P2 = HorizPixelsPerMlimeter * 0.4
-                jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                 Exc = 0
                 ' Walks leftwards from 30 mm to 0.4 mm. Ex2 is the byte offset within the row
                 ' of the run's right end, and Ex1 that of the first light pixel to its left.
-                For i = jjj To Xe Step -3
+                For i = OffsetOfLine To CheckOffsetBackWard Step -3
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -614,13 +614,13 @@ Partial Public Class Form1
                 ' offsets 1, 4 and 7 give columns 1, 2 and 3. The vertical scan runs through
                 ' the middle of the run.
                 HorizPixel = ((Ex1 + 2) / 3 + (Ex2 + 2) / 3) / 2
-                Space = VerticalPixelsPerMlimeter * (Level + 5)
-                SpaceNext = VerticalPixelsPerMlimeter * 1
-                jjj = FileSize - Space * WidthBytes + ((HorizPixel - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                VerPixel1 = VerticalPixelsPerMlimeter * (Level + 5)
+                VerPixel2 = VerticalPixelsPerMlimeter * 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((HorizPixel - 1) * 3) + 1
                 AlphaS = ""
                 Exc = 0
-                For i = jjj To Xe Step WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -655,12 +655,12 @@ Partial Public Class Form1
                 ' Second check: 104 mm to the right there must be a darker run, with all
                 ' channels under 140, that is 1.4 to 2.6 mm high.
                 HorizPixel = ((Ex1 + 2) / 3 + (Ex2 + 2) / 3) / 2 + CInt(HorizPixelsPerMlimeter * 104)
-                Space = VerticalPixelsPerMlimeter * (Level + 10)
-                SpaceNext = VerticalPixelsPerMlimeter * 1
-                jjj = FileSize - Space * WidthBytes + ((HorizPixel - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                VerPixel1 = VerticalPixelsPerMlimeter * (Level + 10)
+                VerPixel2 = VerticalPixelsPerMlimeter * 1
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((HorizPixel - 1) * 3) + 1
                 Exc = 0
-                For i = jjj To Xe Step WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -699,10 +699,10 @@ Partial Public Class Form1
                 P1 = ((Ex1 - 1) \ 3) - 4
                 P2 = P1 + 12
 
-                jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                 Exc = 0
-                For i = jjj To Xe Step 3
+                For i = OffsetOfLine To CheckOffsetBackWard Step 3
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -719,14 +719,14 @@ Partial Public Class Form1
                 Next
                 XYcordinat(0, 0) = (Ex1 + 2) / 3
                 HorizPixel = XYcordinat(0, 0) + 1
-                Space = EyEnd - 4
-                SpaceNext = Space + 8
-                jjj = FileSize - Space * WidthBytes + ((HorizPixel - 1) * 3) + 1
-                Xe = FileSize - SpaceNext * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                VerPixel1 = EyEnd - 4
+                VerPixel2 = VerPixel1 + 8
+                OffsetOfLine = FileSize - VerPixel1 * WidthBytes + ((HorizPixel - 1) * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel2 * WidthBytes + ((HorizPixel - 1) * 3) + 1
                 Exc = 0
                 ' Scans the column one right of the anchor downwards, from 4 rows above the
                 ' earlier estimate to 4 rows below. The first dark pixel gives the anchor y.
-                For i = jjj To Xe Step -WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step -WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -752,11 +752,11 @@ Partial Public Class Form1
                 P1 = HorizPixelsPerMlimeter * 2
                 P2 = HorizPixelsPerMlimeter * 30
 
-                jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                 MarkXLow = 0
                 Exc = 0
-                For i = jjj To Xe Step 3
+                For i = OffsetOfLine To CheckOffsetBackWard Step 3
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -771,7 +771,7 @@ Partial Public Class Form1
                         MarkXLow = ((i - (FileSize - VerPixel * WidthBytes) - 1) / 3) + 1
                         ' Setting the loop variable to its limit makes Next step past it, so
                         ' the loop ends after this pixel.
-                        i = Xe
+                        i = CheckOffsetBackWard
 
                     End If
                 Next
@@ -894,11 +894,11 @@ Partial Public Class Form1
                     VerPixel = XYcordinat(4, 1)
                     P1 = HorizPixelsPerMlimeter * 2
                     P2 = HorizPixelsPerMlimeter * 30
-                    jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                    Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                    OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                    CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                     AlphaS = ""
                     Exc = 0
-                    For i = jjj To Xe Step 3
+                    For i = OffsetOfLine To CheckOffsetBackWard Step 3
                         FileGet(FreeFl, ByteReadStr, i, True)
                         SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -910,7 +910,7 @@ Partial Public Class Form1
 
                         If (SensColor(0, 0) < 170 And SensColor(0, 1) < 170 And SensColor(0, 2) > 200) Then
                             MarkXHigh = ((i - (FileSize - VerPixel * WidthBytes) - 1) / 3) + 1
-                            i = Xe
+                            i = CheckOffsetBackWard
 
                         End If
                     Next
@@ -921,11 +921,11 @@ Partial Public Class Form1
                     XYcordinat(15, 1) = VerPixel
                     P1 = HorizPixelsPerMlimeter * 2
                     P2 = HorizPixelsPerMlimeter * 30
-                    jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                    Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                    OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                    CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                     AlphaS = ""
                     Exc = 0
-                    For i = jjj To Xe Step 3
+                    For i = OffsetOfLine To CheckOffsetBackWard Step 3
                         FileGet(FreeFl, ByteReadStr, i, True)
                         SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -937,7 +937,7 @@ Partial Public Class Form1
 
                         If (SensColor(0, 0) < 170 And SensColor(0, 1) < 170 And SensColor(0, 2) > 200) Then
                             MarkXLow = ((i - (FileSize - VerPixel * WidthBytes) - 1) / 3) + 1
-                            i = Xe
+                            i = CheckOffsetBackWard
 
                         End If
                     Next
@@ -1092,11 +1092,11 @@ Partial Public Class Form1
                     P1 = HorizPixelsPerMlimeter * 2
                     P2 = HorizPixelsPerMlimeter * 30
 
-                    jjj = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
-                    Xe = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
+                    OffsetOfLine = FileSize - VerPixel * WidthBytes + (P1 * 3) + 1
+                    CheckOffsetBackWard = FileSize - VerPixel * WidthBytes + (P2 * 3) + 1
                     AlphaS = ""
                     Exc = 0
-                    For i = jjj To Xe Step 3
+                    For i = OffsetOfLine To CheckOffsetBackWard Step 3
                         FileGet(FreeFl, ByteReadStr, i, True)
                         SensColor(0, 0) = Asc(ByteReadStr)
                         AlphaS = AlphaS & Str(Asc(ByteReadStr))
@@ -1112,7 +1112,7 @@ Partial Public Class Form1
 
                         If (SensColor(0, 0) < 170 And SensColor(0, 1) < 170 And SensColor(0, 2) > 200) Then
                             MarkXHigh = ((i - (FileSize - VerPixel * WidthBytes) - 1) / 3) + 1
-                            i = Xe
+                            i = CheckOffsetBackWard
 
                         End If
                     Next
@@ -1160,7 +1160,7 @@ Partial Public Class Form1
         ' Third detector, also only for images taller than 245 mm. XcordinatBlake is called
         ' twice, at 147 mm and at 145 mm, and each result is read from XYcordinat(23, 0). The
         ' smaller of the two is kept.
-        If WidthPnleOld > 245 Then
+        If HeightMm > 245 Then
             HorizPixel = HorizPixelsPerMlimeter * 113
             VerPixel = VerticalPixelsPerMlimeter * 147
             FirstX = 23
@@ -1311,13 +1311,13 @@ Start:
             FirstY = 0
             LastY = 23
 
-            jjj = FileSize - VerPixel * WidthBytes + ((HorizPixel - 1) * 3) + 1
-            Xe = jjj - CInt(VerticalPixelsPerMlimeter * 95) * WidthBytes
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + ((HorizPixel - 1) * 3) + 1
+            CheckOffsetBackWard = OffsetOfLine - CInt(VerticalPixelsPerMlimeter * 95) * WidthBytes
             For YeNext = FirstY To LastY
                 Ey = 0
-                Exc = ((FileSize - jjj) \ WidthBytes) + 1
+                Exc = ((FileSize - OffsetOfLine) \ WidthBytes) + 1
                 ' Step -WidthBytes moves one row down per step.
-                For i = jjj To Xe Step -WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step -WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(Exc, 0) = Asc(ByteReadStr)
 
@@ -1331,10 +1331,10 @@ Start:
                         If (SensColor(Exc, 0) < 170 And SensColor(Exc, 1) < 170 And SensColor(Exc, 2) < 170) Then
                             XYcordinat(YeNext, 1) = Exc
                             ' After a hit, the next search starts three rows lower. Exc rises
-                            ' by 2 here and by 1 below, so it still names the row at jjj.
-                            jjj = i - (WidthBytes * 3)
+                            ' by 2 here and by 1 below, so it still names the row at OffsetOfLine.
+                            OffsetOfLine = i - (WidthBytes * 3)
                             Exc = Exc + 2
-                            i = Xe
+                            i = CheckOffsetBackWard
                         End If
                     End If
                     Exc = Exc + 1
@@ -1534,14 +1534,14 @@ Start:
         If FormNo <> 0 Then
             HorizPixel = XYcordinat(0, 0)
             VerPixel = 70
-            ' Exc is the row number of position i, starting at row 70. Xe = 0 lets the scan
-            ' run down to the start of the file.
+            ' Exc is the row number of position i, starting at row 70. CheckOffsetBackWard = 0 lets
+            ' the scan run down to the start of the file.
             Exc = 70
-            jjj = FileSize - VerPixel * WidthBytes + ((HorizPixel - 1) * 3) + 1
-            Xe = 0
+            OffsetOfLine = FileSize - VerPixel * WidthBytes + ((HorizPixel - 1) * 3) + 1
+            CheckOffsetBackWard = 0
             For YeNext = FirstY To LastY
                 Ey = 0
-                For i = jjj To Xe Step -WidthBytes
+                For i = OffsetOfLine To CheckOffsetBackWard Step -WidthBytes
                     FileGet(FreeFl, ByteReadStr, i, True)
                     SensColor(0, 0) = Asc(ByteReadStr)
 
@@ -1556,17 +1556,17 @@ Start:
                             XYcordinat(YeNext, 1) = Exc
                             ' After a hit, the next search starts 16 rows lower. Exc rises by
                             ' 15 here and by 1 below to stay in step.
-                            jjj = i - (WidthBytes * 16)
+                            OffsetOfLine = i - (WidthBytes * 16)
                             Exc = Exc + 15
-                            i = Xe
+                            i = CheckOffsetBackWard
                         End If
                     End If
                     Exc = Exc + 1
                     ' Once the position falls within the first 20 * WidthBytes bytes of the
                     ' file, near the bottom of the image, both loops stop. LastYTemp keeps the
                     ' row index reached.
-                    If (i > Xe) And (i <= WidthBytes * 20) Then
-                        i = Xe
+                    If (i > CheckOffsetBackWard) And (i <= WidthBytes * 20) Then
+                        i = CheckOffsetBackWard
                         LastYTemp = YeNext
                         YeNext = LastY
                     End If
@@ -1681,7 +1681,7 @@ Start:
 
                     InXRightDownInPixels = XYcordinat(XeNext, 0) + (InHorizSquareInPixels \ 2)
                     InYRightDownInPixels = XYcordinat(YeNext, 1) + (InVerticalSquareInPixels \ 2)
-                    HorizSquare = 0
+                    NoMarks = 0
                     For i = InYUpLeftInPixels To InYRightDownInPixels
                         For j = InXUpLeftInPixels To InXRightDownInPixels
                             For v = 1 To 3
@@ -1705,18 +1705,18 @@ Start:
                             Next
                             ' Counts pixels whose red exceeds both blue and green by more than
                             ' 20, while blue and green stay under 200.
-                            If (sapir3 > hees + 20 And sapir3 > SapirBlak + 20) And hees < 200 And SapirBlak < 200 Then HorizSquare = HorizSquare + 1
+                            If (sapir3 > hees + 20 And sapir3 > SapirBlak + 20) And hees < 200 And SapirBlak < 200 Then NoMarks = NoMarks + 1
 
 
                             ' Four such pixels are enough. Setting both loop variables to
                             ' their limits ends the scan early.
-                            If HorizSquare > 3 Then
+                            If NoMarks > 3 Then
                                 j = InXRightDownInPixels
                                 i = InYRightDownInPixels
                             End If
                         Next
                     Next
-                    If HorizSquare < 4 Then
+                    If NoMarks < 4 Then
 
                     Else
 
@@ -1839,7 +1839,7 @@ Start:
 
             InXRightDownInPixels = XYcordinat(LastX + 1, 0) + (InHorizSquareInPixels \ 2)
             InYRightDownInPixels = XYcordinat(LastY + 1, 1) + (InVerticalSquareInPixels \ 2)
-            HorizSquare = 0
+            NoMarks = 0
             For i = InYUpLeftInPixels To InYRightDownInPixels
                 For j = InXUpLeftInPixels To InXRightDownInPixels
                     For v = 1 To 3
@@ -1859,8 +1859,8 @@ Start:
                             sapir3 = Asc(ByteReadStr)
                         End If
                     Next
-                    If (sapir3 > hees + 20 And sapir3 > SapirBlak + 20) And hees < 200 And SapirBlak < 200 Then HorizSquare = HorizSquare + 1
-                    If HorizSquare > 3 Then
+                    If (sapir3 > hees + 20 And sapir3 > SapirBlak + 20) And hees < 200 And SapirBlak < 200 Then NoMarks = NoMarks + 1
+                    If NoMarks > 3 Then
                         j = InXRightDownInPixels
                         i = InYRightDownInPixels
                     End If
@@ -1869,7 +1869,7 @@ Start:
             Next
             ' This corner cell must also hold at least four reddish pixels, or the layout is
             ' rejected.
-            If HorizSquare < 4 Then
+            If NoMarks < 4 Then
                 XYcordinat(0, 1) = 0
                 FormNo = 0
                 FileClose(FreeFl)
