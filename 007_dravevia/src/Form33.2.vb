@@ -7,13 +7,13 @@ Partial Public Class Form33
     Dim PathName As String
 
     Sub BringNamesFromFiles(ByVal MyFile As String)
-        Dim sBuffer As String
-        Dim LngLow As String
-        Dim Q As String
+        Dim OneChar As String
+        Dim SizeChars As String
+        Dim NumberPrefix As String
 
         Dim j As Integer
         Dim DOTplace As Integer
-        Dim ll As Integer
+        Dim FirstLine As Integer
         Dim i As Integer
         Dim str1 As String
 
@@ -25,14 +25,14 @@ Partial Public Class Form33
 
         str1 = Space(6 - Len(str1)) + str1
 
-        Q = ""
+        NumberPrefix = ""
         For j = 1 To 6
             If Mid$(str1, j, 1) = " " Then
-                Q = Q & "  "
+                NumberPrefix = NumberPrefix & "  "
             ElseIf Mid$(str1, j, 1) = "-" Then
-                Q = Q & " -"
+                NumberPrefix = NumberPrefix & " -"
             Else
-                Q = Q & Mid$(str1, j, 1)
+                NumberPrefix = NumberPrefix & Mid$(str1, j, 1)
 
             End If
         Next j
@@ -41,26 +41,26 @@ Partial Public Class Form33
         ' Record length 1 makes each record number a one-based byte position.
         FileOpen(FreeFl, PathName & "\" & MyFile, OpenMode.Random, , , 1)
 
-        sBuffer = " "
-        LngLow = ""
+        OneChar = " "
+        SizeChars = ""
         For j = 3 To 6
 
-            FileGet(FreeFl, sBuffer, j, True)
-            LngLow = LngLow & sBuffer
+            FileGet(FreeFl, OneChar, j, True)
+            SizeChars = SizeChars & OneChar
         Next j
 
-        ll = CvI(LngLow)
-        i = ll
+        FirstLine = CvI(SizeChars)
+        i = FirstLine
 
         str1 = Space(165)
 
         For j = 1 To 165
 
-            ' Incrementing first makes the field start at record ll + 1, so ll acts as a
-            ' zero-based byte offset.
+            ' Incrementing first makes the field start at record FirstLine + 1, so FirstLine acts as
+            ' a zero-based byte offset.
             i = i + 1
-            FileGet(FreeFl, sBuffer, i, True)
-            Mid$(str1, j, 1) = sBuffer
+            FileGet(FreeFl, OneChar, i, True)
+            Mid$(str1, j, 1) = OneChar
 
         Next j
         FileClose(FreeFl)

@@ -3,18 +3,18 @@ Partial Public Class Form33
 
     Public Sub UpdateData()
 
-        Dim Stri1, Stri2, Stri3, Stri4, Stri5, Stri6 As String
-        Dim I1, I2, I3, i4, Reminder, LoopFree, ST, CheckSum, TotoNo As Integer
+        Dim Stri1, OneChar, Stri3, rec, Stri5, Stri6 As String
+        Dim I1, I2, I3, i4, Reminder, LoopFree, FreeFl2, CheckSum, TotoNo As Integer
         Dim p1, p2, p3 As Integer
         Dim FillWin(50, 1) As Integer
-        Dim I9, p5, stTMP As String
+        Dim SizeChars, p5, stTMP As String
         Dim SameTicket As Integer
         Dim Name As String
         Dim Name2 As String
         Dim START As Integer
         Dim I As Integer
         Dim Counter As Integer
-        Dim SLinks As Integer
+        Dim ClientNo As Integer
         Dim TimerTMP As Integer
         Dim TempTotoNo As Integer
         Dim BrokenToto As Integer
@@ -25,7 +25,7 @@ Partial Public Class Form33
         Dim Num_Game_vert, Num_Game_hor As Integer
         Dim Num_Game_vert_loop, Num_Game_hor_loop As Integer
         Dim Row1, Column1, row2, row3, CheckCreate As Integer
-        Dim A1, A2 As Integer
+        Dim FileSize, HeaderMarker As Integer
 
 
         ReDim XYmarks(50, 50)
@@ -168,18 +168,18 @@ NEXT_PAIR:
         FreeFl = FreeFile()
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
         Try
-        Stri2 = " "
-        I9 = ""
+        OneChar = " "
+        SizeChars = ""
         For I1 = 3 To 6
-            ' With StringIsFixedLength the read length follows the length of Stri2, so it must
-            ' stay one character. Bytes 3 to 6 hold the header offset A1, which CvI decodes.
-            FileGet(FreeFl, Stri2, I1, True)
-            I9 = I9 + Stri2
+            ' With StringIsFixedLength the read length follows the length of OneChar, so it must
+            ' stay one character. Bytes 3 to 6 hold the header offset FileSize, which CvI decodes.
+            FileGet(FreeFl, OneChar, I1, True)
+            SizeChars = SizeChars + OneChar
         Next
-        A1 = CvI(I9)
-        I1 = A1 + 1
-        FileGet(FreeFl, Stri2, I1, True)
-        A2 = Asc(Stri2)
+        FileSize = CvI(SizeChars)
+        I1 = FileSize + 1
+        FileGet(FreeFl, OneChar, I1, True)
+        HeaderMarker = Asc(OneChar)
 
         ' Header layout: 1 kept byte, 2-3 version, 4-6 zero bytes, 7-15 customer, 16-24 club,
         ' 25 send-with-club flag, 26-45 name, 48 message, 86 display line.
@@ -187,8 +187,8 @@ NEXT_PAIR:
         Num_Game_vert = 12
         Num_Game_hor = 11
 
-        ' The header is written back at A1+1, so byte 1 puts back the value just read there.
-        Mid(Stri1, 1, 1) = Chr256(A2)
+        ' The header is written back at FileSize+1, so byte 1 puts back the value just read there.
+        Mid(Stri1, 1, 1) = Chr256(HeaderMarker)
         Mid(Stri1, 2, 2) = VersionChr
         Mid(Stri1, 4, 3) = Chr256(0) & Chr256(0) & Chr256(0)
         Name = Space(9)
@@ -260,10 +260,10 @@ NEXT_PAIR:
                 End If
 
                 Name = "c:" & "\" & "turbo" & "\" & "names" & ".txt"
-                ST = FreeFile()
+                FreeFl2 = FreeFile()
 LABELACC:
                 Try
-                    FileOpen(ST, Name, OpenMode.Random, , , 92)
+                    FileOpen(FreeFl2, Name, OpenMode.Random, , , 92)
                 Catch
                     Application.DoEvents()
                     ' DateAndTime.Timer restarts at midnight, so a target set near 23:59:59
@@ -282,10 +282,10 @@ LABELACC:
 
                 ' Must match the record length of 92 so each FileGet reads one whole names
                 ' record.
-                Stri4 = Space(92)
+                rec = Space(92)
 
                 If Val(Stri5) < 10000 Then
-                    SLinks = Val(Stri5)
+                    ClientNo = Val(Stri5)
                     TotoNo = 0
                 Else
                     Name2 = Stri5
@@ -315,7 +315,7 @@ LABELACC:
                     SPC = Mid(Str(Chk), Len(Str(Chk)), 1)
                     If Mid(Name2, Len(Name2), 1) = SPC Then
                         TotoNo = Val(Name2)
-                        SLinks = 0
+                        ClientNo = 0
                     Else
                         Mid(Stri1, 86) = Space(3) & Space(18) & Space(3) & Name2 & Space(1) & "-" & Space(2) & "מספר טוטוקלאב שגוי"
                         Mid(Stri1, 48) = "טוטוקלאב שגוי- שידור ללא טוטוקלאב"
@@ -324,14 +324,14 @@ LABELACC:
                     End If
 
                     TempTotoNo = 0
-                    Do While Not EOF(ST)
+                    Do While Not EOF(FreeFl2)
                         TempTotoNo = TempTotoNo + 1
                         Try
-                            FileGet(ST, Stri4, TempTotoNo, True)
+                            FileGet(FreeFl2, rec, TempTotoNo, True)
                             ' Bytes 5 to 8 of a names record hold the club number; records
                             ' that fail to read are skipped.
-                            If CvI(Mid(Stri4, 5, 4)) = TotoNo Then
-                                SLinks = TempTotoNo
+                            If CvI(Mid(rec, 5, 4)) = TotoNo Then
+                                ClientNo = TempTotoNo
                                 GoTo LABEL_ERR1
                             End If
                         Catch
@@ -362,19 +362,19 @@ LABELACC:
                 End If
 LABEL_ERR1:
 
-                If SLinks > 0 Then
+                If ClientNo > 0 Then
                     Try
-                        FileGet(ST, Stri4, SLinks, True)
+                        FileGet(FreeFl2, rec, ClientNo, True)
                         ' A record counts only when its first four bytes equal its own record
                         ' number; otherwise the customer is reported as missing.
-                        If CvS(SLinks) = Mid(Stri4, 1, 4) Then
-                            Name = Space(9 - Len(Str(CvI(Mid(Stri4, 1, 4))))) & Str(CvI(Mid(Stri4, 1, 4))) 'num of links
+                        If CvS(ClientNo) = Mid(rec, 1, 4) Then
+                            Name = Space(9 - Len(Str(CvI(Mid(rec, 1, 4))))) & Str(CvI(Mid(rec, 1, 4))) 'num of links
 
-                            Name2 = Space(9 - Len(Str(CvI(Mid(Stri4, 5, 4))))) & Str(CvI(Mid(Stri4, 5, 4))) 'num of toto
+                            Name2 = Space(9 - Len(Str(CvI(Mid(rec, 5, 4))))) & Str(CvI(Mid(rec, 5, 4))) 'num of toto
                             If Val(Name2) = 0 Then Name2 = Space(9)
 
                             Mid(Stri1, 16, 9) = Name2
-                            p5 = Mid(Stri4, 9, 20)
+                            p5 = Mid(rec, 9, 20)
                             Mid(Stri1, 26, 20) = p5
 
                             For i4 = 1 To 9
@@ -389,7 +389,7 @@ LABEL_ERR1:
                             ' keeps the following columns aligned.
                             If Name2 = Space(9) Then Name2 = Space(18)
 
-                            p5 = Mid(Stri4, 9, 20)
+                            p5 = Mid(rec, 9, 20)
 
                             For i4 = 1 To 20
                                 If Mid(p5, i4, 1) <> " " Then
@@ -417,7 +417,7 @@ LABEL_ERR1:
                             ' Adding 1000000000, then dropping the leading space and the 1,
                             ' pads to nine digits: 1234 gives "000001234". The loop below
                             ' turns the leading zeros into spaces.
-                            Name = Mid(Str(1000000000 + SLinks), 3)
+                            Name = Mid(Str(1000000000 + ClientNo), 3)
                             For i4 = 1 To 9
                                 If Mid(Name, i4, 1) <> "0" Then
                                     Mid(Stri1, 7, 9) = Space(i4 - 1) & Mid(Name, i4)
@@ -429,7 +429,7 @@ LABEL_ERR1:
                             Mid(Stri1, 48) = "מספר לקוח לא קיים"
                         End If
                     Catch
-                        Name = Mid(Str(1000000000 + SLinks), 3)
+                        Name = Mid(Str(1000000000 + ClientNo), 3)
                         For i4 = 1 To 9
                             If Mid(Name, i4, 1) <> "0" Then
                                 Mid(Stri1, 7, 9) = Space(i4 - 1) & Mid(Name, i4)
@@ -447,12 +447,12 @@ LABEL_ERR1:
 
 LABEL_TOTO_BAD:
 
-        Stri2 = ""
+        OneChar = ""
         Name = ""
         Stri3 = " "
-        ' The header fills A1+1 to A1+165 and the marks start at A1+174, so A1+166 to A1+173
-        ' are never written.
-        I1 = A1 + 173
+        ' The header fills FileSize+1 to FileSize+165 and the marks start at FileSize+174, so
+        ' FileSize+166 to FileSize+173 are never written.
+        I1 = FileSize + 173
 
 
         ' Writes 132 bytes, column by column in the same order the checkboxes were read: 1 for
@@ -505,14 +505,14 @@ LABEL_TOTO_BAD:
             Next I2
         Next CheckCreate
 
-        I1 = A1
+        I1 = FileSize
         For LoopFree = 1 To 165
             I1 = I1 + 1
             FilePut(FreeFl, Mid(Stri1, LoopFree, 1), I1, True)
         Next LoopFree
         Finally
         Call FileClose(FreeFl)
-        Call FileClose(ST)
+        Call FileClose(FreeFl2)
         End Try
 
     End Sub

@@ -234,7 +234,7 @@ NextPair:
         FileName = PathName & "\bmp" & Mid(Str(FirstScan), 2) & ".bmp"
         Dim XY_Arrang(50, 1) As Integer
         Dim StringForInteger As String
-        Dim FileIsEvenConverted As Integer
+        Dim HeaderMarker As Integer
         ' ReDim makes fresh arrays, so marks from an earlier load never carry over.
         ReDim XYmarks(50, 50)       'used to open screen
         ReDim WinBig100(9, 99)   'matrix of screen nos by 100
@@ -248,10 +248,10 @@ NextPair:
         ' one. A longer starting value would change every read.
         FileGet(FreeFl, OneChr1Len, 1, True)    'Get one char to test length
 
-        If OneChr1Len <> "B" Then FileName = "" : FileIsEvenConverted = 0 : FileClose(FreeFl) : Exit Sub
+        If OneChr1Len <> "B" Then FileName = "" : HeaderMarker = 0 : FileClose(FreeFl) : Exit Sub
         FileGet(FreeFl, OneChr1Len, 2, True)    'Get one char to test length
 
-        If OneChr1Len <> "M" Then FileName = "" : FileIsEvenConverted = 0 : FileClose(FreeFl) : Exit Sub
+        If OneChr1Len <> "M" Then FileName = "" : HeaderMarker = 0 : FileClose(FreeFl) : Exit Sub
 
         StringForInteger = ""
         For NoOfKvutza = 3 To 6
@@ -260,109 +260,109 @@ NextPair:
 
         Next
 
-        Dim FileIsOddConverted As Integer
+        Dim Ptr As Integer
         ' Bytes 3 to 6 are where a BMP header keeps the file size, and every later read is an
         ' offset from this value, so the extra data is expected right after the image.
-        Dim XYstringbyteLen As Integer = CvI(StringForInteger)  'convert string len in character to len in byte and then put in Int
-        FileIsOddConverted = XYstringbyteLen + 1
-        FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)  'String Len is a character and then padded
-        FileIsEvenConverted = Asc(OneChr1Len)
+        Dim FileSize As Integer = CvI(StringForInteger)  'convert string len in character to len in byte and then put in Int
+        Ptr = FileSize + 1
+        FileGet(FreeFl, OneChr1Len, Ptr, True)  'String Len is a character and then padded
+        HeaderMarker = Asc(OneChr1Len)
         ' Offsets from the file size are: type at +1, version bytes at +2 and +3, X text at +7 to
         ' +15, Y text at +16 to +24, a check byte at +25, 20 characters at +26 to +45 and 38
         ' characters at +48 to +85.
-        FileIsOddConverted = XYstringbyteLen + 1   'go to after 2 char widths and height are
+        Ptr = FileSize + 1   'go to after 2 char widths and height are
 
         VersionChrIn = ""
         For NoOfKvutza = 0 To 1
-            FileIsOddConverted = FileIsOddConverted + 1
-            FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+            Ptr = Ptr + 1
+            FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
             VersionChrIn = VersionChrIn & OneChr1Len
             VersionIn(NoOfKvutza) = Asc(OneChr1Len) 'in read
         Next '+2 in general is the version and then start the rest of the string
-        FileIsOddConverted = XYstringbyteLen + 6   'go to after 2 char widths and height are
+        Ptr = FileSize + 6   'go to after 2 char widths and height are
         Dim XStringIn As String = ""
 
         For NoOfKvutza = 1 To 9
-            FileIsOddConverted = FileIsOddConverted + 1
-            FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+            Ptr = Ptr + 1
+            FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
             XStringIn = XStringIn & OneChr1Len
 
         Next
 
-        FileIsOddConverted = XYstringbyteLen + 15
+        Ptr = FileSize + 15
         Dim YStringin As String = ""
 
         For NoOfKvutza = 1 To 9
-            FileIsOddConverted = FileIsOddConverted + 1
-            FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+            Ptr = Ptr + 1
+            FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
             YStringin = YStringin & OneChr1Len
         Next
         'Characters of how many screens are in
-        FileIsOddConverted = XYstringbyteLen + 25
-        FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+        Ptr = FileSize + 25
+        FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
         If OneChr1Len = Chr256(0) Then
             YStringin = Space(9)    'for decoding the Ystringbybytelen in 0754 compatibilty
         End If
         'Characters of string of  marks in converted to 7 bit 
-        FileIsOddConverted = XYstringbyteLen + 25
+        Ptr = FileSize + 25
         Dim NoOfScreenInXY As String = ""
 
         For NoOfKvutza = 1 To 20
-            FileIsOddConverted = FileIsOddConverted + 1
-            FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+            Ptr = Ptr + 1
+            FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
             NoOfScreenInXY = NoOfScreenInXY & OneChr1Len
         Next
-        FileIsOddConverted = XYstringbyteLen + 47
+        Ptr = FileSize + 47
         Dim StringOnXY As String = ""
 
         For NoOfKvutza = 1 To 38
-            FileIsOddConverted = FileIsOddConverted + 1
-            FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True)    'Get one char to test length
+            Ptr = Ptr + 1
+            FileGet(FreeFl, OneChr1Len, Ptr, True)    'Get one char to test length
             StringOnXY = StringOnXY & OneChr1Len
         Next
         Dim WidthInc As Integer
         Dim HeightInc As Integer
         ' Types 1 to 4 and 101 to 104 are folded into 101 to 104, which pick the grid size. Any
         ' other byte gives type 0 and leaves WidthInc and HeightInc at 0.
-        If FileIsEvenConverted = 1 Or FileIsEvenConverted = 101 Then
-            FileIsEvenConverted = 101
+        If HeaderMarker = 1 Or HeaderMarker = 101 Then
+            HeaderMarker = 101
             WidthInc = 26 : HeightInc = 20
         Else
-            If FileIsEvenConverted = 2 Or FileIsEvenConverted = 102 Then
-                FileIsEvenConverted = 102
+            If HeaderMarker = 2 Or HeaderMarker = 102 Then
+                HeaderMarker = 102
                 WidthInc = 40 : HeightInc = 30
             Else
-                If FileIsEvenConverted = 3 Or FileIsEvenConverted = 103 Then
-                    FileIsEvenConverted = 103
+                If HeaderMarker = 3 Or HeaderMarker = 103 Then
+                    HeaderMarker = 103
                     WidthInc = 21 : HeightInc = 15
                 Else
-                    If FileIsEvenConverted = 4 Or FileIsEvenConverted = 104 Then
-                        FileIsEvenConverted = 104
+                    If HeaderMarker = 4 Or HeaderMarker = 104 Then
+                        HeaderMarker = 104
                         WidthInc = 12 : HeightInc = 11
                     Else
-                        FileIsEvenConverted = 0
+                        HeaderMarker = 0
                     End If
                 End If
             End If
         End If
 
-        FileIsOddConverted = XYstringbyteLen + 1
-        OneChr1Len = Chr256(FileIsEvenConverted)
+        Ptr = FileSize + 1
+        OneChr1Len = Chr256(HeaderMarker)
         ' The normalised type byte is written back into the file, so loading changes it on disk: a
         ' type 1 becomes 101, and an unknown type becomes 0, so its marks are skipped on every
         ' later load.
-        FilePut(FreeFl, OneChr1Len, FileIsOddConverted, True)
+        FilePut(FreeFl, OneChr1Len, Ptr, True)
 
-        If FileIsEvenConverted Then
+        If HeaderMarker Then
             ' Marks start 166 bytes past the image: two 4-byte integers, then HeightInc rows of
             ' WidthInc bytes. With an image of 1000 bytes, the integers sit at 1166 and 1170, and
             ' the 520 marks of type 101 run from 1174 to 1693.
-            FileIsOddConverted = XYstringbyteLen + 165
+            Ptr = FileSize + 165
             StringForInteger = ""
 
             For NoOfKvutza = 1 To 4
-                FileIsOddConverted = FileIsOddConverted + 1
-                FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True) 'input a character
+                Ptr = Ptr + 1
+                FileGet(FreeFl, OneChr1Len, Ptr, True) 'input a character
                 StringForInteger = StringForInteger & OneChr1Len
             Next
 
@@ -370,8 +370,8 @@ NextPair:
 
             StringForInteger = ""
             For NoOfKvutza = 1 To 4
-                FileIsOddConverted = FileIsOddConverted + 1
-                FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True) 'input a character
+                Ptr = Ptr + 1
+                FileGet(FreeFl, OneChr1Len, Ptr, True) 'input a character
                 StringForInteger = StringForInteger & OneChr1Len
             Next
             XY_Arrang(HeightInc, 1) = CvI(StringForInteger)
@@ -379,8 +379,8 @@ NextPair:
             ' A zero byte leaves the box unticked, and any other byte ticks it.
             For NoOfKvutza = 1 To HeightInc
                 For OneKvutzaInXY = 1 To WidthInc
-                    FileIsOddConverted = FileIsOddConverted + 1
-                    FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True) 'input a character
+                    Ptr = Ptr + 1
+                    FileGet(FreeFl, OneChr1Len, Ptr, True) 'input a character
                     If OneChr1Len = Chr256(0) Then
                         XYmarks(OneKvutzaInXY, NoOfKvutza) = 0
                     Else
@@ -390,19 +390,19 @@ NextPair:
             Next
         End If
 
-        Dim Len74 As Integer = 0    'if type 4 then get 9 strings of 100 characters each
+        Dim GridRows As Integer = 0    'if type 4 then get 9 strings of 100 characters each
         ' The pointer carries on from the last mark byte, so the nine blocks, each one count byte
         ' plus 100 value bytes (909 bytes in all), must follow the marks directly.
-        If FileIsEvenConverted = 4 Or FileIsEvenConverted = 104 Then
+        If HeaderMarker = 4 Or HeaderMarker = 104 Then
             For OneKvutzaInXY = 1 To 9    'Must be 999 but then interference
-                FileIsOddConverted = FileIsOddConverted + 1
-                FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True) 'input a character
+                Ptr = Ptr + 1
+                FileGet(FreeFl, OneChr1Len, Ptr, True) 'input a character
                 TozLeKvutsa(OneKvutzaInXY) = Asc(OneChr1Len)
 
-                If TozLeKvutsa(OneKvutzaInXY) > Len74 Then Len74 = TozLeKvutsa(OneKvutzaInXY)
+                If TozLeKvutsa(OneKvutzaInXY) > GridRows Then GridRows = TozLeKvutsa(OneKvutzaInXY)
                 For NoOfKvutza = 0 To 99
-                    FileIsOddConverted = FileIsOddConverted + 1
-                    FileGet(FreeFl, OneChr1Len, FileIsOddConverted, True) 'input a character
+                    Ptr = Ptr + 1
+                    FileGet(FreeFl, OneChr1Len, Ptr, True) 'input a character
                     ' Val of a single character gives its digit, or 0 for anything that is not a
                     ' digit.
                     WinBig100(OneKvutzaInXY, NoOfKvutza) = Val(OneChr1Len) 'write to array of screens
@@ -410,9 +410,9 @@ NextPair:
             Next
         End If
         ' The grid keeps at least 6 rows even when every count is lower or no blocks were read.
-        If Len74 < 6 Then Len74 = 6
-        DataGridView1.RowCount() = Len74
-        For NoOfKvutza = 0 To Len74 - 1     'comes after no 1
+        If GridRows < 6 Then GridRows = 6
+        DataGridView1.RowCount() = GridRows
+        For NoOfKvutza = 0 To GridRows - 1     'comes after no 1
             DataGridView1.Rows(NoOfKvutza).Height = 20
         Next NoOfKvutza
         ' The groups read go back into the grid, from which UpdateData writes them again.

@@ -383,24 +383,24 @@ Partial Public Class Form35
         Dim ScanNumber As Integer
         Dim FileNumber As String
         Dim FileNum As Integer
-        Dim StrScan As String
+        Dim NumberPrefix As String
         Dim LenDis As Integer
-        Dim MissionNo As String
+        Dim FirstPart As String
 
         ' The number minus 50000 is right-aligned in 6 characters. Then each space becomes two
         ' spaces and "-" becomes " -". For bmp50012.bmp the result is 12 after eight spaces.
         FileNumber = Mid(MyFile, 4, InStr(MyFile, ".") - 4)
         FileNumber = Str(Val(FileNumber) - 50000)
         FileNumber = Space(6 - Len(FileNumber)) & FileNumber
-        StrScan = ""
+        NumberPrefix = ""
         For i As Integer = 1 To 6
             If Mid(FileNumber, i, 1) = " " Then
-                StrScan = StrScan & "  "
+                NumberPrefix = NumberPrefix & "  "
             Else
                 If Mid(FileNumber, i, 1) = "-" Then
-                    StrScan = StrScan & " -"
+                    NumberPrefix = NumberPrefix & " -"
                 Else
-                    StrScan = StrScan & Mid(FileNumber, i, 1)
+                    NumberPrefix = NumberPrefix & Mid(FileNumber, i, 1)
                 End If
             End If
         Next i
@@ -417,12 +417,12 @@ Partial Public Class Form35
         FStr = CvI(FileLine)
         ScanNumber = FStr
         ' Reads the 165 bytes that come before the mark grid, from FStr+1 to FStr+165.
-        MissionNo = Space(165)
+        FirstPart = Space(165)
         For i As Integer = 1 To 165
 
             ScanNumber = ScanNumber + 1
             FileGet(FreeFl, FileChar, ScanNumber, True)
-            Mid(MissionNo, i, 1) = FileChar
+            Mid(FirstPart, i, 1) = FileChar
         Next
 
 

@@ -17,8 +17,8 @@ Partial Public Class Form35
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
     Public Sub UpdateData()
-        Dim i, j, NumWorks, NumRow, Adress As Integer, TmpL, TmpS, Tmp1, Tmp2, Long2 As String, _
-        IntNum, IntCol, Temp As Integer, Var256, Variable, Loop1 As String, Num1, Num2, Str1, Num3 As Integer
+        Dim i, j, FStr, NumRow, Adress As Integer, TmpL, TmpS, Tmp1, Tmp2, Long2 As String, _
+        IntNum, IntCol, BoxVers As Integer, FileChar, Variable, Loop1 As String, Num1, Num2, Str1, Num3 As Integer
         Dim Ctrl As Control, dy As Integer
         Dim Numbers(50, 1) As Integer
         ' The marks start at zero on every call. Only rows 1 to 13 and columns 1 to 32 are used.
@@ -52,29 +52,29 @@ Partial Public Class Form35
         ' The file is opened with a record length of 1, so each record number is a single 1-based
         ' byte offset.
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
-        Var256 = " " '--------Number of works
+        FileChar = " " '--------Number of works
         Variable = ""
         ' Bytes 3 to 6 are joined and passed to CvI. The result is the base offset for both the
         ' header and the grid.
         For i = 3 To 6
-            FileGet(FreeFl, Var256, i, True)
-            Variable = Variable + Var256
+            FileGet(FreeFl, FileChar, i, True)
+            Variable = Variable + FileChar
         Next
-        NumWorks = CvI(Variable)
+        FStr = CvI(Variable)
         '---------set read order
-        Adress = NumWorks + 1
-        FileGet(FreeFl, Var256, Adress, True)
-        Temp = Asc(Var256)
+        Adress = FStr + 1
+        FileGet(FreeFl, FileChar, Adress, True)
+        BoxVers = Asc(FileChar)
         TmpL = Space(165)
         ' Type byte 16 is rewritten as 116 in the saved header.
-        If Temp = 16 Or Temp = 116 Then     '------new file type
-            Temp = 116
+        If BoxVers = 16 Or BoxVers = 116 Then     '------new file type
+            BoxVers = 116
             IntCol = 32
             IntNum = 13
         End If
         ' The header is 165 bytes. Byte 1 holds the type, bytes 2 to 3 hold VersionChr, bytes 4 to
         ' 6 are Chr256(0), byte 25 is Chr256(1), and the rest are spaces.
-        Mid$(TmpL, 1, 1) = Chr256(Temp) '------------save file Version
+        Mid$(TmpL, 1, 1) = Chr256(BoxVers) '------------save file Version
         Mid$(TmpL, 2, 2) = VersionChr  '------------save file Version
         Mid$(TmpL, 4, 3) = Chr256(0) + Chr256(0) + Chr256(0)
 
@@ -137,13 +137,13 @@ Partial Public Class Form35
         '---------------------set all the work line
         NumRow = 9
         For j = 25 To 32
-            ' Each grid box is one byte at NumWorks + 173 + (row - 1) * 32 + column. For example,
-            ' row 9, column 25 is NumWorks + 173 + 256 + 25 = NumWorks + 454.
-            Adress = NumWorks + 173 + ((NumRow - 1) * 32) + j
-            FileGet(FreeFl, Var256, Adress, True)
+            ' Each grid box is one byte at FStr + 173 + (row - 1) * 32 + column. For example,
+            ' row 9, column 25 is FStr + 173 + 256 + 25 = FStr + 454.
+            Adress = FStr + 173 + ((NumRow - 1) * 32) + j
+            FileGet(FreeFl, FileChar, Adress, True)
             ' A box that is marked now but stored as Chr256(0) was ticked since the last save. It
             ' becomes the only mark in columns 25 to 32, so the newest tick wins.
-            If Module1.XYmarks(j, NumRow) And Var256 = Chr256(0) Then
+            If Module1.XYmarks(j, NumRow) And FileChar = Chr256(0) Then
                 '----------clear both the line and the array
                 For i = 25 To 32
                     Module1.XYmarks(i, NumRow) = 0
@@ -175,11 +175,11 @@ Partial Public Class Form35
         Next j
         NumRow = 12
         For j = 1 To 32
-            Adress = NumWorks + 173 + ((NumRow - 1) * 32) + j
-            FileGet(FreeFl, Var256, Adress, True)
+            Adress = FStr + 173 + ((NumRow - 1) * 32) + j
+            FileGet(FreeFl, FileChar, Adress, True)
             ' This applies the same newest-tick-wins rule to all 32 columns of row 12. The check
             ' boxes are only refreshed further down, when Num3 is set.
-            If Module1.XYmarks(j, NumRow) And Var256 = Chr256(0) Then
+            If Module1.XYmarks(j, NumRow) And FileChar = Chr256(0) Then
                 '----------clear both the line and the array
                 For i = 1 To 32
                     Module1.XYmarks(i, NumRow) = 0
@@ -298,24 +298,24 @@ Partial Public Class Form35
             Next
         End If
 
-        Var256 = " "
-        Adress = NumWorks + 173
+        FileChar = " "
+        Adress = FStr + 173
         ' The grid is written as 13 rows by 32 columns, one byte each. Adress is raised before
-        ' every write, so row 1, column 1 lands at NumWorks + 174, which matches the read formula.
+        ' every write, so row 1, column 1 lands at FStr + 174, which matches the read formula.
         For NumRow = 1 To IntNum    ' Rows
             For j = 1 To IntCol   'Columns
                 Adress = Adress + 1
                 If Module1.XYmarks(j, NumRow) Then
-                    Var256 = Chr256(1)
+                    FileChar = Chr256(1)
                 Else
-                    Var256 = Chr256(0)
+                    FileChar = Chr256(0)
                 End If
-                FilePut(FreeFl, Var256, Adress, True)
+                FilePut(FreeFl, FileChar, Adress, True)
             Next j
         Next NumRow
         '---- save headline
-        Adress = NumWorks  ' Start At Zero
-        ' The header fills NumWorks + 1 to NumWorks + 165. Bytes 166 to 173 are left as they were.
+        Adress = FStr  ' Start At Zero
+        ' The header fills FStr + 1 to FStr + 165. Bytes 166 to 173 are left as they were.
         For i = 1 To 165
             Adress = Adress + 1
             FilePut(FreeFl, Mid$(TmpL, i, 1), Adress, True)
