@@ -362,57 +362,57 @@ ScanProcess:
     ''' counts every entry Dir returned, including rejected names. With no match, both become 50000.
     ''' </summary>
     Public Sub FinedBmpFiles()
-        Dim File As String
-        Dim dotNumber As Integer
+        Dim NameFinded As String
+        Dim FirstDotI As Integer
         LastScan = 0
         FirstScan = 100000
         NoOffFiles = 0
         Application.DoEvents()
 
-        File = Dir$(PathName & "\tmp*.bmp", vbNormal)
-        If File = "" Then
+        NameFinded = Dir$(PathName & "\tmp*.bmp", vbNormal)
+        If NameFinded = "" Then
             FirstScan = 50000
             LastScan = 50000
             Exit Sub
         End If
         NoOffFiles = NoOffFiles + 1
-        dotNumber = InStr(File, ".")
+        FirstDotI = InStr(NameFinded, ".")
         ' Accepted names start with "tmp", have their first dot at position 5 or later, and have
         ' "bmp" right after that dot.
-        If (Mid(File, 1, 3) <> "tmp") Or ((dotNumber) < 5) Or (Mid(File, dotNumber + 1, 3) <> "bmp") Then
+        If (Mid(NameFinded, 1, 3) <> "tmp") Or ((FirstDotI) < 5) Or (Mid(NameFinded, FirstDotI + 1, 3) <> "bmp") Then
 
             GoTo FileLoop
         End If
 
-        If Val(Mid(File, 4, dotNumber - 4)) > LastScan Then
-            LastScan = Val(Mid(File, 4, dotNumber - 4))
+        If Val(Mid(NameFinded, 4, FirstDotI - 4)) > LastScan Then
+            LastScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
         End If
-        If Val(Mid(File, 4, dotNumber - 4)) < FirstScan Then
-            FirstScan = Val(Mid(File, 4, dotNumber - 4))
+        If Val(Mid(NameFinded, 4, FirstDotI - 4)) < FirstScan Then
+            FirstScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
         End If
 
 
 FileLoop:
         Application.DoEvents()
-        File = Dir$()
-        While File <> ""
+        NameFinded = Dir$()
+        While NameFinded <> ""
 
             NoOffFiles = NoOffFiles + 1
-            dotNumber = InStr(File, ".")
-            If (Mid(File, 1, 3) <> "tmp") Or ((dotNumber) < 5) Or (Mid(File, dotNumber + 1, 3) <> "bmp") Then
+            FirstDotI = InStr(NameFinded, ".")
+            If (Mid(NameFinded, 1, 3) <> "tmp") Or ((FirstDotI) < 5) Or (Mid(NameFinded, FirstDotI + 1, 3) <> "bmp") Then
 
                 GoTo FileLoop2
             End If
 
-            If Val(Mid(File, 4, dotNumber - 4)) > LastScan Then
-                LastScan = Val(Mid(File, 4, dotNumber - 4))
+            If Val(Mid(NameFinded, 4, FirstDotI - 4)) > LastScan Then
+                LastScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
             End If
-            If Val(Mid(File, 4, dotNumber - 4)) < FirstScan Then
-                FirstScan = Val(Mid(File, 4, dotNumber - 4))
+            If Val(Mid(NameFinded, 4, FirstDotI - 4)) < FirstScan Then
+                FirstScan = Val(Mid(NameFinded, 4, FirstDotI - 4))
             End If
 FileLoop2:
             Application.DoEvents()
-            File = Dir()
+            NameFinded = Dir()
         End While
 
     End Sub

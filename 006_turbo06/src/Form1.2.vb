@@ -110,11 +110,11 @@ Partial Public Class Form1
         Dim CmdLine() As String
         CmdLine = System.Environment.GetCommandLineArgs
         FileName = ""
-        Dim x As String = String.Join(", ", CmdLine)
+        Dim joined As String = String.Join(", ", CmdLine)
         ' Element 0 is the executable path, so everything after the first ", " is kept; e.g.
-        ' "a.exe, c:\scans" gives IndexOf 5, Mid(x, 8) = "c:\scans".
-        If x.IndexOf(", ") > 0 Then
-            PathName = Mid(x, x.IndexOf(", ") + 3)
+        ' "a.exe, c:\scans" gives IndexOf 5, Mid(joined, 8) = "c:\scans".
+        If joined.IndexOf(", ") > 0 Then
+            PathName = Mid(joined, joined.IndexOf(", ") + 3)
         End If
 
         FreeFl = FreeFile()
@@ -124,12 +124,12 @@ Partial Public Class Form1
         ' A command-line path overrides and is saved; otherwise the stored value is used, or the
         ' default is stored when empty.
         If PathName = "" Then
-            Dim str = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", Nothing))
-            If str = "" Then
+            Dim Folder = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", Nothing))
+            If Folder = "" Then
                 PathName = "c:\turbo\bmp"
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", PathName)
             Else
-                PathName = str
+                PathName = Folder
             End If
         Else
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Pritanex\007_001", "PathName", PathName)

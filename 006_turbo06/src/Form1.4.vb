@@ -6,9 +6,9 @@ Partial Public Class Form1
     ''' FirstScan and LastScan.
     ''' </summary>
     Public Sub FinedBmpFiles()
-        Dim FileName As String
+        Dim NameFinded As String
 
-        Dim i As Integer
+        Dim FirstDotI As Integer
         LastScan = 0
         ' Starts above any expected number so the first valid file replaces it.
         FirstScan = 100000
@@ -16,31 +16,31 @@ Partial Public Class Form1
         Application.DoEvents()
 
         ' Determine what .BMP files are in the bmp folder
-        FileName = Dir(PathName + "\bmp*.bmp")   ' Retrieve the first entry.
-        If FileName = "" Then
+        NameFinded = Dir(PathName + "\bmp*.bmp")   ' Retrieve the first entry.
+        If NameFinded = "" Then
             ' With no matching file, both bounds are set to 50000.
             FirstScan = 50000
             LastScan = 50000
             Exit Sub
         End If
 
-        Do While FileName <> ""   ' Start the loop.
+        Do While NameFinded <> ""   ' Start the loop.
             NoOffFiles = NoOffFiles + 1
-            i = InStr(FileName, ".")
+            FirstDotI = InStr(NameFinded, ".")
             ' Skips names without a "bmp" prefix, at least one character before the dot, or a
             ' "bmp" extension.
-            If (Mid(FileName, 1, 3) <> "bmp") Or (i < 5) Or (Mid(FileName, i + 1, 3) <> "bmp") Then
+            If (Mid(NameFinded, 1, 3) <> "bmp") Or (FirstDotI < 5) Or (Mid(NameFinded, FirstDotI + 1, 3) <> "bmp") Then
             Else
                 ' For "bmp00123.bmp", the dot is at 9, giving "00123", which Val reads as 123.
-                If Val(Mid(FileName, 4, i - 4)) > LastScan Then
-                    LastScan = CInt(Val(Mid(FileName, 4, i - 4)))
+                If Val(Mid(NameFinded, 4, FirstDotI - 4)) > LastScan Then
+                    LastScan = CInt(Val(Mid(NameFinded, 4, FirstDotI - 4)))
                 End If
-                If Val(Mid(FileName, 4, i - 4)) < FirstScan Then
-                    FirstScan = CInt(Val(Mid(FileName, 4, i - 4)))
+                If Val(Mid(NameFinded, 4, FirstDotI - 4)) < FirstScan Then
+                    FirstScan = CInt(Val(Mid(NameFinded, 4, FirstDotI - 4)))
                 End If
             End If
             Application.DoEvents()
-            FileName = Dir()   ' Get next entry.
+            NameFinded = Dir()   ' Get next entry.
         Loop
 
     End Sub

@@ -210,7 +210,7 @@ End Sub
 
 Public Sub CheckAndSine(ByVal x%, ByVal y%)
 Dim Char2chek As Char
-Dim PointWhite%
+Dim NoMarks%
 Dim BHard%
 Dim RGB%
 Dim G%
@@ -242,14 +242,14 @@ For YC = InYUpLeftInPixels To InYRightDownInPixels
             ' channel without a red cast of 30 or more, or its blue exceeds both green and red by
             ' more than 30.
             If R < 120 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             ElseIf BHard < 200 And G < 200 And R < 200 And R - G < 30 And R - BHard < 30 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             ElseIf BHard > G + 30 And BHard > R + 30 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             End If
             ' Four hits are enough, so setting both loop variables to their ends stops the scan.
-            If PointWhite > 3 Then
+            If NoMarks > 3 Then
                 XC = InXRightDownInPixels
                 YC = InYRightDownInPixels
             End If
@@ -258,7 +258,7 @@ For YC = InYUpLeftInPixels To InYRightDownInPixels
 
 ' A cell counts as marked only after four qualifying pixels. With fewer, XYmarks is left unchanged
 ' and nothing is drawn.
-If PointWhite < 4 Then Exit Sub Else XYmarks(x, y) = -1
+If NoMarks < 4 Then Exit Sub Else XYmarks(x, y) = -1
 
 OutSquareInMilimeter = 2.7
 OutHorizSquareInPixels = HorizPixelsPerMlimeter * OutSquareInMilimeter
@@ -293,7 +293,7 @@ End Sub
 
 Public Sub CheckAndSine360(ByVal x%, ByVal y%)
 Dim Char2chek As Char
-Dim PointWhite%
+Dim NoMarks%
 Dim BHard%
 Dim RGB%
 Dim G%
@@ -318,20 +318,20 @@ For YC = InYUpLeftInPixels To InYRightDownInPixels
                 If RGB = 3 Then R = Asc(Char2chek)
             Next RGB
             If R < 120 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             ElseIf BHard < 200 And G < 200 And R < 200 And R - G < 30 And R - BHard < 30 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             ElseIf BHard > G + 30 And BHard > R + 30 Then
-                PointWhite = PointWhite + 1
+                NoMarks = NoMarks + 1
             End If
-            If PointWhite > 3 Then
+            If NoMarks > 3 Then
                 XC = InXRightDownInPixels
                 YC = InYRightDownInPixels
             End If
         Next XC
     Next YC
 
-If PointWhite < 4 Then Exit Sub Else XYmarks(x, y) = -1
+If NoMarks < 4 Then Exit Sub Else XYmarks(x, y) = -1
 
 OutSquareInMilimeter = 2.7
 OutHorizSquareInPixels = HorizPixelsPerMlimeter * OutSquareInMilimeter

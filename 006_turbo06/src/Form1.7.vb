@@ -213,8 +213,8 @@ Partial Public Class Form1
                 Dim obj As Object = serializer.Deserialize(Of Object)(ln)
                 Dim prett As String = serializer.Serialize(obj)
                 Dim dict As New Dictionary(Of String, Object)()
-                Dim rpmProgrammeId_NUM As New ArrayList
-                Dim OpenProgramsArr As New ArrayList
+                Dim arrayLevel1 As New ArrayList
+                Dim arrayLevel2 As New ArrayList
 
                 Dim dt As New DataTable
                 Dim n As Integer
@@ -258,19 +258,19 @@ Partial Public Class Form1
                     Do
                         Try
 
-                            rpmProgrammeId_NUM = New ArrayList
-                            rpmProgrammeId_NUM.Add(dt.Rows(n).Item("rpmProgrammeTemplates")(n2))
+                            arrayLevel1 = New ArrayList
+                            arrayLevel1.Add(dt.Rows(n).Item("rpmProgrammeTemplates")(n2))
                             ' Str puts a leading space before a positive number, and Mid(..., 2)
                             ' removes it. Example: Str(3) is " 3", which becomes "3".
-                            templateId_NUM_s = Mid(Str(rpmProgrammeId_NUM(0)("templateId")), 2)
-                            templateIndex_NUM_s = Mid(Str(rpmProgrammeId_NUM(0)("templateIndex")), 2)
+                            templateId_NUM_s = Mid(Str(arrayLevel1(0)("templateId")), 2)
+                            templateIndex_NUM_s = Mid(Str(arrayLevel1(0)("templateIndex")), 2)
 
-                            OpenProgramsArr = New ArrayList
+                            arrayLevel2 = New ArrayList
                             ' Only the first programme of each template is read.
-                            OpenProgramsArr.Add(rpmProgrammeId_NUM(0)("rpmProgrammes")(0))
-                            rpmProgrammeId_NUM_s = Mid(Str(OpenProgramsArr(0)("rpmProgrammeId")), 2)
+                            arrayLevel2.Add(arrayLevel1(0)("rpmProgrammes")(0))
+                            rpmProgrammeId_NUM_s = Mid(Str(arrayLevel2(0)("rpmProgrammeId")), 2)
 
-                            Dim closeDateTime_str As String = OpenProgramsArr(0)("closeDateTime")
+                            Dim closeDateTime_str As String = arrayLevel2(0)("closeDateTime")
 
 
                             If dt.Rows(n).Item("gameName") = "Line" Then
