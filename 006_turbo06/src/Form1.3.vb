@@ -3,15 +3,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Handles one scanned slip. It reads the mark grid and builds the 165-character header in
-    ''' X, then appends either that header or the converted mark data after the end of the
+    ''' HardForm, then appends either that header or the converted mark data after the end of the
     ''' bitmap. Finally it renames the file and raises the scan count in the registry. FileName
     ''' is ByRef and is set to the NewBmp path at the end, so the caller's variable changes too.
     ''' </summary>
     Private Sub MainWork(ByRef FileName As String)
-        Dim X As String, B As Integer, CalcCN As String, CN As Integer, ByteOFLine As String, Fil10 As String
-        Dim F2 As Integer, MarkH As Integer, j As Integer, k As Integer, POLI1 As Integer, QustNo As String
-        Dim BmpFileName As String, OffScnFiles As Integer, ProNumber As String, ZiroFlag As Integer, tempInt As Integer
-        Dim Hp1 As String, N As Integer, tempStr As String, ManCode0 As Integer, Bicod As String, OkFlag As Integer
+        Dim HardForm As String, B As Integer, CalcCN As String, CN As Integer, ByteOFLine As String, Fil10 As String
+        Dim WaitTime As Integer, MarkH As Integer, j As Integer, k As Integer, POLI1 As Integer, Npir As String
+        Dim BmpFileName As String, OffScnFiles As Integer, OneLine As String, ZiroFlag As Integer, tempInt As Integer
+        Dim Hp1 As String, N As Integer, ToutoclaoNumber As String, ManCode0 As Integer, RegistNum As String, OkFlag As Integer
         Dim cx As Integer, cy As Integer, OuterX As Integer, OuterY As Integer, StartCol As Integer, EndCol As Integer
         Dim CheckDigit As Integer, CheckChar As String, GroupNo As Integer, RowNo As Integer, StartAdd As String, EndAdd As String
         Dim Bits(,) As Integer, Bits256(,) As Integer, Bout(,) As Integer, XYmarksPart(,) As Integer, SmallBits(,) As Integer
@@ -48,44 +48,44 @@ Partial Public Class Form1
         ' and FilePut calls below rely on.
         FileOpen(FreeFl, FileName, OpenMode.Random, , , 1)
         '=============1 header=============
-        X = Space(165)
+        HardForm = Space(165)
         ' Any form number outside this list becomes 0 and ends in the error header.
         If FormNo <> 1 And FormNo <> 2 And FormNo <> 3 And FormNo <> 4 And FormNo <> 51 And FormNo <> 52 And FormNo <> 53 And FormNo <> 54 And FormNo <> 55 And FormNo <> 66 And FormNo <> 67 Then FormNo = 0
         ' Forms 51 to 55 are stored as 1 to 5, 66 as 16 and 67 as 17. These are the same
         ' values the conversion branches later write at FileSize+1.
         If FormNo = 51 Then
-            Mid(X, 1, 1) = Chr256(1)
+            Mid(HardForm, 1, 1) = Chr256(1)
         ElseIf FormNo = 52 Then
-            Mid(X, 1, 1) = Chr256(2)
+            Mid(HardForm, 1, 1) = Chr256(2)
         ElseIf FormNo = 53 Then
-            Mid(X, 1, 1) = Chr256(3)
+            Mid(HardForm, 1, 1) = Chr256(3)
         ElseIf FormNo = 54 Then
-            Mid(X, 1, 1) = Chr256(4)
+            Mid(HardForm, 1, 1) = Chr256(4)
         ElseIf FormNo = 55 Then
-            Mid(X, 1, 1) = Chr256(5)
+            Mid(HardForm, 1, 1) = Chr256(5)
         ElseIf FormNo = 66 Then
-            Mid(X, 1, 1) = Chr256(16)
+            Mid(HardForm, 1, 1) = Chr256(16)
         ElseIf FormNo = 67 Then
-            Mid(X, 1, 1) = Chr256(17)
+            Mid(HardForm, 1, 1) = Chr256(17)
         Else
-            Mid(X, 1, 1) = Chr256(FormNo)
+            Mid(HardForm, 1, 1) = Chr256(FormNo)
         End If
-        Mid(X, 2, 2) = VersionChr
+        Mid(HardForm, 2, 2) = VersionChr
 
-        Mid(X, 4, 3) = Chr256(0) & Chr256(0) & Chr256(0)
+        Mid(HardForm, 4, 3) = Chr256(0) & Chr256(0) & Chr256(0)
         CalcCN = Space(9)
-        Mid(X, 7, 9) = CalcCN
-        tempStr = Space(9)
-        Mid(X, 16, 9) = tempStr
+        Mid(HardForm, 7, 9) = CalcCN
+        ToutoclaoNumber = Space(9)
+        Mid(HardForm, 16, 9) = ToutoclaoNumber
         ZiroFlag = 1
-        Mid(X, 25, 1) = Chr(1)
-        QustNo = Space(20)
-        Mid(X, 26, 20) = QustNo
+        Mid(HardForm, 25, 1) = Chr(1)
+        Npir = Space(20)
+        Mid(HardForm, 26, 20) = Npir
 
         ' Form 0 places its message at position 132 (86 plus 46) and writes only the header.
-        If FormNo = 0 Then Mid(X, 86) = Space(46) & "סריקה שגויה" : GoTo 45000
+        If FormNo = 0 Then Mid(HardForm, 86) = Space(46) & "סריקה שגויה" : GoTo 45000
 
-        Bicod = Space(9)
+        RegistNum = Space(9)
         OkFlag = 0
 
         ' Forms above 50 carry no number to read and go straight to writing the data.
@@ -107,37 +107,37 @@ Partial Public Class Form1
         For cy = StartCol To EndCol
             N = N + XYmarks(cx, cy)
             i = i + 1
-            If XYmarks(cx, cy) Then Mid(Bicod, j, 1) = Mid(Str(i), 2)
+            If XYmarks(cx, cy) Then Mid(RegistNum, j, 1) = Mid(Str(i), 2)
         Next cy
         ' A mark counts -1, so a sum below -1 means two or more marks in one row. The digit is
         ' then blanked and the number rejected.
-        If N < -1 Then Mid(Bicod, j, 1) = " " : OkFlag = -1
+        If N < -1 Then Mid(RegistNum, j, 1) = " " : OkFlag = -1
         cx = cx + 1
         If cx <= 9 Then GoTo 10000
         ' A slip with no digits marked has no number and skips the lookup.
-        If Bicod = Space(9) Then GoTo 10900
+        If RegistNum = Space(9) Then GoTo 10900
         ' A blank that follows a digit means a gap inside the number. Leading blanks are
         ' allowed, so a valid number fills the right-hand end of the nine places, as "
         ' 123456".
         For j = 2 To 9
-            If Mid(Bicod, j, 1) = " " And Mid(Bicod, j - 1, 1) <> " " Then OkFlag = -1
+            If Mid(RegistNum, j, 1) = " " And Mid(RegistNum, j - 1, 1) <> " " Then OkFlag = -1
         Next j
         If OkFlag Then
             ' Each blank is doubled for display, matching the two spaces per leading zero that
             ' CalcCN gets further down.
             Hp1 = ""
             For j = 1 To 9
-                Hp1 = Hp1 & Mid(Bicod, j, 1)
-                If Mid(Bicod, j, 1) = " " Then Hp1 = Hp1 & " "
+                Hp1 = Hp1 & Mid(RegistNum, j, 1)
+                If Mid(RegistNum, j, 1) = " " Then Hp1 = Hp1 & " "
             Next j
             ' A leading blank marks a short customer number, while nine digits mark a club
             ' number. Each gets its own message at positions 86 and 48.
-            If Mid(Bicod, 1, 1) = " " Then
-                Mid(X, 86) = Space(3) & Hp1 & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח שגוי"
-                Mid(X, 48) = "מספר לקוח שגוי - שידור ללא טוטוקלאב"
+            If Mid(RegistNum, 1, 1) = " " Then
+                Mid(HardForm, 86) = Space(3) & Hp1 & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח שגוי"
+                Mid(HardForm, 48) = "מספר לקוח שגוי - שידור ללא טוטוקלאב"
             Else
-                Mid(X, 86) = Space(3) & Space(18) & Space(3) & Hp1 & Space(1) & "-" & Space(2) & "מספר טוטוקלאב שגוי"
-                Mid(X, 48) = "טוטוקלאב שגוי- שידור ללא טוטוקלאב"
+                Mid(HardForm, 86) = Space(3) & Space(18) & Space(3) & Hp1 & Space(1) & "-" & Space(2) & "מספר טוטוקלאב שגוי"
+                Mid(HardForm, 48) = "טוטוקלאב שגוי- שידור ללא טוטוקלאב"
             End If
             GoTo 10900
         End If
@@ -149,11 +149,11 @@ Partial Public Class Form1
             ' ZiroFlag 0 later shows "-" after the club number; any nonzero value shows a
             ' space.
             ZiroFlag = 0
-            Mid(X, 25, 1) = Chr(0)
-            Mid(X, 48) = "שידור ללא טוטוקלאב לבקשת הלקוח"
+            Mid(HardForm, 25, 1) = Chr(0)
+            Mid(HardForm, 48) = "שידור ללא טוטוקלאב לבקשת הלקוח"
         Else
             ZiroFlag = -1
-            Mid(X, 25, 1) = Chr(1)
+            Mid(HardForm, 25, 1) = Chr(1)
         End If
         FileName2 = "c:\turbo\names.txt"
         FreeFl2 = FreeFile()
@@ -168,54 +168,54 @@ Partial Public Class Form1
                 ' seconds of the day could never be reached. This waits until the day has
                 ' turned first.
                 Do : Application.DoEvents() : Loop While TimeOfDay > #11:59:55 PM#
-                ' F2 is an Integer, so the deadline is rounded: at 100.2 seconds it becomes
+                ' WaitTime is an Integer, so the deadline is rounded: at 100.2 seconds it becomes
                 ' 102, and at 100.9 it is also 102. The pause is therefore about one to two
                 ' seconds.
-                F2 = DateAndTime.Timer + 1.5
-                Do While DateAndTime.Timer <= F2 : Application.DoEvents() : Loop
+                WaitTime = DateAndTime.Timer + 1.5
+                Do While DateAndTime.Timer <= WaitTime : Application.DoEvents() : Loop
                 Continue Do
             End Try
             Exit Do
         Loop
 
         ' Sized to the record length so each FileGet fills one whole record.
-        ProNumber = Space(92)
+        OneLine = Space(92)
 
-        If Mid(Bicod, 1, 1) = " " Then
+        If Mid(RegistNum, 1, 1) = " " Then
             ' Val skips spaces, so "   123456" gives 123456. This number is used directly as a
             ' record number and has no check digit.
-            CN = Val(Bicod)
+            CN = Val(RegistNum)
             ManCode0 = 0
         Else
             ' This checks the ninth digit. From the eighth digit leftward, digits 8, 6, 4 and
             ' 2 are doubled, with the two digits of 10 to 18 added together, and digits 7, 5,
             ' 3 and 1 are added as they are. j is lowered inside the loop, so each pass takes
             ' two digits. For "12345678" the sum is 38 and the check digit is 2.
-            tempStr = Bicod : tempInt = 0
-            For j = Len(tempStr) - 1 To 1 Step -1
-                N = Val(Mid(tempStr, j, 1)) * 2
+            ToutoclaoNumber = RegistNum : tempInt = 0
+            For j = Len(ToutoclaoNumber) - 1 To 1 Step -1
+                N = Val(Mid(ToutoclaoNumber, j, 1)) * 2
                 ' Str of 10 to 18 is " 1x", so characters 2 and 3 are its two digits; 16 gives
                 ' 1 + 6 = 7.
                 If N > 9 Then N = Val(Mid(Str(N), 2, 1)) + Val(Mid(Str(N), 3, 1))
                 tempInt = tempInt + N
                 If j > 1 Then
                     j = j - 1
-                    tempInt = tempInt + Val(Mid(tempStr, j, 1))
+                    tempInt = tempInt + Val(Mid(ToutoclaoNumber, j, 1))
                 End If
             Next j
             ' A sum ending in 0 gives 10. Taking the last character of " 10" turns that into
             ' "0".
             CheckDigit = 10 - (tempInt Mod 10)
             CheckChar = Mid(Str(CheckDigit), Len(Str(CheckDigit)), 1)
-            If Mid(tempStr, Len(tempStr), 1) <> CheckChar Then
-                Mid(X, 86) = Space(3) & Space(18) & Space(3) & tempStr & Space(1) & "-" & Space(2) & "מספר טוטוקלאב שגוי"
-                Mid(X, 48) = "טוטוקלאב שגוי- שידור ללא טוטוקלאב"
+            If Mid(ToutoclaoNumber, Len(ToutoclaoNumber), 1) <> CheckChar Then
+                Mid(HardForm, 86) = Space(3) & Space(18) & Space(3) & ToutoclaoNumber & Space(1) & "-" & Space(2) & "מספר טוטוקלאב שגוי"
+                Mid(HardForm, 48) = "טוטוקלאב שגוי- שידור ללא טוטוקלאב"
                 GoTo 10900
             End If
             ' Club numbers are found by scanning every record in order. Bytes 5 to 8 of each
             ' record, through CvI, are compared with the number, and the record number of the
             ' first match becomes CN.
-            ManCode0 = Val(tempStr)
+            ManCode0 = Val(ToutoclaoNumber)
             '========== find customer ==========
             CN = 0
             i = 0
@@ -223,8 +223,8 @@ Partial Public Class Form1
                 i = i + 1
                 Try
                     ' A record that fails to read is skipped and the scan goes on.
-                    FileGet(FreeFl2, ProNumber, i, True)
-                    If CvI(Mid(ProNumber, 5, 4)) = ManCode0 Then
+                    FileGet(FreeFl2, OneLine, i, True)
+                    If CvI(Mid(OneLine, 5, 4)) = ManCode0 Then
                         CN = i
                         GoTo 20400
                     End If
@@ -233,14 +233,14 @@ Partial Public Class Form1
             Loop
             ' The club number is not in the file, so it is still shown in the header, with no
             ' customer data.
-            tempStr = Bicod
-            Mid(X, 16, 9) = tempStr
+            ToutoclaoNumber = RegistNum
+            Mid(HardForm, 16, 9) = ToutoclaoNumber
             If ZiroFlag Then
                 Hp1 = " "
             Else
                 Hp1 = "-"
             End If
-            Mid(X, 86) = Space(3) & Space(18) & Space(3) & tempStr & Space(1) & Hp1
+            Mid(HardForm, 86) = Space(3) & Space(18) & Space(3) & ToutoclaoNumber & Space(1) & Hp1
             GoTo 10900
         End If
 20400:
@@ -248,53 +248,53 @@ Partial Public Class Form1
         ' so record number and stored customer number must agree. A CN of 0 skips the lookup.
         If CN > 0 Then
             Try
-                FileGet(FreeFl2, ProNumber, CN, True)
-                If CvS(CN) = Mid(ProNumber, 1, 4) Then
+                FileGet(FreeFl2, OneLine, CN, True)
+                If CvS(CN) = Mid(OneLine, 1, 4) Then
                     ' Adding 1000000000 and dropping the first two characters of Str pads to
                     ' nine digits: 123456 gives " 1000123456" and then "000123456". This holds
                     ' for values from 0 to 999999999.
-                    CalcCN = Mid(Str(1000000000 + CvI(Mid(ProNumber, 1, 4))), 3)
-                    tempStr = Mid(Str(1000000000 + CvI(Mid(ProNumber, 5, 4))), 3)
+                    CalcCN = Mid(Str(1000000000 + CvI(Mid(OneLine, 1, 4))), 3)
+                    ToutoclaoNumber = Mid(Str(1000000000 + CvI(Mid(OneLine, 5, 4))), 3)
                     ' A club number of 0 leaves the field blank.
-                    If Val(tempStr) <> 0 Then Mid(X, 16, 9) = tempStr Else Mid(X, 16, 9) = Space(9)
-                    QustNo = Mid(ProNumber, 9, 20)
-                    Mid(X, 25, 20) = QustNo
+                    If Val(ToutoclaoNumber) <> 0 Then Mid(HardForm, 16, 9) = ToutoclaoNumber Else Mid(HardForm, 16, 9) = Space(9)
+                    Npir = Mid(OneLine, 9, 20)
+                    Mid(HardForm, 25, 20) = Npir
                     ' The first nonzero digit at position j decides the padding: the header
                     ' gets j-1 spaces and the display line twice as many. "000123456" gives "
                     ' 123456" in the header. Setting j to 9 ends the loop, and an all-zero
                     ' number stays as it is.
                     For j = 1 To 9
-                        If Mid(CalcCN, j, 1) <> "0" Then Mid(X, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
+                        If Mid(CalcCN, j, 1) <> "0" Then Mid(HardForm, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
                     Next j
-                    If tempStr = "000000000" Then tempStr = Space(18)
-                    QustNo = Mid(ProNumber, 9, 20)
+                    If ToutoclaoNumber = "000000000" Then ToutoclaoNumber = Space(18)
+                    Npir = Mid(OneLine, 9, 20)
                     ' Drops leading spaces of the name. A name of only spaces stays unchanged.
                     For j = 1 To 20
-                        If Mid(QustNo, j, 1) <> " " Then QustNo = Mid(QustNo, j) : j = 20
+                        If Mid(Npir, j, 1) <> " " Then Npir = Mid(Npir, j) : j = 20
                     Next j
                     If ZiroFlag Then
                         Hp1 = " "
                     Else
                         Hp1 = "-"
                     End If
-                    Mid(X, 86) = Space(3) & CalcCN & Space(3) & tempStr & Space(1) & Hp1 & Space(2) & QustNo
+                    Mid(HardForm, 86) = Space(3) & CalcCN & Space(3) & ToutoclaoNumber & Space(1) & Hp1 & Space(2) & Npir
                     GoTo 10900
                 End If
                 ' The record exists but holds another number, so the customer counts as not
                 ' found.
                 CalcCN = Mid(Str(1000000000 + CN), 3)
                 For j = 1 To 9
-                    If Mid(CalcCN, j, 1) <> "0" Then Mid(X, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
+                    If Mid(CalcCN, j, 1) <> "0" Then Mid(HardForm, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
                 Next j
-                Mid(X, 86) = Space(3) & CalcCN & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח לא קיים"
-                Mid(X, 48) = "מספר לקוח לא קיים"
+                Mid(HardForm, 86) = Space(3) & CalcCN & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח לא קיים"
+                Mid(HardForm, 48) = "מספר לקוח לא קיים"
             Catch
                 CalcCN = Mid(Str(1000000000 + CN), 3)
                 For j = 1 To 9
-                    If Mid(CalcCN, j, 1) <> "0" Then Mid(X, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
+                    If Mid(CalcCN, j, 1) <> "0" Then Mid(HardForm, 7, 9) = Space(j - 1) & Mid(CalcCN, j) : CalcCN = Space(2 * (j - 1)) & Mid(CalcCN, j) : j = 9
                 Next j
-                Mid(X, 86) = Space(3) & CalcCN & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח לא קיים"
-                Mid(X, 48) = "מספר לקוח לא קיים"
+                Mid(HardForm, 86) = Space(3) & CalcCN & Space(3) & Space(18) & Space(1) & Space(1) & Space(2) & "מספר לקוח לא קיים"
+                Mid(HardForm, 48) = "מספר לקוח לא קיים"
             End Try
         End If
 10900:
@@ -1470,7 +1470,7 @@ Partial Public Class Form1
         B = FileSize
         For j = 1 To 165
             B = B + 1
-            FilePut(FreeFl, Mid(X, j, 1), B, True)
+            FilePut(FreeFl, Mid(HardForm, j, 1), B, True)
         Next j
 
 45100:
