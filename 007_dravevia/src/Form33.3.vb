@@ -250,7 +250,7 @@ NEXT_PAIR:
 
                 ' The last box, row 12 column 11, asks to send without the club: byte 25
                 ' becomes 0 and the display gets "-".
-                If XYmarks(12, 11) Then
+                If XYmarks(Num_Game_vert, Num_Game_hor) Then
                     SameTicket = 0
                     Mid(Stri1, 25, 1) = Chr256(0)
                     Mid(Stri1, 48) = "שידור ללא טוטוקלאב לבקשת הלקוח"

@@ -139,7 +139,7 @@ Partial Public Class Form35
         For j = 25 To 32
             ' Each grid box is one byte at FStr + 173 + (row - 1) * 32 + column. For example,
             ' row 9, column 25 is FStr + 173 + 256 + 25 = FStr + 454.
-            Adress = FStr + 173 + ((NumRow - 1) * 32) + j
+            Adress = FStr + 173 + ((NumRow - 1) * IntCol) + j
             FileGet(FreeFl, FileChar, Adress, True)
             ' A box that is marked now but stored as Chr256(0) was ticked since the last save. It
             ' becomes the only mark in columns 25 to 32, so the newest tick wins.
@@ -175,7 +175,7 @@ Partial Public Class Form35
         Next j
         NumRow = 12
         For j = 1 To 32
-            Adress = FStr + 173 + ((NumRow - 1) * 32) + j
+            Adress = FStr + 173 + ((NumRow - 1) * IntCol) + j
             FileGet(FreeFl, FileChar, Adress, True)
             ' This applies the same newest-tick-wins rule to all 32 columns of row 12. The check
             ' boxes are only refreshed further down, when Num3 is set.
