@@ -748,7 +748,7 @@ Public Class Form17
             X = " "
             dat4 = ""
             For jj = 3 To 6
-                FileGet(file2, X, jj, True) ' read a character from the file into OneChar
+                FileGet(file2, X, jj, True) ' read a character from the file into X
                 dat4 = dat4 & X ' add the read character/characters to the Point reading
             Next
             FirstLine = CvI(dat4) ' convert the point reading in its string format, into integer
