@@ -101,7 +101,7 @@ Public Class Form17
         Dim intarnet As Integer
         ' Rebuilds the file number from the list text. All but its last 66 characters hold the
         ' padded offset written by BringNamesFromFiles. An offset of 7 gives int50007.bmp.
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+        intarnet = 50000 + Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before
@@ -308,7 +308,7 @@ Public Class Form17
             Exit Sub
         End If
         Dim intarnet As Integer
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+        intarnet = 50000 + Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before
@@ -367,7 +367,7 @@ Public Class Form17
             NewFile = "bmp" & Str(FirstScan) & ".bmp"
         End If
         Dim intarnet As Integer
-        intarnet = 50000 + Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+        intarnet = 50000 + Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
         If intarnet < 0 Then 'if a negative number then put minus before
             FileName = "int" & Str(intarnet) & ".bmp"
         Else 'if a positive number then put zeroes before

@@ -37,7 +37,7 @@ Public Class Form2
 
         ' Reverses the prefix built in BringNamesFromFiles. Val skips the padding spaces, so "
         ' -2" gives -2, plus 50000 gives 49998, i.e. bmp49998.bmp.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
+        X1 = Val(ListNumberText(ListBox1.Items.Item(ListBox1.SelectedIndex))) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -226,7 +226,7 @@ Public Class Form2
             Exit Sub
         End If
         ' Builds the file name from the list entry, the same way as in Button2_Click.
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
+        X1 = Val(ListNumberText(ListBox1.Items.Item(ListBox1.SelectedIndex))) + 50000
         If X1 < 0 Then
             FN = "bmp" & Str(X1) & ".bmp"
         Else
@@ -360,7 +360,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
+        X1 = Val(ListNumberText(ListBox1.Items.Item(ListBox1.SelectedIndex))) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else
@@ -455,7 +455,7 @@ Public Class Form2
             FN = "svd" & Str(FirstScan) & ".bmp"
         End If
 
-        X1 = Val(Mid(ListBox1.Items.Item(ListBox1.SelectedIndex), 1, Len(ListBox1.Items.Item(ListBox1.SelectedIndex).ToString) - 66)) + 50000
+        X1 = Val(ListNumberText(ListBox1.Items.Item(ListBox1.SelectedIndex))) + 50000
         If X1 < 0 Then
             NewName = "bmp" & Str(X1) & ".bmp"
         Else

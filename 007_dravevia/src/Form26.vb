@@ -39,7 +39,7 @@ Public Class Form26
         ' The list item starts with the padded value 50000 - n, so 50000 minus it gives the file
         ' number back. Example: an item starting "        10" gives 49990, so the file is
         ' tot49990.bmp.
-        Numb1 = 50000 - (Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)))
+        Numb1 = 50000 - (Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))))
         If (Numb1 < 0) Then
             YY = "tot" & Str(Numb1) & ".bmp"
         Else
@@ -194,7 +194,7 @@ Public Class Form26
             Tmr3.Start()
             Exit Sub
         End If
-        Numb1 = 50000 - (Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)))
+        Numb1 = 50000 - (Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))))
         If (Numb1 < 0) Then
             YY = "tot" & Str(Numb1) & ".bmp"
         Else
@@ -245,7 +245,7 @@ Public Class Form26
         Else
             ZZ = "bmp" & Str(FirstScan) & ".bmp"
         End If
-        Numb1 = 50000 - (Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)))
+        Numb1 = 50000 - (Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))))
         If (Numb1 < 0) Then
             YY = "tot" & Str(Numb1) & ".bmp"
         Else

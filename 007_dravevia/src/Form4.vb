@@ -46,7 +46,7 @@ Public Class Form4
         Dim Ovd As String
         ' The shown number maps back to the file: shown 10 gives 50000 - 10 = 49990, so the file
         ' is don49990.bmp.
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
+        Ovd = ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         ' Str puts a leading blank on non-negative numbers, which Mid$ from position 2 strips.
         ' Negative numbers have no blank and keep their minus sign.
@@ -96,7 +96,7 @@ Public Class Form4
             NewName = "svd" & Str(FirstScan) & ".bmp"
         End If
         Dim Ovd As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
+        Ovd = ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"
@@ -278,7 +278,7 @@ Public Class Form4
         End If
         Dim Ovd As String
         Dim Ofile As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
+        Ovd = ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"
@@ -448,7 +448,7 @@ Public Class Form4
             NewName = "bmp" & Str(FirstScan) & ".bmp"
         End If
         Dim Ovd As String
-        Ovd = Mid$(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66)
+        Ovd = ListNumberText(ListBox1.Items(ListBox1.SelectedIndex))
         Dim NvdVal As Integer = 50000 - Val(Ovd)
         If NvdVal < 0 Then
             Ofile = "don" & Str(NvdVal) & ".bmp"

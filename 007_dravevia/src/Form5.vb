@@ -60,7 +60,7 @@ Public Class Form5
             End If
             ' The row starts with the shown number 50000 - N; Val skips its padding spaces, and
             ' subtracting from 50000 gives N back. Shown 10 gives svd49990.bmp.
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+            DstNo = 50000 - Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else
@@ -267,7 +267,7 @@ Public Class Form5
 
         Else
             ' Same name recovery as in Button2; after deleting, the list and counters are rebuilt.
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+            DstNo = 50000 - Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else
@@ -326,7 +326,7 @@ Public Class Form5
                 NewBmpName = "bmp" & Str(FirstScan) & ".bmp"
             End If
 
-            DstNo = 50000 - Val(Mid(ListBox1.Items(ListBox1.SelectedIndex), 1, Len(ListBox1.Items(ListBox1.SelectedIndex).ToString) - 66))
+            DstNo = 50000 - Val(ListNumberText(ListBox1.Items(ListBox1.SelectedIndex)))
             If DstNo < 0 Then
                 oldBmpName = "svd" & Str(DstNo) & ".bmp"
             Else

@@ -463,6 +463,7 @@ Public Class Form54
             Dim MaxRoyah As Single = Val(TextBox5.Text)
             Dim RoyahNote As Single = 0
             Dim ModularSkal As Single = 0
+            Dim MinPayout As Single = Single.MaxValue
             n = LastForm
             ' Walks the slips from the highest odds, adding each stake to a running cost. Slips
             ' are kept until the smallest payout among them minus that cost falls below the target.
@@ -470,10 +471,8 @@ Public Class Form54
             ' gives -15, so n = 2. Setting i to LastForm ends the For.
             For i = 1 To LastForm
                 ModularSkal = ModularSkal + ShkalimPerForm(num(i))
-                RoyahNote = LineToForm(num(i)) * ShkalimPerForm(num(i)) - ModularSkal
-                For j = 1 To i - 1
-                    If LineToForm(num(j)) * ShkalimPerForm(num(j)) - ModularSkal < RoyahNote Then RoyahNote = LineToForm(num(j)) * ShkalimPerForm(num(j)) - ModularSkal
-                Next
+                If LineToForm(num(i)) * ShkalimPerForm(num(i)) < MinPayout Then MinPayout = LineToForm(num(i)) * ShkalimPerForm(num(i))
+                RoyahNote = MinPayout - ModularSkal
                 If RoyahNote < MaxRoyah Then
                     n = i - 1
                     i = LastForm

@@ -241,4 +241,10 @@ Module Module1
             RecordAt = RecordAt * 256 + Asc(Chr)
         Next
     End Function
+
+    ' The number text of a line of the program lists (BringNamesFromFiles of Form2, Form4, Form5,
+    ' Form17, Form26): all but the program's 66 characters of text after it.
+    Public Function ListNumberText(ByVal ListLine As String) As String
+        Return Mid(ListLine, 1, Len(ListLine) - 66)
+    End Function
 End Module
