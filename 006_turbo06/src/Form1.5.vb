@@ -197,8 +197,8 @@ Partial Public Class Form1
                     BarCode = BarCode & "2"
                 End If
             Next
-            ' All eight accepted codes lead to layout 51. The code stays in BarCode and
-            ' decides the columns below and the cell set at Baky.
+            ' Eight codes are accepted here; the six that have columns below lead to layout 51. The
+            ' code stays in BarCode and decides the columns below and the cell set at Baky.
             If (BarCode = "212112") Or (BarCode = "121212") Or (BarCode = "222111") Or (BarCode = "122211") Or (BarCode = "212121") Or (BarCode = "221211") Or (BarCode = "212211") Or (BarCode = "122121") Then
                 VerPixel1 = VerticalPixelsPerMlimeter * (Level + 10)
                 VerPixel2 = VerticalPixelsPerMlimeter * (Level - 4)
@@ -487,6 +487,10 @@ Partial Public Class Form1
                         W360XYcordinat(27, XeNext, 0) = (XYcordinat(0, 0) + Int(Dpi * 809 / 150))
                         W360XYcordinat(28, XeNext, 0) = (XYcordinat(0, 0) + Int(Dpi * 838 / 150))
                     Next
+                Else
+                    ' 212211 and 122121 have no columns here. Like a failed step above, the slip
+                    ' goes on to the next detector instead of becoming a layout 51 with no cells.
+                    Exit Do
                 End If
 
                 ' A difference under 3 pixels between the two baseline ends counts as no skew,

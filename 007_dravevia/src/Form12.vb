@@ -586,15 +586,11 @@ Public Class Form12
 
         If mydialog.FileName <> "" Then
             Try
-                ' Any existing target is deleted first because CopyFile without overwrite throws
-                ' when the file exists. Errors in both steps are ignored.
-                Kill(mydialog.FileName)
+                ' An existing target is overwritten only by a copy that goes ahead, so a failed copy
+                ' keeps the old backup, and the failure is told.
+                My.Computer.FileSystem.CopyFile("c:\turbo\names.txt", mydialog.FileName, True)
             Catch exp As Exception
-            End Try
-
-            Try
-                My.Computer.FileSystem.CopyFile("c:\turbo\names.txt", mydialog.FileName)
-            Catch exp As Exception
+                MsgBox("הגיבוי נכשל")
             End Try
         End If
 
@@ -660,12 +656,12 @@ Public Class Form12
 
     ''' <summary>
     ''' Adds one grid row per file matching exp*.bmp. count is the index of the row just added, so
-    ''' the first accepted file must go to row 0.
+    ''' it starts at -1 and the first accepted file goes to row 0.
     ''' </summary>
     Sub BringList()
         Dim MyFile As String
         Dim j, i As Integer
-        Dim count As Integer
+        Dim count As Integer = -1
 
         MyFile = Dir("c:\turbo\exp\exp*.bmp", FileAttribute.Normal)    ' Turn first .exp
         If MyFile = "" Then             ' If there are no files...

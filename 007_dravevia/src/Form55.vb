@@ -713,7 +713,8 @@ Public Class Form55
                             Try
                                 ' The pointer is pre-incremented, so entries start at slot 1.
                                 ' Example: with the pointer at 4 and a list of two games, they
-                                ' land in slots 5 and 6, and the table stores 5 and 6.
+                                ' land in slots 5 and 6, and the table stores 5 and 6. An empty list
+                                ' stores nothing, so its game keeps the range 0 to 0.
                                 newrestrictedEntries = 0
                                 For Each o1 As Integer In item3.Value
                                     PointerNoTogether2 = PointerNoTogether2 + 1
@@ -721,7 +722,7 @@ Public Class Form55
                                     NoTogether2(PointerNoTogether2) = o1
                                     newrestrictedEntries = 1
                                 Next
-                                NoTogetherTbl(DayOfWeekNum - 1, LinefileIndex, 1) = PointerNoTogether2
+                                If newrestrictedEntries = 1 Then NoTogetherTbl(DayOfWeekNum - 1, LinefileIndex, 1) = PointerNoTogether2
                             Catch ex As Exception
                             End Try
                         End If

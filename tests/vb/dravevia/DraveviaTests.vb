@@ -523,6 +523,22 @@ Public Class ServiceTests
         Assert.True(screen.Label3.Visible)
     End Sub
 
+    ' Button10 (hidden) lists the samples of c:\turbo\exp in Form21, a row each from row 0, also when
+    ' the first name found is no sample (exp.bmp, nothing before the dot).
+    <Fact>
+    Public Sub SamplesAreListedFromTheFirstRow()
+        Dim screen As Form12 = Service()
+        Dim sample As Byte() = Enumerable.Repeat(CByte(32), 300).ToArray()
+        Array.Clear(sample, 0, 6)
+        Text.Encoding.ASCII.GetBytes("Lotto").CopyTo(sample, 177)
+        For Each name In {"exp.bmp", "exp50001.bmp", "exp50002.bmp"}
+            File.WriteAllBytes("c:\turbo\exp\" & name, sample)
+        Next
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.Button10, {EventArgs.Empty})
+        Dim grid As DataGridView = dravevia.My.MyProject.Forms.Form21.DataGridView1
+        Assert.Equal({" 1", "Lotto", " 2", "Lotto"}, {grid.Rows(0).Cells(0).Value, grid.Rows(0).Cells(1).Value, grid.Rows(1).Cells(0).Value, grid.Rows(1).Cells(1).Value})
+    End Sub
+
     ' Form53 keeps the scanner that turbo04 scans from (Scaner); the service screen tells it.
     <Fact>
     Public Sub ScannerChosenInForm53IsTheOneTurbo04Reads()

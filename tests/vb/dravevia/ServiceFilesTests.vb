@@ -67,6 +67,12 @@ Public Class ServiceFilesTests
         Answer(Path.GetFullPath("names.bak"))
         DraveviaTests.Press(screen.Button13)
         Assert.Equal("Cohen;050-1234567", File.ReadAllText("names.bak"))
+        ' Without the customers' file the copy fails: the backup chosen keeps what it held (the
+        ' dialogs: the file, its overwrite question, the failure's message).
+        File.Delete("c:\turbo\names.txt")
+        Answer(Path.GetFullPath("names.bak"), Nothing, Nothing)
+        DraveviaTests.Press(screen.Button13)
+        Assert.Equal("Cohen;050-1234567", File.ReadAllText("names.bak"))
     End Sub
 
     ' Button27 brings a program file into the flow after the last one; Button30 writes out the

@@ -64,14 +64,14 @@ Public Class WinnerTests
         Assert.Equal("#", dravevia.My.MyProject.Forms.Form58.Label33.Text)
     End Sub
     ' Serves the week's programme from this machine: the list names today's Line programme
-    ' (template 11, programme 77), whose day file holds games 7 and 8 (8 may not go with 7).
+    ' (template 11, programme 77), whose day file holds games 7 and 8 (8 may not go with 7) and 10.
     Private Sub Serve()
         Servers = New InternetTests()
         Dim served As String = Servers.Served
         Dim today As Integer = Date.Today.DayOfWeek + 1
         File.WriteAllText(Path.Combine(served, "RPMProgrammList_1.json"), "{""array"":[{""gameName"":""Line"",""rpmProgrammeTemplates"":[{""templateId"":11,""templateIndex"":" & today & ",""rpmProgrammes"":[{""rpmProgrammeId"":77,""closeDateTime"":""2099-12-31T20:00:00""}]}]}]}")
-        Dim game = Function(n As Integer, name As String, x As String, restricted As Integer) "{""index"":" & n & ",""eventStartDateTime"":""2099-12-31T20:00:00"",""eventPaths"":[{""eventPathDescription"":""כדורגל""},{""eventPathDescription"":""ישראל""},{""eventPathDescription"":""ליגת העל""}],""eventDescription"":""" & name & """,""market"":{""outcomes"":[{""index"":1,""price"":{""formattedPrice"":""1.85""},""result"":null},{""index"":2,""price"":{""formattedPrice"":""" & x & """},""result"":null},{""index"":3,""price"":{""formattedPrice"":""3.60""},""result"":null}],""allowSingleBets"":true,""allowDoubleBets"":true,""marketStatus"":""OPEN""},""restrictedEntries"":[" & restricted & "]}"
-        File.WriteAllText(Path.Combine(served, "RPMWinnerLinePresentData_11_77.json"), "{""gameId"":1,""programmeTemplateId"":11,""programmeId"":77,""exportedProgrammeEntries"":[" & game(7, "מכבי - הפועל", "3.10", 8) & "," & game(8, "בני יהודה - אשדוד", "3.20", 7) & "]}")
+        Dim game = Function(n As Integer, name As String, x As String, restricted As String) "{""index"":" & n & ",""eventStartDateTime"":""2099-12-31T20:00:00"",""eventPaths"":[{""eventPathDescription"":""כדורגל""},{""eventPathDescription"":""ישראל""},{""eventPathDescription"":""ליגת העל""}],""eventDescription"":""" & name & """,""market"":{""outcomes"":[{""index"":1,""price"":{""formattedPrice"":""1.85""},""result"":null},{""index"":2,""price"":{""formattedPrice"":""" & x & """},""result"":null},{""index"":3,""price"":{""formattedPrice"":""3.60""},""result"":null}],""allowSingleBets"":true,""allowDoubleBets"":true,""marketStatus"":""OPEN""},""restrictedEntries"":[" & restricted & "]}"
+        File.WriteAllText(Path.Combine(served, "RPMWinnerLinePresentData_11_77.json"), "{""gameId"":1,""programmeTemplateId"":11,""programmeId"":77,""exportedProgrammeEntries"":[" & game(7, "מכבי - הפועל", "3.10", 8) & "," & game(8, "בני יהודה - אשדוד", "3.20", 7) & "," & game(10, "חיפה - סכנין", "3.40", "") & "]}")
         Registry.SetValue("HKEY_CURRENT_USER\" & Key, "ProgrammListUrl", Servers.HttpUrl & "RPMProgrammList_1.json")
     End Sub
 
@@ -126,6 +126,11 @@ Public Class WinnerTests
         DraveviaTests.Click(game.CheckBox3)
         Assert.Equal("7 " & day, f.Label33.Text)
         Assert.True(Mark(f, 1, 6).Checked And Mark(f, 1, 18 - CInt(day)).Checked)
+        ' Game 10 has no restricted games, so the games restricted before it do not block it.
+        DraveviaTests.Press(f.Button6, 1000)
+        DraveviaTests.CellClick(dravevia.My.MyProject.Forms.Form55.DataGridView1, 9, 5)
+        Assert.Equal("", dravevia.My.MyProject.Forms.Form55.Label4.Text)
+        Assert.True(Mark(f, 2, 8).Checked)
         ' The internet button turns the internet off again: the programme goes.
         DraveviaTests.Press(f.Button9, 1500)
         Assert.Equal(0, Registry.GetValue("HKEY_CURRENT_USER\" & Key, "InterNet", Nothing))

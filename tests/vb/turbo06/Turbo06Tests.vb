@@ -122,6 +122,22 @@ Public Class Turbo06Tests
         Assert.True(File.Exists(Bmp & "tmp3.bmp"))
     End Sub
 
+    ' A layout-51 slip (bar code 212211 read at 11 mm from the top, its baseline mark 10 mm left of
+    ' the code and its anchor block 154 mm left) whose code has no columns in the program: it gets
+    ' the bad-scan header, not an empty layout-51 record.
+    <Fact>
+    Public Sub Layout51CodeWithoutColumnsIsABadScan()
+        Folder()
+        Dim p As New Page(1240, 700)
+        For Each x In {1100, 1114, 1121, 1135, 1149, 1156, 1163}
+            p.Box(x - 2, 55, 3, 20)
+        Next
+        p.Box(1035, 100, 12, 11).Box(165, 90, 36, 21).Save(Bmp & "tmp50001.bmp")
+        File.WriteAllText("c:\turbo\NewTmp", "")
+        Turbo06()
+        Assert.Equal({0, 4, 21}, Record(Bmp & "bmp50001.bmp").Take(3).Select(Function(b) CInt(b)))
+    End Sub
+
     ' A Winner slip (form 55) with a programme code and no day marked takes the day from the
     ' programme list, served here by Python's http.server: the one day the list opens, tomorrow.
     <Fact>
